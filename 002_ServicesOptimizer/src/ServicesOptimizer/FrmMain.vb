@@ -1,0 +1,375 @@
+Imports ComponentFactory.Krypton.Toolkit
+
+Namespace ServicesOptimizer
+Partial Public Class FrmMain
+    Inherits Form
+
+    Friend WithEvents AboutButton As KryptonButton
+    Friend WithEvents GameModeButton As KryptonButton
+    Friend WithEvents ManualButton As KryptonButton
+    Friend WithEvents AutoButton As KryptonButton
+    Friend WithEvents OptionsButton As KryptonButton
+    Friend WithEvents FirstSeparator As KryptonContextMenuSeparator
+    Friend WithEvents SecondSeparator As KryptonContextMenuSeparator
+    Friend WithEvents ThirdSeparator As KryptonContextMenuSeparator
+    Friend WithEvents SupportSpec As ButtonSpecAny
+    Friend WithEvents FadeTimer As System.Windows.Forms.Timer
+    Friend WithEvents WebsiteSpec As ButtonSpecAny
+    Friend WithEvents LicenseSpec As ButtonSpecAny
+    Friend WithEvents HeaderPanel As Panel
+
+    Private Sub HandleCommandLine(sender As Object, e As EventArgs)
+        Try
+            ' Only the first argument is read, lower-cased before comparison. With no arguments
+            ' the index throws, the catch swallows it, and normal interactive startup follows.
+            If My.Application.CommandLineArgs(0).ToLower() = ResourceStrings.GetResourceString(-182630250) Then
+                AutoButton.PerformClick()
+            ElseIf My.Application.CommandLineArgs(0).ToLower() = ResourceStrings.GetResourceString(-182630232) Then
+                ManualButton.PerformClick()
+            ElseIf My.Application.CommandLineArgs(0).ToLower() = ResourceStrings.GetResourceString(-182630212) Then
+                GameModeButton.PerformClick()
+            ElseIf My.Application.CommandLineArgs(0).ToLower() = ResourceStrings.GetResourceString(-182617659) Then
+                ' Shrinking the window to zero keeps it out of sight during the unattended run.
+                ' The zero MinimumSize width also makes ConfirmClose skip the licence dialog on
+                ' the Close below.
+                Me.MinimumSize = New Size(0, 0)
+                Me.Size = New Size(0, 0)
+                My.Forms.FrmProgress.ShowInTaskbar = True
+                My.Forms.FrmProgress.StartPosition = FormStartPosition.CenterScreen
+                AutoButton.PerformClick()
+                ' This click must follow AutoButton, which attaches and shows FrmAuto or returns
+                ' early if the settings dialog is cancelled.
+                My.Forms.FrmAuto.OptimizeButton.PerformClick()
+                Close()
+                ' Each unattended branch returns before FadeTimer starts, so the worker,
+                ' scheduler, updater and welcome dialog never run for these modes.
+                Return
+            ElseIf My.Application.CommandLineArgs(0).ToLower() = ResourceStrings.GetResourceString(-182617639) Then
+                Me.MinimumSize = New Size(0, 0)
+                Me.Size = New Size(0, 0)
+                My.Forms.FrmProgress.ShowInTaskbar = True
+                My.Forms.FrmProgress.StartPosition = FormStartPosition.CenterScreen
+                QuickButton.PerformClick()
+                Close()
+                Return
+            ElseIf My.Application.CommandLineArgs(0).ToLower() = ResourceStrings.GetResourceString(-182630163) Then
+                Me.MinimumSize = New Size(0, 0)
+                Me.Size = New Size(0, 0)
+                My.Forms.FrmSettings.ShowInTaskbar = True
+                My.Forms.FrmSettings.StartPosition = FormStartPosition.CenterScreen
+                My.Forms.FrmSettings.ShowDialog(Me)
+                Close()
+                Return
+            ElseIf System.IO.Path.GetExtension(My.Application.CommandLineArgs(0)).ToLower() = ResourceStrings.GetResourceString(-182626053) Then
+                Me.MinimumSize = New Size(0, 0)
+                Me.Size = New Size(0, 0)
+                My.Forms.FrmProgress.ShowInTaskbar = True
+                My.Forms.FrmProgress.StartPosition = FormStartPosition.CenterScreen
+                ApplyProfile()
+                Close()
+                Return
+            End If
+        Catch ex As Exception
+        End Try
+
+        ' The fade-in is what starts the background work, so enabling it here is what begins an
+        ' interactive session.
+        FadeTimer.Enabled = True
+        Try
+            ' One Try covers all three labels, so a failure here leaves this label and the ones
+            ' after it unfilled.
+            SecondLabel.Text = CStr(My.Computer.Registry.GetValue(ResourceStrings.GetResourceString(-182617621), ResourceStrings.GetResourceString(-182617807), String.Empty)).Trim() & ResourceStrings.GetResourceString(-182617789) & My.Computer.Info.OSVersion & ResourceStrings.GetResourceString(-182617782) & CStr(My.Computer.Registry.GetValue(ResourceStrings.GetResourceString(-182617621), ResourceStrings.GetResourceString(-182617771), String.Empty)).Trim()
+            FirstLabel.Text = CStr(My.Computer.Registry.GetValue(ResourceStrings.GetResourceString(-182617756), ResourceStrings.GetResourceString(-182617428), String.Empty)).Trim()
+            ' Bytes to MiB: 8589934592 / 1024 / 1024 = 8192. CInt rounds any fraction.
+            ThirdLabel.Text = ResourceStrings.GetResourceString(-182617402) & CStr(CInt(My.Computer.Info.TotalPhysicalMemory / 1024 / 1024)) & ResourceStrings.GetResourceString(-182617378)
+        Catch ex As Exception
+        End Try
+        UpdateStatus()
+    End Sub
+
+    Private Sub InitializeLayout(sender As Object, e As EventArgs)
+        ' The offsets are measured once, before any child is attached. Children are sized to the
+        ' form size minus these, e.g. width 800 with a 600-wide panel gives an offset of 200.
+        WidthOffset = Me.Width - ContentPanel.Width
+        HeightOffset = Me.Height - ContentPanel.Height
+        ' Each height must be read while its group is still expanded, before the saved collapsed
+        ' state is replayed by the click below.
+        StatusHeight = HeaderGroup.Panel.Height + 2
+        If My.Settings.ColStatus Then
+            HeaderButton.PerformClick()
+        End If
+        SettingsHeight = SecondHeaderGroup.Panel.Height + 2
+        If My.Settings.ColSettings Then
+            SecondHeaderButton.PerformClick()
+        End If
+        TipsHeight = ThirdHeaderGroup.Panel.Height + 2
+        If My.Settings.ColTips Then
+            FifthHeaderButton.PerformClick()
+        End If
+        ' The 90-pixel margin must match the one in ResizeMdiChildren.
+        WrapLabel.Width = ThirdHeaderGroup.Size.Width - 90
+        Dim rnd As New Random()
+        ' The upper bound is exclusive, so the starting tip index is 0 to 7.
+        TipIndex = rnd.Next(0, 8)
+        RefreshTimer.Interval = My.Settings.TipsInterval
+        ShowTip()
+    End Sub
+
+    Private Sub HandleHelpKey(sender As Object, e As KeyEventArgs)
+        If e.KeyCode = Keys.F1 Then
+            ButtonSpec.PerformClick()
+            ' Marking the key handled stops F1 from being processed further after the click.
+            e.Handled = True
+        End If
+    End Sub
+
+    Private Sub ResizeMdiChildren(sender As Object, e As EventArgs)
+        For Each child As Form In MdiChildren
+            child.Size = New Size(Size.Width - WidthOffset, Size.Height - HeightOffset)
+        Next
+        WrapLabel.Width = ThirdHeaderGroup.Size.Width - 90
+    End Sub
+
+    Private Sub ConfirmClose(sender As Object, e As FormClosingEventArgs)
+        ' Background work is stopped before the form goes away. CancelAsync only requests
+        ' cancellation; the worker must check for it.
+        If UpdateThread.IsAlive Then
+            UpdateThread.Abort()
+        End If
+        If ProgressWorker.IsBusy Then
+            ProgressWorker.CancelAsync()
+        End If
+        ' The licence dialog appears on close until this registry value equals 1, and never for
+        ' the zero-sized unattended window.
+        If CInt(My.Computer.Registry.GetValue(ResourceStrings.GetResourceString(-182632294), ResourceStrings.GetResourceString(-182617368), 0)) <> 1 Then
+            If MinimumSize.Width <> 0 Then
+                ' Opacity 0 hides the main window while the dialog is shown.
+                Opacity = 0
+                My.Forms.FrmLicense.ShowDialog(Me)
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Opacity rises by 0.2 per tick. The startup work in the Else branch runs once, because the
+    ''' timer is disabled first.
+    ''' </summary>
+    Private Sub OnFadeTick(sender As Object, e As EventArgs) Handles FadeTimer.Tick
+        If Opacity < 1 Then
+            Opacity = Opacity + 0.2
+        Else
+            FadeTimer.Enabled = False
+            ProgressWorker.RunWorkerAsync()
+            If My.Settings.Time <> 0 Then
+                StartScheduledOptimization()
+            End If
+            If My.Settings.AutoUpdate Then
+                ' A thread can be started only once; this branch runs once per session, so that
+                ' holds.
+                UpdateThread.Start()
+            End If
+            ' The welcome dialog repeats on each start until this registry value equals 1.
+            If CInt(My.Computer.Registry.GetValue(ResourceStrings.GetResourceString(-182632294), ResourceStrings.GetResourceString(-182617349), 0)) <> 1 Then
+                My.Forms.FrmWelcome.ShowDialog(Me)
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Returning to the main panel closes every child, so the panel and a child form are never
+    ''' shown together.
+    ''' </summary>
+    Private Sub ShowMainPanel(sender As Object, e As EventArgs)
+        If Not ContentPanel.Visible Then
+            UpdateStatus()
+            ContentPanel.Visible = True
+            For Each child As Form In MdiChildren
+                child.Close()
+            Next
+        End If
+    End Sub
+
+    Private Sub OnOptionsClick(sender As Object, e As EventArgs) Handles OptionsButton.Click
+        If Not ContentPanel.Visible Then
+            FifthButton.PerformClick()
+        End If
+        ' AndAlso shows the settings dialog only when directories are unconfigured; cancelling it
+        ' aborts the options dialog.
+        If Not AppDirectories.IsConfigured() AndAlso My.Forms.FrmSettings.ShowDialog(Me) <> DialogResult.OK Then
+            Return
+        End If
+        My.Forms.FrmOptions.ShowDialog(Me)
+        UpdateStatus()
+    End Sub
+
+    Private Sub OnAutoClick(sender As Object, e As EventArgs) Handles AutoButton.Click
+        ' Clicking while the form is already visible does nothing.
+        If Not My.Forms.FrmAuto.Visible Then
+            If Not AppDirectories.IsConfigured() AndAlso My.Forms.FrmSettings.ShowDialog(Me) <> DialogResult.OK Then
+                Return
+            End If
+            ' A hidden panel means another child is open; it is closed so only one child is
+            ' attached at a time.
+            If Not ContentPanel.Visible Then
+                For Each child As Form In MdiChildren
+                    child.Close()
+                Next
+            End If
+            My.Forms.FrmAuto.MdiParent = Me
+            My.Forms.FrmAuto.Size = New Size(Size.Width - WidthOffset, Size.Height - HeightOffset)
+            My.Forms.FrmAuto.Show()
+            If ContentPanel.Visible Then
+                ContentPanel.Visible = False
+            End If
+        End If
+    End Sub
+
+    Private Sub OnManualClick(sender As Object, e As EventArgs) Handles ManualButton.Click
+        If Not My.Forms.FrmManual.Visible Then
+            If Not ContentPanel.Visible Then
+                For Each child As Form In MdiChildren
+                    child.Close()
+                Next
+            End If
+            My.Forms.FrmManual.MdiParent = Me
+            My.Forms.FrmManual.Size = New Size(Size.Width - WidthOffset, Size.Height - HeightOffset)
+            My.Forms.FrmManual.Show()
+            If ContentPanel.Visible Then
+                ContentPanel.Visible = False
+            End If
+        End If
+    End Sub
+
+    Private Sub OnGameModeClick(sender As Object, e As EventArgs) Handles GameModeButton.Click
+        If Not My.Forms.FrmGameMode.Visible Then
+            If Not ContentPanel.Visible Then
+                For Each child As Form In MdiChildren
+                    child.Dispose()
+                Next
+            End If
+            My.Forms.FrmGameMode.MdiParent = Me
+            My.Forms.FrmGameMode.Size = New Size(Size.Width - WidthOffset, Size.Height - HeightOffset)
+            My.Forms.FrmGameMode.Show()
+            If ContentPanel.Visible Then
+                ContentPanel.Visible = False
+            End If
+        End If
+    End Sub
+
+    Private Sub OnAboutClick(sender As Object, e As EventArgs) Handles AboutButton.Click
+        If Not ContentPanel.Visible Then
+            FifthButton.PerformClick()
+        End If
+        My.Forms.FrmAbout.ShowDialog(Me)
+        UpdateStatus()
+    End Sub
+
+    Private Sub OnInfoClick(sender As Object, e As EventArgs)
+        If Not ContentPanel.Visible Then
+            FifthButton.PerformClick()
+        End If
+        My.Forms.FrmInfo.ShowDialog(Me)
+        UpdateStatus()
+    End Sub
+
+    Private Sub OnReadmeClick(sender As Object, e As EventArgs)
+        Try
+            Process.Start(Application.StartupPath & ResourceStrings.GetResourceString(-182631519))
+        Catch ex As Exception
+            MessageBox.Show(ResourceStrings.GetResourceString(-182631495), My.Application.Info.Description, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, 0, False)
+        End Try
+    End Sub
+
+    Private Sub OnWebsiteClick(sender As Object, e As EventArgs) Handles WebsiteSpec.Click
+        Try
+            Process.Start(ResourceStrings.GetResourceString(-182617585))
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub OnSupportClick(sender As Object, e As EventArgs) Handles SupportSpec.Click
+        Try
+            Process.Start(ResourceStrings.GetResourceString(-182617531))
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub OnLicenseClick(sender As Object, e As EventArgs) Handles LicenseSpec.Click
+        My.Forms.FrmLicense.ShowDialog(Me)
+    End Sub
+
+    Private Sub OnHelpClick(sender As Object, e As EventArgs)
+        ' Only the first child is examined: its title picks the topic, and the loop returns after
+        ' it even if no title matched. The default topic opens only when there are no children.
+        If System.IO.File.Exists(Application.StartupPath & ResourceStrings.GetResourceString(-182629506)) Then
+            For Each child As Form In MdiChildren
+                If child.Text = ResourceStrings.GetResourceString(-182632315) Then
+                    Help.ShowHelp(Me, Application.StartupPath & ResourceStrings.GetResourceString(-182629506), HelpNavigator.Topic, ResourceStrings.GetResourceString(-182617489))
+                ElseIf child.Text = ResourceStrings.GetResourceString(-182617208) Then
+                    Help.ShowHelp(Me, Application.StartupPath & ResourceStrings.GetResourceString(-182629506), HelpNavigator.Topic, ResourceStrings.GetResourceString(-182617188))
+                ElseIf child.Text = ResourceStrings.GetResourceString(-182624096) Then
+                    Help.ShowHelp(Me, Application.StartupPath & ResourceStrings.GetResourceString(-182629506), HelpNavigator.Topic, ResourceStrings.GetResourceString(-182617164))
+                End If
+                Return
+            Next
+            Help.ShowHelp(Me, Application.StartupPath & ResourceStrings.GetResourceString(-182629506), HelpNavigator.Topic, ResourceStrings.GetResourceString(-182629234))
+        Else
+            MessageBox.Show(ResourceStrings.GetResourceString(-182629216), My.Application.Info.Description, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, 0, False)
+        End If
+    End Sub
+
+    Private Sub OnSettingsClick(sender As Object, e As EventArgs)
+        My.Forms.FrmSettings.ShowDialog(Me)
+    End Sub
+
+    Private Sub OnToolsClick(sender As Object, e As EventArgs)
+        My.Forms.FrmTools.ShowDialog(Me)
+    End Sub
+
+    Private Sub OnReportClick(sender As Object, e As EventArgs)
+        My.Forms.FrmReport.ShowDialog(Me)
+    End Sub
+
+    Private Sub OnOpenFolderClick(sender As Object, e As EventArgs)
+        Try
+            Process.Start(Application.StartupPath & ResourceStrings.GetResourceString(-182617142))
+        Catch ex As Exception
+            MessageBox.Show(ResourceStrings.GetResourceString(-182617119), My.Application.Info.Description, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, 0, False)
+        End Try
+    End Sub
+
+    Private Sub OnForumClick(sender As Object, e As EventArgs)
+        Try
+            Process.Start(ResourceStrings.GetResourceString(-182629376))
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub OnCreditsClick(sender As Object, e As EventArgs)
+        My.Forms.FrmCredits.ShowDialog(Me)
+    End Sub
+
+    Private Sub OnToggleColumns(sender As Object, e As EventArgs)
+        ' RibbonMinimize marks the group as expanded. Collapsing shrinks it by StatusHeight and
+        ' lifts the two groups below by the same amount; expanding reverses this.
+        If HeaderButton.Type = PaletteButtonSpecStyle.RibbonMinimize Then
+            HeaderGroup.Size = New Size(HeaderGroup.Size.Width, HeaderGroup.Size.Height - StatusHeight)
+            SecondHeaderGroup.Location = New Point(SecondHeaderGroup.Location.X, SecondHeaderGroup.Location.Y - StatusHeight)
+            ThirdHeaderGroup.Location = New Point(ThirdHeaderGroup.Location.X, ThirdHeaderGroup.Location.Y - StatusHeight)
+            HeaderButton.Type = PaletteButtonSpecStyle.RibbonExpand
+            ' Saved so InitializeLayout can replay the collapse on the next start.
+            My.Settings.ColStatus = True
+        Else
+            ThirdHeaderGroup.Location = New Point(ThirdHeaderGroup.Location.X, ThirdHeaderGroup.Location.Y + StatusHeight)
+            SecondHeaderGroup.Location = New Point(SecondHeaderGroup.Location.X, SecondHeaderGroup.Location.Y + StatusHeight)
+            HeaderGroup.Size = New Size(HeaderGroup.Size.Width, HeaderGroup.Size.Height + StatusHeight)
+            HeaderButton.Type = PaletteButtonSpecStyle.RibbonMinimize
+            My.Settings.ColStatus = False
+        End If
+    End Sub
+
+End Class
+End Namespace
