@@ -1,6 +1,6 @@
 Public Class FrmMain
     Dim strTempDirectory As String = Environ("temp") & "\"
-    Dim strUpdateInfo As String = "file url here"
+    Dim strUpdateInfo As String = My.Settings.UpdateInfo
     Dim intLastVersion As Integer
     Dim intThisVersion As Integer
     Dim strDescription As String

@@ -39,7 +39,24 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("file url here")> _
+        Public ReadOnly Property UpdateInfo() As String
+            Get
+                Return CType(Me("UpdateInfo"), String)
+            End Get
+        End Property
     End Class
+
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute()> _
+    Friend Module MySettingsProperty
+        Friend ReadOnly Property Settings() As Global.UpdateAgent.My.MySettings
+            Get
+                Return Global.UpdateAgent.My.MySettings.Default
+            End Get
+        End Property
+    End Module
 End Namespace
 
 <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
