@@ -46,6 +46,7 @@ Public Class UpdateAgentTests
         For Each pid As Integer In Running("UpdateInformation.exe")
             Process.GetProcessById(pid).Kill()
         Next
+        agent.NIcon.Dispose()
     End Sub
 
     Public Sub SameVersionExitsWithoutNotice()
