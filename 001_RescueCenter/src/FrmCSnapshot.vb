@@ -2,7 +2,7 @@ Imports System.IO
 Public Class FrmCSnapshot
 
     'Variables
-    Private ReadOnly _snapshotFolder As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\RescueCenterSnapshots"
+    Private ReadOnly _snapshotFolder As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\RescueCenter\"
 
     Private Sub FrmCSnapshot_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
         ' Fields are cleared on every Shown so that a reused instance starts empty.
@@ -34,7 +34,7 @@ Public Class FrmCSnapshot
 
     Private Sub BtnOK_Click(sender As Object, e As EventArgs) Handles BtnOK.Click
         If CheckTxts(TxtShotName, TxtShotDescription) Then
-            SaveSS(TxtShotName.Text & ".txt", TxtShotDescription.Text)
+            SaveSS(TxtShotName.Text & ".rescue", TxtShotDescription.Text)
             ' The dialog closes only here, so it stays open after a failed check.
             DialogResult = Windows.Forms.DialogResult.OK
         End If
@@ -69,7 +69,7 @@ Public Class FrmCSnapshot
             shotName.Focus()
             Return False
         End If
-        Dim ssPath As String = _snapshotFolder & shotName.Text & ".txt"
+        Dim ssPath As String = _snapshotFolder & shotName.Text & ".rescue"
         If File.Exists(ssPath) Then
             MessageBox.Show("The snapshot you are trying to create already exists.",
                             My.Application.Info.Description, MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -100,16 +100,12 @@ Public Class FrmCSnapshot
         Dim sw As New StreamWriter(_snapshotFolder & fileName, False, System.Text.Encoding.Default)
         'Write the file
         With sw
-            .WriteLine("w v: ")
-            ' The description and time lines each end with a double quote, which is why CheckTxts
-            ' rejects double quotes in the description.
-            .WriteLine(ssDescription + Chr(34))
-            .WriteLine(My.Computer.Clock.LocalTime.ToString + Chr(34))
-            Dim x As ServiceProcess.ServiceController() = ServiceProcess.ServiceController.GetServices()
-            For Each NxService As ServiceProcess.ServiceController In x
-                ' Each service line is the name, "<<<" and the startup type, such as
-                ' "Spooler<<<Auto".
-                .WriteLine(NxService.ServiceName & ServiceStartupType(NxService.ServiceName))
+            ' FrmMain's layout: version 2, description, date, then one entry per service.
+            .Write("2!" & ssDescription & "!" & My.Computer.Clock.LocalTime.ToString)
+            Dim x As ServiceControllerEx.ServiceControllerEx() = ServiceControllerEx.ServiceControllerEx.GetServices()
+            For Each NxService As ServiceControllerEx.ServiceControllerEx In x
+                ' Each entry is the name and the startup digit, such as "Spooler1".
+                If ServiceStartupType(NxService.ServiceName) <> "" Then .Write("!" & NxService.ServiceName & ServiceStartupType(NxService.ServiceName))
             Next
             .Close()
         End With
@@ -118,11 +114,11 @@ Public Class FrmCSnapshot
 
     Private Shared Function ServiceStartupType(serviceName As String) As String
         ' Start values 2, 3 and 4 map to Auto, Manual and Disabled; anything else, including the 0
-        ' returned on failure, is written as Boot/System.
-        If ServiceStartupInt(serviceName) = 2 Then Return "<<<" + "Auto"
-        If ServiceStartupInt(serviceName) = 3 Then Return "<<<" + "Manual"
-        If ServiceStartupInt(serviceName) = 4 Then Return "<<<" + "Disabled"
-        Return "<<<" + "Boot/System"
+        ' returned on failure, has no digit (1, 2, 3) and is left out.
+        If ServiceStartupInt(serviceName) = 2 Then Return "1"
+        If ServiceStartupInt(serviceName) = 3 Then Return "2"
+        If ServiceStartupInt(serviceName) = 4 Then Return "3"
+        Return ""
     End Function
 
     Private Shared Function ServiceStartupInt(serviceName As String) As Byte

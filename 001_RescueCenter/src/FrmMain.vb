@@ -133,7 +133,7 @@ Public Class FrmMain
 
   Private Sub LnkNewSnapshot_LinkClicked(sender As Object, e As EventArgs) Handles LnkNewSnapshot.LinkClicked, BtnNew.Click
 
-    If FrmAddNewSnapshot.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+    If FrmCSnapshot.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
       Initialize()
     End If
 
@@ -208,7 +208,7 @@ Public Class FrmMain
       OldColumn.Text = OldColumn.Text + "<-"
     End If
 
-    LstSnapshots.ListViewItemSorter = New ListViewColumnSorter(e.Column, sortord)
+    LstSnapshots.ListViewItemSorter = New ListViewItemComparer(e.Column, sortord)
     LstSnapshots.Sort()
 
   End Sub
