@@ -12,7 +12,7 @@ Public Class FrmMain
     Protected Friend IsAnimStopped As Boolean ' If the animation is stopped
 
     ' Temporary File
-    Private ReadOnly tempFile As String = My.Computer.FileSystem.SpecialDirectories.Temp & "~updateDownload.tmp"
+    Private ReadOnly tempFile As String = My.Computer.FileSystem.SpecialDirectories.Temp & "\~updateDownload.tmp"
 
 #End Region
 
