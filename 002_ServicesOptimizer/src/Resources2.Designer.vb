@@ -10,4 +10,51 @@ Friend Module Resources2
     Private resourceMan As Global.System.Resources.ResourceManager
 
     Private resourceCulture As Global.System.Globalization.CultureInfo
+
+    '''<summary>
+    '''  Returns the cached ResourceManager instance used by this class.
+    '''</summary>
+    <Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)> _
+    Friend ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
+        Get
+            If Object.ReferenceEquals(resourceMan, Nothing) Then
+                resourceMan = New Global.System.Resources.ResourceManager("Resources2", GetType(Resources2).Assembly)
+            End If
+            Return resourceMan
+        End Get
+    End Property
+
+    '''<summary>
+    '''  The "completed" image of the progress dialogs.
+    '''</summary>
+    Friend ReadOnly Property Complete() As Global.System.Drawing.Bitmap
+        Get
+            Return CType(ResourceManager.GetObject("Complete", resourceCulture), Global.System.Drawing.Bitmap)
+        End Get
+    End Property
+
+    Friend ReadOnly Property Global_CheckComplete() As Global.System.Drawing.Bitmap
+        Get
+            Return Complete
+        End Get
+    End Property
+
+    Friend ReadOnly Property dil() As Global.System.Drawing.Bitmap
+        Get
+            Return Complete
+        End Get
+    End Property
+
+    Friend ReadOnly Property TrkApply() As Global.System.Drawing.Bitmap
+        Get
+            Return Complete
+        End Get
+    End Property
+
+    '''<summary>
+    '''  The image of the progress dialogs while they work.
+    '''</summary>
+    Friend Function GetBinImage() As Global.System.Drawing.Bitmap
+        Return CType(ResourceManager.GetObject("Working", resourceCulture), Global.System.Drawing.Bitmap)
+    End Function
 End Module

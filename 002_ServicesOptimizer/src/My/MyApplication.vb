@@ -20,5 +20,10 @@ Namespace My
         Protected Overrides Sub OnCreateMainForm()
             Me.MainForm = Global.ServicesOptimizer.FrmMain
         End Sub
+
+        <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
+        Protected Overrides Sub OnCreateSplashScreen()
+            Me.SplashScreen = New Global.ServicesOptimizer.FrmSplash()
+        End Sub
     End Class
 End Namespace

@@ -1,4 +1,5 @@
 Namespace ServicesOptimizer
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class FrmAbout
     Inherits System.Windows.Forms.Form
 

@@ -24,13 +24,13 @@ Public Class FrmAuto
     Private Sub OptimizeButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles OptimizeButton.Click
         ' When CheckOtherProcess returns True, no snapshot, log or change is made and only the
         ' message is shown.
-        If Not AppDirectories.CheckOtherProcess() Then
+        If Not AppDirectories.IsTuningBusy() Then
             If SettingsAccess.GetSettings().AutoSnapshots Then
                 AppDirectories.TakeSnapshot()
                 ' A missing registry value reads as 0, so the snapshot dialog is shown unless the
                 ' value is exactly 1.
                 If CInt(My.Computer.Registry.GetValue(ResourceStrings.GetResourceString(-182632294), ResourceStrings.GetResourceString(-182632221), 0)) <> 1 Then
-                    My.Forms.FrmSnapshot.ShowDialog(Me)
+                    My.Forms.FrmRestorePoint.ShowDialog(Me)
                 End If
             End If
             'Start logging system changes
@@ -54,7 +54,7 @@ Public Class FrmAuto
             ' The worker must be started before ShowDialog, because ShowDialog blocks until the
             ' progress form closes. RunWorkerCompleted then runs on the UI thread while that
             ' dialog is modal.
-            My.Forms.FrmProgress.LblMain.Text = ResourceStrings.GetResourceString(-182631885)
+            My.Forms.FrmProgress.ProgressLabel.Text = ResourceStrings.GetResourceString(-182631885)
             AutoTuneWorker.RunWorkerAsync()
             'show progress dialog
             My.Forms.FrmProgress.ShowDialog(My.Forms.FrmMain)
@@ -66,15 +66,15 @@ Public Class FrmAuto
     Private Sub CloseButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CloseButton.Click
         ' Closing goes through the main form's menu item, so the main form handles closing this
         ' view.
-        My.Forms.FrmMain.MnuAutoClose.PerformClick()
+        My.Forms.FrmMain.FifthButton.PerformClick()
     End Sub
 
     Private Sub ProfileLink_LinkClicked(ByVal sender As Object, ByVal e As EventArgs) Handles ProfileLink.LinkClicked
-        My.Forms.FrmProfile.ShowDialog(My.Forms.FrmMain)
+        My.Forms.FrmUsrProfile.ShowDialog(My.Forms.FrmMain)
     End Sub
 
     Private Sub ManualTuneLink_LinkClicked(ByVal sender As Object, ByVal e As EventArgs) Handles ManualTuneLink.LinkClicked
-        My.Forms.FrmMain.MnuRescue.PerformClick()
+        My.Forms.FrmMain.ManualButton.PerformClick()
     End Sub
 
     Private Sub RescueCenterLink_LinkClicked(ByVal sender As Object, ByVal e As EventArgs) Handles RescueCenterLink.LinkClicked
@@ -141,20 +141,20 @@ Public Class FrmAuto
     Private Sub AutoTuneWorker_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles AutoTuneWorker.RunWorkerCompleted
 
         My.Forms.FrmProgress.Text = ResourceStrings.GetResourceString(-182631045)
-        My.Forms.FrmProgress.LblStatusImg.Image = Resources2.Global_CheckComplete
-        My.Forms.FrmProgress.LblMain.Text = ResourceStrings.GetResourceString(-182630776)
-        My.Forms.FrmProgress.PrgStatus.Value = 100
+        My.Forms.FrmProgress.IconPicture.Image = Resources2.Global_CheckComplete
+        My.Forms.FrmProgress.ProgressLabel.Text = ResourceStrings.GetResourceString(-182630776)
+        My.Forms.FrmProgress.ProgressBar.Value = 100
         If EnableLog Then
             LogBuilder.AppendLine(ResourceStrings.GetResourceString(-182630731))
             LogBuilder.AppendLine(ResourceStrings.GetResourceString(-182630718))
             LogBuilder.AppendLine(ResourceStrings.GetResourceString(-182630704))
-            ' The finished log is handed over through AppDirectories.CurrentPath. The closing
+            ' The finished log is handed over through AppDirectories.ReportText. The closing
             ' lines are added only when logging is on.
-            AppDirectories.CurrentPath = LogBuilder.ToString
-            My.Forms.FrmProgress.BtnLogDetails.Visible = True
+            AppDirectories.ReportText = LogBuilder.ToString
+            My.Forms.FrmProgress.ServiceReportLink.Visible = True
         End If
         'Enable close button in progress indicator
-        My.Forms.FrmProgress.BtnClose.Enabled = True
+        My.Forms.FrmProgress.OkButton.Enabled = True
     End Sub
 
     'Set Service Startup Type

@@ -127,7 +127,7 @@ Public Class FrmCSnapshot
 
         ' // If the Value of the 'TxtShotName" Control is valid then we break this Sub and notice that OK have been clicked on and the needed information are ready to be used.
 
-        If ArgvValidator(Me.TxtShotName, Me.TxtShotDescription, 0) Then
+        If AppDirectories.IsCorrect(Me.TxtShotName, Me.TxtShotDescription, 0) Then
 
             ' Written only after ArgvValidator accepts the input, so a rejected name creates no
             ' file. The name gets ".snp" appended, so "Default" becomes "Default.snp" (at most 50

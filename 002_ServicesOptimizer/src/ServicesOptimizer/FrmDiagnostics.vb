@@ -47,28 +47,28 @@ Public Class FrmDiagnostics
 
     Private Sub BtnDiagnose_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnDiagnose.Click
         ' A second run is refused while other work is still running in the background.
-        If Not (AppDirectories.AppIsRunning()) Then
+        If Not (AppDirectories.IsTuningBusy()) Then
             TabMain.SelectedIndex = 0
 
             If BtnDiagnose.Text = "Elabora" Then
-                FrmWait.BtnProgress.Text = "Analisi file in corso..."
+                FrmProgress.ProgressLabel.Text = "Analisi file in corso..."
                 ' The worker must start before the modal ShowDialog below, because that call does
                 ' not return until the wait form is closed. The form's close button is only
                 ' enabled by the worker's completion handler.
                 BWDiagnostics.RunWorkerAsync()
             Else
                 If SettingsAccess.GetSettings().AutoSnapshots Then
-                    AppDirectories.CreateSnapshotVolume()
+                    AppDirectories.TakeSnapshot()
                     ' The restore point dialog appears unless the registry value is exactly 1. A
                     ' missing value reads as 0, so the dialog is shown.
                     If CInt(My.Computer.Registry.GetValue(ResourceStrings.GetResourceString(-182632294), ResourceStrings.GetResourceString(-182632221), 0)) <> 1 Then
                         FrmRestorePoint.ShowDialog(Me)
                     End If
                 End If
-                FrmWait.BtnProgress.Text = "Ottimizzazione in corso..."
+                FrmProgress.ProgressLabel.Text = "Ottimizzazione in corso..."
                 BWFix.RunWorkerAsync()
             End If
-            FrmWait.ShowDialog(Me)
+            FrmProgress.ShowDialog(Me)
 
             LstServices.Visible = True
             TabMain.SelectedIndex = 1
@@ -90,7 +90,7 @@ Public Class FrmDiagnostics
     Private Sub BtnProfile_BtnProfile_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnProfile.Click
         ' When results already exist (export is enabled), a changed profile forces a fresh
         ' analysis so the directives match.
-        If FrmProfileManager.ShowDialog(Me) = DialogResult.OK Then
+        If FrmUsrProfile.ShowDialog(Me) = DialogResult.OK Then
             If BtnExport.Enabled = ButtonEnabled.True Then
                 If BtnDiagnose.Text <> "Elabora" Then
                     BtnDiagnose.Text = "Elabora"
@@ -172,11 +172,11 @@ Public Class FrmDiagnostics
     End Sub
 
     Private Sub BWDiagnostics_RunWorkerCompleted(ByVal sender As Object, ByVal e As RunWorkerCompletedEventArgs) Handles BWDiagnostics.RunWorkerCompleted
-        FrmWait.Text = "Operazione Completata"
-        FrmWait.PBProgress.Image = Resources2.Complete
-        FrmWait.BtnProgress.Text = "Elaborazione delle direttive completata."
-        FrmWait.ProgressBar1.Value = 100
-        FrmWait.BtnClose.Enabled = True
+        FrmProgress.Text = "Operazione Completata"
+        FrmProgress.IconPicture.Image = Resources2.Complete
+        FrmProgress.ProgressLabel.Text = "Elaborazione delle direttive completata."
+        FrmProgress.ProgressBar.Value = 100
+        FrmProgress.OkButton.Enabled = True
     End Sub
 
     Private Sub CheckStatus(ByVal i As Byte)
@@ -293,11 +293,11 @@ Public Class FrmDiagnostics
     End Sub
 
     Private Sub BWFix_RunWorkerCompleted(ByVal sender As Object, ByVal e As RunWorkerCompletedEventArgs) Handles BWFix.RunWorkerCompleted
-        FrmWait.Text = "Operazione Completata"
-        FrmWait.PBProgress.Image = Resources2.Complete
-        FrmWait.BtnProgress.Text = "Ottimizzazione servizi completata."
-        FrmWait.ProgressBar1.Value = 100
-        FrmWait.BtnClose.Enabled = True
+        FrmProgress.Text = "Operazione Completata"
+        FrmProgress.IconPicture.Image = Resources2.Complete
+        FrmProgress.ProgressLabel.Text = "Ottimizzazione servizi completata."
+        FrmProgress.ProgressBar.Value = 100
+        FrmProgress.OkButton.Enabled = True
     End Sub
 
     Private Sub FixStatus(ByVal i As Byte)

@@ -1,6 +1,22 @@
 Namespace ServicesOptimizer
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class FrmMain
      Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
@@ -17,7 +33,7 @@ Partial Class FrmMain
         Me.MdiController = New SelneTo.Components.MdiClientController()
         Me.Manager = New ComponentFactory.Krypton.Toolkit.KryptonManager(Me.components)
         Me.ProgressWorker = New System.ComponentModel.BackgroundWorker()
-        Me.ContextMenu = New ComponentFactory.Krypton.Toolkit.KryptonContextMenu()
+        Me.MainContextMenu = New ComponentFactory.Krypton.Toolkit.KryptonContextMenu()
         Me.ContextMenuItems = New ComponentFactory.Krypton.Toolkit.KryptonContextMenuItems()
         Me.SixthMenuItem = New ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem()
         Me.FirstSeparator = New ComponentFactory.Krypton.Toolkit.KryptonContextMenuSeparator()
@@ -165,8 +181,8 @@ Partial Class FrmMain
         '
         'ContextMenu
         '
-        Me.ContextMenu.Items.AddRange(New ComponentFactory.Krypton.Toolkit.KryptonContextMenuItemBase() {Me.ContextMenuItems})
-        Me.ContextMenu.PaletteMode = ComponentFactory.Krypton.Toolkit.PaletteMode.Office2010Blue
+        Me.MainContextMenu.Items.AddRange(New ComponentFactory.Krypton.Toolkit.KryptonContextMenuItemBase() {Me.ContextMenuItems})
+        Me.MainContextMenu.PaletteMode = ComponentFactory.Krypton.Toolkit.PaletteMode.Office2010Blue
         '
         'ContextMenuItems
         '
@@ -579,7 +595,7 @@ Partial Class FrmMain
         'DropButton
         '
         Me.DropButton.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.DropButton.KryptonContextMenu = Me.ContextMenu
+        Me.DropButton.KryptonContextMenu = Me.MainContextMenu
         Me.DropButton.Location = New System.Drawing.Point(20, 38)
         Me.DropButton.Name = ResourceStrings.GetResourceString(-182622576)
         Me.DropButton.OverrideDefault.Back.ColorStyle = ComponentFactory.Krypton.Toolkit.PaletteColorStyle.GlassNormalStump
@@ -1102,5 +1118,59 @@ Partial Class FrmMain
 
     End Sub
 
+    Friend WithEvents Header As ComponentFactory.Krypton.Toolkit.KryptonHeader
+    Friend WithEvents MdiController As SelneTo.Components.MdiClientController
+    Friend WithEvents Manager As ComponentFactory.Krypton.Toolkit.KryptonManager
+    Friend WithEvents ProgressWorker As System.ComponentModel.BackgroundWorker
+    Friend WithEvents ButtonSpec As ComponentFactory.Krypton.Toolkit.ButtonSpecAny
+    Friend WithEvents RefreshTimer As System.Windows.Forms.Timer
+    Friend WithEvents MainContextMenu As ComponentFactory.Krypton.Toolkit.KryptonContextMenu
+    Friend WithEvents ContextMenuItems As ComponentFactory.Krypton.Toolkit.KryptonContextMenuItems
+    Friend WithEvents FirstMenuItem As ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem
+    Friend WithEvents SecondMenuItem As ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem
+    Friend WithEvents ThirdMenuItem As ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem
+    Friend WithEvents FourthMenuItem As ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem
+    Friend WithEvents FifthMenuItem As ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem
+    Friend WithEvents SecondWorker As System.ComponentModel.BackgroundWorker
+    Friend WithEvents ThirdWorker As System.ComponentModel.BackgroundWorker
+    Friend WithEvents SixthMenuItem As ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem
+    Friend WithEvents ContentPanel As System.Windows.Forms.Panel
+    Friend WithEvents Group As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents DropButton As ComponentFactory.Krypton.Toolkit.KryptonDropButton
+    Friend WithEvents FirstLabel As System.Windows.Forms.Label
+    Friend WithEvents SecondLabel As System.Windows.Forms.Label
+    Friend WithEvents ThirdLabel As System.Windows.Forms.Label
+    Friend WithEvents HeaderGroup As ComponentFactory.Krypton.Toolkit.KryptonHeaderGroup
+    Friend WithEvents HeaderButton As ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup
+    Friend WithEvents FirstTracker As Tracker.Tracker
+    Friend WithEvents SecondTracker As Tracker.Tracker
+    Friend WithEvents FourthLabel As System.Windows.Forms.Label
+    Friend WithEvents FifthLabel As System.Windows.Forms.Label
+    Friend WithEvents SixthLabel As System.Windows.Forms.Label
+    Friend WithEvents ThirdTracker As Tracker.Tracker
+    Friend WithEvents SecondHeaderGroup As ComponentFactory.Krypton.Toolkit.KryptonHeaderGroup
+    Friend WithEvents SecondHeaderButton As ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup
+    Friend WithEvents SeventhLabel As System.Windows.Forms.Label
+    Friend WithEvents EighthLabel As System.Windows.Forms.Label
+    Friend WithEvents NinthLabel As System.Windows.Forms.Label
+    Friend WithEvents TenthLabel As System.Windows.Forms.Label
+    Friend WithEvents EleventhLabel As System.Windows.Forms.Label
+    Friend WithEvents TwelfthLabel As System.Windows.Forms.Label
+    Friend WithEvents ThirteenthLabel As System.Windows.Forms.Label
+    Friend WithEvents FourteenthLabel As System.Windows.Forms.Label
+    Friend WithEvents FirstButton As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents SecondButton As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents ThirdButton As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents FourthButton As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents ThirdHeaderGroup As ComponentFactory.Krypton.Toolkit.KryptonHeaderGroup
+    Friend WithEvents ThirdHeaderButton As ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup
+    Friend WithEvents FourthHeaderButton As ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup
+    Friend WithEvents FifthHeaderButton As ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup
+    Friend WithEvents Picture As System.Windows.Forms.PictureBox
+    Friend WithEvents WrapLabel As ComponentFactory.Krypton.Toolkit.KryptonWrapLabel
+    Friend WithEvents SecondGroup As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents FifthButton As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents SixthButton As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents SeventhButton As ComponentFactory.Krypton.Toolkit.KryptonButton
 End Class
 End Namespace

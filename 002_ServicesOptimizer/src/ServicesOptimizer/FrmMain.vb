@@ -18,7 +18,7 @@ Partial Public Class FrmMain
     Friend WithEvents LicenseSpec As ButtonSpecAny
     Friend WithEvents HeaderPanel As Panel
 
-    Private Sub HandleCommandLine(sender As Object, e As EventArgs)
+    Private Sub HandleCommandLine(sender As Object, e As EventArgs) Handles Me.Shown
         Try
             ' Only the first argument is read, lower-cased before comparison. With no arguments
             ' the index throws, the catch swallows it, and normal interactive startup follows.
@@ -49,15 +49,15 @@ Partial Public Class FrmMain
                 Me.Size = New Size(0, 0)
                 My.Forms.FrmProgress.ShowInTaskbar = True
                 My.Forms.FrmProgress.StartPosition = FormStartPosition.CenterScreen
-                QuickButton.PerformClick()
+                FirstButton.PerformClick()
                 Close()
                 Return
             ElseIf My.Application.CommandLineArgs(0).ToLower() = ResourceStrings.GetResourceString(-182630163) Then
                 Me.MinimumSize = New Size(0, 0)
                 Me.Size = New Size(0, 0)
-                My.Forms.FrmSettings.ShowInTaskbar = True
-                My.Forms.FrmSettings.StartPosition = FormStartPosition.CenterScreen
-                My.Forms.FrmSettings.ShowDialog(Me)
+                My.Forms.FrmUsrProfile.ShowInTaskbar = True
+                My.Forms.FrmUsrProfile.StartPosition = FormStartPosition.CenterScreen
+                My.Forms.FrmUsrProfile.ShowDialog(Me)
                 Close()
                 Return
             ElseIf System.IO.Path.GetExtension(My.Application.CommandLineArgs(0)).ToLower() = ResourceStrings.GetResourceString(-182626053) Then
@@ -87,7 +87,7 @@ Partial Public Class FrmMain
         UpdateStatus()
     End Sub
 
-    Private Sub InitializeLayout(sender As Object, e As EventArgs)
+    Private Sub InitializeLayout(sender As Object, e As EventArgs) Handles Me.Load
         ' The offsets are measured once, before any child is attached. Children are sized to the
         ' form size minus these, e.g. width 800 with a 600-wide panel gives an offset of 200.
         WidthOffset = Me.Width - ContentPanel.Width
@@ -115,7 +115,7 @@ Partial Public Class FrmMain
         ShowTip()
     End Sub
 
-    Private Sub HandleHelpKey(sender As Object, e As KeyEventArgs)
+    Private Sub HandleHelpKey(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.F1 Then
             ButtonSpec.PerformClick()
             ' Marking the key handled stops F1 from being processed further after the click.
@@ -123,14 +123,14 @@ Partial Public Class FrmMain
         End If
     End Sub
 
-    Private Sub ResizeMdiChildren(sender As Object, e As EventArgs)
+    Private Sub ResizeMdiChildren(sender As Object, e As EventArgs) Handles Me.Resize
         For Each child As Form In MdiChildren
             child.Size = New Size(Size.Width - WidthOffset, Size.Height - HeightOffset)
         Next
         WrapLabel.Width = ThirdHeaderGroup.Size.Width - 90
     End Sub
 
-    Private Sub ConfirmClose(sender As Object, e As FormClosingEventArgs)
+    Private Sub ConfirmClose(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         ' Background work is stopped before the form goes away. CancelAsync only requests
         ' cancellation; the worker must check for it.
         If UpdateThread.IsAlive Then
@@ -145,7 +145,7 @@ Partial Public Class FrmMain
             If MinimumSize.Width <> 0 Then
                 ' Opacity 0 hides the main window while the dialog is shown.
                 Opacity = 0
-                My.Forms.FrmLicense.ShowDialog(Me)
+                My.Forms.FrmUpgrade.ShowDialog(Me)
             End If
         End If
     End Sub
@@ -170,7 +170,7 @@ Partial Public Class FrmMain
             End If
             ' The welcome dialog repeats on each start until this registry value equals 1.
             If CInt(My.Computer.Registry.GetValue(ResourceStrings.GetResourceString(-182632294), ResourceStrings.GetResourceString(-182617349), 0)) <> 1 Then
-                My.Forms.FrmWelcome.ShowDialog(Me)
+                My.Forms.FrmSocial.ShowDialog(Me)
             End If
         End If
     End Sub
@@ -179,7 +179,7 @@ Partial Public Class FrmMain
     ''' Returning to the main panel closes every child, so the panel and a child form are never
     ''' shown together.
     ''' </summary>
-    Private Sub ShowMainPanel(sender As Object, e As EventArgs)
+    Private Sub ShowMainPanel(sender As Object, e As EventArgs) Handles FifthButton.Click
         If Not ContentPanel.Visible Then
             UpdateStatus()
             ContentPanel.Visible = True
@@ -195,7 +195,7 @@ Partial Public Class FrmMain
         End If
         ' AndAlso shows the settings dialog only when directories are unconfigured; cancelling it
         ' aborts the options dialog.
-        If Not AppDirectories.IsConfigured() AndAlso My.Forms.FrmSettings.ShowDialog(Me) <> DialogResult.OK Then
+        If Not AppDirectories.IsConfigured() AndAlso My.Forms.FrmUsrProfile.ShowDialog(Me) <> DialogResult.OK Then
             Return
         End If
         My.Forms.FrmOptions.ShowDialog(Me)
@@ -205,7 +205,7 @@ Partial Public Class FrmMain
     Private Sub OnAutoClick(sender As Object, e As EventArgs) Handles AutoButton.Click
         ' Clicking while the form is already visible does nothing.
         If Not My.Forms.FrmAuto.Visible Then
-            If Not AppDirectories.IsConfigured() AndAlso My.Forms.FrmSettings.ShowDialog(Me) <> DialogResult.OK Then
+            If Not AppDirectories.IsConfigured() AndAlso My.Forms.FrmUsrProfile.ShowDialog(Me) <> DialogResult.OK Then
                 Return
             End If
             ' A hidden panel means another child is open; it is closed so only one child is
@@ -264,15 +264,15 @@ Partial Public Class FrmMain
         UpdateStatus()
     End Sub
 
-    Private Sub OnInfoClick(sender As Object, e As EventArgs)
+    Private Sub OnInfoClick(sender As Object, e As EventArgs) Handles SeventhButton.Click
         If Not ContentPanel.Visible Then
             FifthButton.PerformClick()
         End If
-        My.Forms.FrmInfo.ShowDialog(Me)
+        My.Forms.FrmProfileDemo.ShowDialog(Me)
         UpdateStatus()
     End Sub
 
-    Private Sub OnReadmeClick(sender As Object, e As EventArgs)
+    Private Sub OnReadmeClick(sender As Object, e As EventArgs) Handles FirstMenuItem.Click
         Try
             Process.Start(Application.StartupPath & ResourceStrings.GetResourceString(-182631519))
         Catch ex As Exception
@@ -297,10 +297,10 @@ Partial Public Class FrmMain
     End Sub
 
     Private Sub OnLicenseClick(sender As Object, e As EventArgs) Handles LicenseSpec.Click
-        My.Forms.FrmLicense.ShowDialog(Me)
+        My.Forms.FrmUpgrade.ShowDialog(Me)
     End Sub
 
-    Private Sub OnHelpClick(sender As Object, e As EventArgs)
+    Private Sub OnHelpClick(sender As Object, e As EventArgs) Handles ButtonSpec.Click
         ' Only the first child is examined: its title picks the topic, and the loop returns after
         ' it even if no title matched. The default topic opens only when there are no children.
         If System.IO.File.Exists(Application.StartupPath & ResourceStrings.GetResourceString(-182629506)) Then
@@ -320,19 +320,19 @@ Partial Public Class FrmMain
         End If
     End Sub
 
-    Private Sub OnSettingsClick(sender As Object, e As EventArgs)
-        My.Forms.FrmSettings.ShowDialog(Me)
+    Private Sub OnSettingsClick(sender As Object, e As EventArgs) Handles FourthButton.Click
+        My.Forms.FrmUsrProfile.ShowDialog(Me)
     End Sub
 
-    Private Sub OnToolsClick(sender As Object, e As EventArgs)
-        My.Forms.FrmTools.ShowDialog(Me)
+    Private Sub OnToolsClick(sender As Object, e As EventArgs) Handles SixthMenuItem.Click
+        My.Forms.FrmSrvcMngr.ShowDialog(Me)
     End Sub
 
-    Private Sub OnReportClick(sender As Object, e As EventArgs)
-        My.Forms.FrmReport.ShowDialog(Me)
+    Private Sub OnReportClick(sender As Object, e As EventArgs) Handles ThirdMenuItem.Click
+        My.Forms.FrmDiagnostics.ShowDialog(Me)
     End Sub
 
-    Private Sub OnOpenFolderClick(sender As Object, e As EventArgs)
+    Private Sub OnOpenFolderClick(sender As Object, e As EventArgs) Handles FourthMenuItem.Click
         Try
             Process.Start(Application.StartupPath & ResourceStrings.GetResourceString(-182617142))
         Catch ex As Exception
@@ -340,7 +340,7 @@ Partial Public Class FrmMain
         End Try
     End Sub
 
-    Private Sub OnForumClick(sender As Object, e As EventArgs)
+    Private Sub OnForumClick(sender As Object, e As EventArgs) Handles FifthMenuItem.Click
         Try
             Process.Start(ResourceStrings.GetResourceString(-182629376))
         Catch ex As Exception
@@ -348,11 +348,11 @@ Partial Public Class FrmMain
         End Try
     End Sub
 
-    Private Sub OnCreditsClick(sender As Object, e As EventArgs)
-        My.Forms.FrmCredits.ShowDialog(Me)
+    Private Sub OnCreditsClick(sender As Object, e As EventArgs) Handles SecondMenuItem.Click
+        My.Forms.FrmAbout.ShowDialog(Me)
     End Sub
 
-    Private Sub OnToggleColumns(sender As Object, e As EventArgs)
+    Private Sub OnToggleColumns(sender As Object, e As EventArgs) Handles HeaderButton.Click
         ' RibbonMinimize marks the group as expanded. Collapsing shrinks it by StatusHeight and
         ' lifts the two groups below by the same amount; expanding reverses this.
         If HeaderButton.Type = PaletteButtonSpecStyle.RibbonMinimize Then
@@ -369,6 +369,170 @@ Partial Public Class FrmMain
             HeaderButton.Type = PaletteButtonSpecStyle.RibbonMinimize
             My.Settings.ColStatus = False
         End If
+    End Sub
+
+    ' Sizes measured by InitializeLayout: the form's size around the content panel, and the
+    ' height each group loses when it is collapsed.
+    Private WidthOffset As Integer
+    Private HeightOffset As Integer
+    Private StatusHeight As Integer
+    Private SettingsHeight As Integer
+    Private TipsHeight As Integer
+
+    ''' <summary>
+    ''' Index of the tip shown in the Tips group; the timer and the arrows move it on and back.
+    ''' </summary>
+    Friend TipIndex As Integer
+    Private ReadOnly Tips() As String = {
+        "The automatic tune-up sets your services from the usage profile: answer its questions once and optimize with one click.",
+        "The manual tune-up lets you choose the start type of each service yourself.",
+        "Game mode stops the services you do not need while you play.",
+        "A snapshot of the services is saved before each tune-up, so you can always go back.",
+        "Profiles keep the start type of your services: create them, preview them and apply them at any time.",
+        "The services manager lists every service with its status, start type and dependencies.",
+        "The diagnostics compare your services with the usage profile and fix what can be optimized.",
+        "In the options you choose automatic updates, automatic snapshots and how long they are kept."}
+
+    ''' <summary>
+    ''' Checks for a newer version in the background when AutoUpdate is on (OnFadeTick starts it).
+    ''' </summary>
+    Private UpdateThread As New Threading.Thread(AddressOf StartUpdateAgent)
+
+    'UpdateAgent.exe, beside the program, shows a notice when a newer version is out
+    Private Sub StartUpdateAgent()
+        Try
+            Process.Start(System.IO.Path.Combine(Application.StartupPath, "UpdateAgent.exe"))
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Deletes the automatic snapshots older than the days of My.Settings.Time.
+    ''' </summary>
+    Private Sub StartScheduledOptimization()
+        If System.IO.Directory.Exists(AppDirectories.DocumentPath3) Then
+            For Each snapshot As String In System.IO.Directory.GetFiles(AppDirectories.DocumentPath3, AppDirectories.AutoSnapshotName & "*.ssp")
+                If System.IO.File.GetLastWriteTime(snapshot) < Date.Now.AddDays(-My.Settings.Time) Then
+                    System.IO.File.Delete(snapshot)
+                End If
+            Next
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Fills the status labels of the Settings group: usage profile, automatic snapshots,
+    ''' automatic updates and export of details.
+    ''' </summary>
+    Friend Sub UpdateStatus()
+        FourteenthLabel.Text = If(AppDirectories.IsConfigured(), "Configured", "Not configured")
+        ThirteenthLabel.Text = If(My.Settings.AutoSnapshots, "On", "Off")
+        EighthLabel.Text = If(My.Settings.AutoUpdate, "On", "Off")
+        SeventhLabel.Text = If(My.Settings.ExportDetails, "On", "Off")
+    End Sub
+
+    Private Sub ShowTip()
+        WrapLabel.Text = Tips(TipIndex)
+    End Sub
+
+    Private Sub OnNextTip(sender As Object, e As EventArgs) Handles RefreshTimer.Tick, FourthHeaderButton.Click
+        TipIndex = (TipIndex + 1) Mod Tips.Length
+        ShowTip()
+    End Sub
+
+    Private Sub OnPreviousTip(sender As Object, e As EventArgs) Handles ThirdHeaderButton.Click
+        TipIndex = (TipIndex + Tips.Length - 1) Mod Tips.Length
+        ShowTip()
+    End Sub
+
+    ''' <summary>
+    ''' Collapses or expands the Settings group as OnToggleColumns does the status group; only the
+    ''' Tips group lies below it.
+    ''' </summary>
+    Private Sub OnToggleSettings(sender As Object, e As EventArgs) Handles SecondHeaderButton.Click
+        If SecondHeaderButton.Type = PaletteButtonSpecStyle.RibbonMinimize Then
+            SecondHeaderGroup.Size = New Size(SecondHeaderGroup.Size.Width, SecondHeaderGroup.Size.Height - SettingsHeight)
+            ThirdHeaderGroup.Location = New Point(ThirdHeaderGroup.Location.X, ThirdHeaderGroup.Location.Y - SettingsHeight)
+            SecondHeaderButton.Type = PaletteButtonSpecStyle.RibbonExpand
+            My.Settings.ColSettings = True
+        Else
+            ThirdHeaderGroup.Location = New Point(ThirdHeaderGroup.Location.X, ThirdHeaderGroup.Location.Y + SettingsHeight)
+            SecondHeaderGroup.Size = New Size(SecondHeaderGroup.Size.Width, SecondHeaderGroup.Size.Height + SettingsHeight)
+            SecondHeaderButton.Type = PaletteButtonSpecStyle.RibbonMinimize
+            My.Settings.ColSettings = False
+        End If
+    End Sub
+
+    Private Sub OnToggleTips(sender As Object, e As EventArgs) Handles FifthHeaderButton.Click
+        If FifthHeaderButton.Type = PaletteButtonSpecStyle.RibbonMinimize Then
+            ThirdHeaderGroup.Size = New Size(ThirdHeaderGroup.Size.Width, ThirdHeaderGroup.Size.Height - TipsHeight)
+            FifthHeaderButton.Type = PaletteButtonSpecStyle.RibbonExpand
+            My.Settings.ColTips = True
+        Else
+            ThirdHeaderGroup.Size = New Size(ThirdHeaderGroup.Size.Width, ThirdHeaderGroup.Size.Height + TipsHeight)
+            FifthHeaderButton.Type = PaletteButtonSpecStyle.RibbonMinimize
+            My.Settings.ColTips = False
+        End If
+    End Sub
+
+    Private Sub OnProfilesClick(sender As Object, e As EventArgs) Handles SixthButton.Click
+        If Not ContentPanel.Visible Then
+            FifthButton.PerformClick()
+        End If
+        My.Forms.FrmProfiles.ShowDialog(Me)
+        UpdateStatus()
+    End Sub
+
+    ''' <summary>
+    ''' Quick optimisation: the manual tune-up view with its default choices applied. The view
+    ''' fills its lists when it is shown, so that is let happen before the defaults are set.
+    ''' </summary>
+    Private Sub OnQuickClick(sender As Object, e As EventArgs) Handles FirstButton.Click
+        ManualButton.PerformClick()
+        Application.DoEvents()
+        My.Forms.FrmManual.BtnDefaults.PerformClick()
+        My.Forms.FrmManual.BtnOptimize.PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' Applies the profile file named on the command line, as FrmCProfile writes it: after three
+    ''' header lines, one "service|start|start" line a service, start 2, 3 or 4 for Automatic,
+    ''' Manual or Disabled and 1 for no change. The progress dialog stays until OK.
+    ''' </summary>
+    Private Sub ApplyProfile()
+        Dim worker As New System.ComponentModel.BackgroundWorker()
+        AddHandler worker.DoWork, AddressOf ApplyProfileFile
+        AddHandler worker.RunWorkerCompleted, AddressOf ApplyProfileCompleted
+        worker.RunWorkerAsync(My.Application.CommandLineArgs(0))
+        My.Forms.FrmProgress.ShowDialog(Me)
+    End Sub
+
+    Private Sub ApplyProfileFile(sender As Object, e As System.ComponentModel.DoWorkEventArgs)
+        Dim service As New ServiceControllerEx.ServiceControllerEx()
+        For Each line As String In System.IO.File.ReadAllLines(CStr(e.Argument), System.Text.Encoding.Default).Skip(3)
+            Dim fields() As String = line.Split("|"c)
+            Dim startType As String = Nothing
+            If fields.Length = 3 Then
+                Select Case fields(1)
+                    Case "2" : startType = "Automatic"
+                    Case "3" : startType = "Manual"
+                    Case "4" : startType = "Disabled"
+                End Select
+            End If
+            If startType IsNot Nothing Then
+                Try
+                    service.ServiceName = fields(0)
+                    service.StartupType = startType
+                Catch ex As Exception
+                End Try
+                service.Close()
+            End If
+        Next
+    End Sub
+
+    Private Sub ApplyProfileCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs)
+        My.Forms.FrmProgress.IconPicture.Image = Resources2.Complete
+        My.Forms.FrmProgress.ProgressBar.Value = 100
+        My.Forms.FrmProgress.OkButton.Enabled = True
     End Sub
 
 End Class

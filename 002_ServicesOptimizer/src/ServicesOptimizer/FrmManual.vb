@@ -97,7 +97,7 @@ Public Class FrmManual
         ' a message.
         If Not AppDirectories.IsTuningBusy() Then
             If SettingsAccess.GetSettings().AutoSnapshots Then
-                AppDirectories.StartRestorePoint()
+                AppDirectories.TakeSnapshot()
                 ' After a restore point is started, FrmRestorePoint is shown unless this registry
                 ' value reads exactly 1. A missing value defaults to 0, so the dialog is shown.
                 If CInt(My.Computer.Registry.GetValue(ResourceStrings.GetResourceString(-182632294), ResourceStrings.GetResourceString(-182632221), 0)) <> 1 Then
@@ -124,19 +124,19 @@ Public Class FrmManual
                 Me.ExportText.AppendLine(ResourceStrings.GetResourceString(-182631897))
             End If
 
-            My.Forms.FrmOptimize.HeaderWizard.Text = "Оптимизация служб в процессе. Пожалуйста ждите !!!"
+            My.Forms.FrmProgress.ProgressLabel.Text = "Оптимизация служб в процессе. Пожалуйста ждите !!!"
             ' The worker must start before ShowDialog, because ShowDialog blocks until FrmOptimize
             ' closes. RunWorkerCompleted updates that dialog while it is still open.
             Me.BWManTuneUp.RunWorkerAsync()
 
-            My.Forms.FrmOptimize.ShowDialog(My.Forms.FrmMain)
+            My.Forms.FrmProgress.ShowDialog(My.Forms.FrmMain)
         Else
             MessageBox.Show("В процессе оптимизации. Пожалуйста ждите !!!", My.Application.Info.Description, MessageBoxButtons.OK, MessageBoxIcon.Information, MessageBoxDefaultButton.Button1, CType(0, MessageBoxOptions), False)
         End If
     End Sub
 
     Private Sub BtnClose_Click(sender As Object, e As EventArgs) Handles BtnClose.Click
-        My.Forms.FrmMain.BtnClose.PerformClick()
+        My.Forms.FrmMain.FifthButton.PerformClick()
     End Sub
 
     ''' <summary>
@@ -381,7 +381,7 @@ Public Class FrmManual
     End Sub
 
     Private Sub BtnCProfile_Click(sender As Object, e As EventArgs) Handles BtnCProfile.Click
-        My.Forms.FrmProfile.ShowDialog(Me)
+        My.Forms.FrmCProfile.ShowDialog(Me)
     End Sub
 
     ''' <summary>
@@ -499,18 +499,18 @@ Public Class FrmManual
     ''' export text to AppDirectories.ReportText only when exporting was on.
     ''' </summary>
     Private Sub BWManTuneUp_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles BWManTuneUp.RunWorkerCompleted
-        My.Forms.FrmOptimize.Text = "Оптимизация Завершена"
-        My.Forms.FrmOptimize.PctWorking.Image = Resources2.dil
-        My.Forms.FrmOptimize.HeaderWizard.Text = "Вы можете изменить состояние служб в любое время"
-        My.Forms.FrmOptimize.PrgBarOptimize.Value = 100
+        My.Forms.FrmProgress.Text = "Оптимизация Завершена"
+        My.Forms.FrmProgress.IconPicture.Image = Resources2.dil
+        My.Forms.FrmProgress.ProgressLabel.Text = "Вы можете изменить состояние служб в любое время"
+        My.Forms.FrmProgress.ProgressBar.Value = 100
         If Me.ExportDetails = True Then
             Me.ExportText.AppendLine(vbCrLf)
             Me.ExportText.AppendLine("*** The autotuning has been completed. You need now to restart your computer ***")
             Me.ExportText.AppendLine("*** http://www.software-author.example/servicesoptimizer for support")
             AppDirectories.ReportText = Me.ExportText.ToString()
-            My.Forms.FrmOptimize.ShowDblBtn.Visible = True
+            My.Forms.FrmProgress.ServiceReportLink.Visible = True
         End If
-        My.Forms.FrmOptimize.BtnWizardCancel.Enabled = True
+        My.Forms.FrmProgress.OkButton.Enabled = True
         ' Re-selecting item 0 of the current list refreshes the info box, so it shows the status
         ' after tuning.
         If Me.TabMain.SelectedIndex = 0 Then
@@ -625,5 +625,124 @@ Public Class FrmManual
             Me.TxtSrvcPath.Text = "Нет информации"
         End Try
     End Sub
+
+    ''' <summary>
+    ''' The 38 service combos by number, in the order of ListCombo and BWManTuneUp_DoWork, as
+    ''' FrmCProfile writes them.
+    ''' </summary>
+    Friend Function Service01() As ComboBox
+        Return Me.CboThemes
+    End Function
+    Friend Function Service02() As ComboBox
+        Return Me.CboWinAero
+    End Function
+    Friend Function Service03() As ComboBox
+        Return Me.CboMediaCntr
+    End Function
+    Friend Function Service04() As ComboBox
+        Return Me.CboMediaShare
+    End Function
+    Friend Function Service05() As ComboBox
+        Return Me.CboWinSearch
+    End Function
+    Friend Function Service06() As ComboBox
+        Return Me.CboCompatibility
+    End Function
+    Friend Function Service07() As ComboBox
+        Return Me.CboDiagnostics
+    End Function
+    Friend Function Service08() As ComboBox
+        Return Me.CboPrinter
+    End Function
+    Friend Function Service09() As ComboBox
+        Return Me.CboScanner
+    End Function
+    Friend Function Service10() As ComboBox
+        Return Me.CboTabletPC
+    End Function
+    Friend Function Service11() As ComboBox
+        Return Me.CboSystemEvent
+    End Function
+    Friend Function Service12() As ComboBox
+        Return Me.CboSecondLogon
+    End Function
+    Friend Function Service13() As ComboBox
+        Return Me.CboErrReport
+    End Function
+    Friend Function Service14() As ComboBox
+        Return Me.CboDefrag
+    End Function
+    Friend Function Service15() As ComboBox
+        Return Me.CboBlueTooth
+    End Function
+    Friend Function Service16() As ComboBox
+        Return Me.CboDiskSpot
+    End Function
+    Friend Function Service17() As ComboBox
+        Return Me.CboHyperV
+    End Function
+    Friend Function Service18() As ComboBox
+        Return Me.CboSecCntr
+    End Function
+    Friend Function Service19() As ComboBox
+        Return Me.CboWinUpdate
+    End Function
+    Friend Function Service20() As ComboBox
+        Return Me.CboWinDefender
+    End Function
+    Friend Function Service21() As ComboBox
+        Return Me.CboWinFirewall
+    End Function
+    Friend Function Service22() As ComboBox
+        Return Me.CboWinBackup
+    End Function
+    Friend Function Service23() As ComboBox
+        Return Me.CboRmtReg
+    End Function
+    Friend Function Service24() As ComboBox
+        Return Me.CboIPSec
+    End Function
+    Friend Function Service25() As ComboBox
+        Return Me.CboDHCP
+    End Function
+    Friend Function Service26() As ComboBox
+        Return Me.CboDNS
+    End Function
+    Friend Function Service27() As ComboBox
+        Return Me.CboWorkstation
+    End Function
+    Friend Function Service28() As ComboBox
+        Return Me.CboComputerBrowser
+    End Function
+    Friend Function Service29() As ComboBox
+        Return Me.CboFunctionDiscovery
+    End Function
+    Friend Function Service30() As ComboBox
+        Return Me.CboServer
+    End Function
+    Friend Function Service31() As ComboBox
+        Return Me.CboNetBIOSHelper
+    End Function
+    Friend Function Service32() As ComboBox
+        Return Me.CboTerminal
+    End Function
+    Friend Function Service33() As ComboBox
+        Return Me.CboUPnP
+    End Function
+    Friend Function Service34() As ComboBox
+        Return Me.CboOfflineFiles
+    End Function
+    Friend Function Service35() As ComboBox
+        Return Me.CboIPv6
+    End Function
+    Friend Function Service36() As ComboBox
+        Return Me.CboWebClient
+    End Function
+    Friend Function Service37() As ComboBox
+        Return Me.CboWinTime
+    End Function
+    Friend Function Service38() As ComboBox
+        Return Me.CboWirelessNet
+    End Function
 End Class
 End Namespace

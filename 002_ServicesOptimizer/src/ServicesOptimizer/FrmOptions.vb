@@ -227,7 +227,7 @@ Public Class FrmOptions
         SettingsAccess.GetSettings().Save()
 
         ' Refresh the main window so it reflects the saved settings.
-        My.Forms.MDIParent.RefreshRecent()
+        My.Forms.FrmMain.UpdateStatus()
 
     End Sub
 

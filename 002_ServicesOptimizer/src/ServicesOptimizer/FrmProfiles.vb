@@ -118,7 +118,7 @@ Partial Public Class FrmProfiles
 
 #Region "Context menu"
     Private Sub NewItem_Click(sender As Object, e As EventArgs) Handles NewItem.Click, NewButton.Click
-        FrmNew.ShowDialog(Me)
+        FrmCProfile.ShowDialog(Me)
     End Sub
 
     Private Sub PreviewItem_Click(sender As Object, e As EventArgs) Handles PreviewItem.Click, PreviewButton.Click
@@ -132,14 +132,14 @@ Partial Public Class FrmProfiles
             ' A first field below 1.2 is rejected. A non-numeric first field, or a missing file,
             ' throws and ends in the Catch.
             If CDbl(ProfileInfo(0).Trim) >= 1.2 Then
-                FrmPreview.LstPreview.BeginUpdate()
-                FrmPreview.LstPreview.Items.Clear()
+                FrmProfilesView.ListServices.BeginUpdate()
+                FrmProfilesView.ListServices.Items.Clear()
                 ' Service entries start at index 3, after the version, description and date.
                 For X = 3 To ProfileInfo.Length - 1
                     LstPreview(ProfileInfo(X).Trim)
                 Next X
-                FrmPreview.LstPreview.EndUpdate()
-                FrmPreview.ShowDialog(Me)
+                FrmProfilesView.ListServices.EndUpdate()
+                FrmProfilesView.ShowDialog(Me)
             Else
                 MessageBox.Show("Either one or more profiles files were saved in an old file format or they are already converted to the current profiles file format." & vbCrLf & vbCrLf & "Unable to apply the profile(s).", My.Application.Info.Description, MessageBoxButtons.OK, MessageBoxIcon.Error)
             End If
@@ -149,13 +149,13 @@ Partial Public Class FrmProfiles
     End Sub
 
     Private Sub ApplyItem_Click(sender As Object, e As EventArgs) Handles ApplyItem.Click, ApplyButton.Click
-        If Not AppDirectories.ServicesBusy() Then
+        If Not AppDirectories.IsTuningBusy() Then
             If SettingsAccess.GetSettings().AutoSnapshots Then
-                AppDirectories.DB_AutoSnapshot()
+                AppDirectories.TakeSnapshot()
                 ' The reminder is shown unless the registry value is 1. A missing value reads as
                 ' 0.
                 If CInt(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\ServicesOptimizer", "AutoSnapshot", 0)) <> 1 Then
-                    FrmReminder.ShowDialog(Me)
+                    FrmRestorePoint.ShowDialog(Me)
                 End If
             End If
             Dim ProfileInfo() As String
@@ -165,11 +165,11 @@ Partial Public Class FrmProfiles
                 ProfileInfo = ProfileText.Split(CChar("!"))
                 SReader.Close()
                 If CDbl(ProfileInfo(0).Trim) >= 1.2 Then
-                    FrmApply.LblStatus.Text = "Ready to apply {Profile}."
+                    FrmProgress.ProgressLabel.Text = "Ready to apply {Profile}."
                     ' The worker is started before ShowDialog because ShowDialog blocks.
                     ' RunWorkerCompleted then updates FrmApply while it is open.
                     ProfileWorker.RunWorkerAsync()
-                    FrmApply.ShowDialog(Me)
+                    FrmProgress.ShowDialog(Me)
                 Else
                     MessageBox.Show("Either one or more profiles files were saved in an old file format or they are already converted to the current profiles file format." & vbCrLf & vbCrLf & "Unable to apply the profile(s).", My.Application.Info.Description, MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End If
@@ -331,7 +331,7 @@ Partial Public Class FrmProfiles
                 PrevItem.SubItems.Add("Not installed.")
                 PrevItem.BackColor = Color.Gainsboro
                 PrevItem.ImageKey = "Disabled"
-                FrmPreview.LstPreview.Items.Add(PrevItem)
+                FrmProfilesView.ListServices.Items.Add(PrevItem)
                 ' The same controller is reused for every entry, so it is closed before the next
                 ' ServiceName is assigned.
                 SvcController.Close()
@@ -357,7 +357,7 @@ Partial Public Class FrmProfiles
                 PrevItem.BackColor = Color.Gainsboro
                 PrevItem.ImageKey = "Disabled"
             End If
-            FrmPreview.LstPreview.Items.Add(PrevItem)
+            FrmProfilesView.ListServices.Items.Add(PrevItem)
             SvcController.Close()
         End If
     End Sub
@@ -370,12 +370,12 @@ Partial Public Class FrmProfiles
     End Sub
 
     Private Sub ProfileWorker_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles ProfileWorker.RunWorkerCompleted
-        FrmApply.Text = "Operation completed"
-        FrmApply.IconApply.Image = Resources2.TrkApply
-        FrmApply.LblStatus.Text = "Operation completed. The profile has been applied."
+        FrmProgress.Text = "Operation completed"
+        FrmProgress.IconPicture.Image = Resources2.TrkApply
+        FrmProgress.ProgressLabel.Text = "Operation completed. The profile has been applied."
         ' The bar is set to full and Cancel is re-enabled so the user can close the dialog.
-        FrmApply.PrgApply.Value = 100
-        FrmApply.BtnCancel.Enabled = True
+        FrmProgress.ProgressBar.Value = 100
+        FrmProgress.OkButton.Enabled = True
     End Sub
 #End Region
 

@@ -188,7 +188,7 @@ Public Class FrmSrvcAdd
 
             ' Matches whole text in any column, case-insensitively, so a name equal to any listed
             ' value counts as taken.
-            SrvcItem = My.Forms.ServiceController.SrvcLvw.FindItemWithText(SrvcName, True, 0, False)
+            SrvcItem = My.Forms.FrmSrvcMngr.ServicesList.FindItemWithText(SrvcName, True, 0, False)
 
             If SrvcItem IsNot Nothing Then
 

@@ -227,11 +227,11 @@ Public Class FrmSrvcMngr
             End If
             ' This mapping (2 Automatic, 3 Manual, anything else Disabled) must stay the same as
             ' ReadServicesMngr. Otherwise the check marks and the Startup Type column disagree.
-            If AppDirectories.ReadSrvc(SrvcName) = 2 Then
+            If AppDirectories.GetProfileType(SrvcName) = 2 Then
                 AutomaticMenuItem.Checked = True
                 ManualMenuItem.Checked = False
                 DisabledMenuItem.Checked = False
-            ElseIf AppDirectories.ReadSrvc(SrvcName) = 3 Then
+            ElseIf AppDirectories.GetProfileType(SrvcName) = 3 Then
                 AutomaticMenuItem.Checked = False
                 ManualMenuItem.Checked = True
                 DisabledMenuItem.Checked = False
@@ -344,7 +344,7 @@ Public Class FrmSrvcMngr
     Private Sub ClickedOptions(ByVal sender As System.Object, ByVal e As System.EventArgs) _
     Handles NewMenuItem.Click, NewButton.Click
         ' The list is reloaded only when the new-service dialog returns OK.
-        If My.Forms.FrmNewSrvc.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+        If My.Forms.FrmSrvcAdd.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
             LoadSrvc()
         End If
     End Sub
@@ -540,7 +540,7 @@ Public Class FrmSrvcMngr
     'Menu - Backup
     '-------------------------------------------------------------------
     Private Sub ClickedAbout(ByVal sender As Object, ByVal e As System.EventArgs) Handles BackupMenuItem.Click, BackupButton.Click
-        My.Forms.FrmBackup.ShowDialog(Me)
+        My.Forms.FrmCSnapshot.ShowDialog(Me)
     End Sub
     '-------------------------------------------------------------------
     'Menu - Export
@@ -811,7 +811,7 @@ Public Class FrmSrvcMngr
     Private Shared Function ReadServicesMngr(ByVal Srvc As String) As String
         ' ClickedItem checks the startup menu items with the same mapping, so the two must change
         ' together.
-        Select Case AppDirectories.ReadSrvc(Srvc)
+        Select Case AppDirectories.GetProfileType(Srvc)
             Case 2
                 Return "Automatic"
             Case 3
