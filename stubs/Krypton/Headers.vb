@@ -109,19 +109,15 @@ Namespace ComponentFactory.Krypton.Toolkit
             Dim x = r.Left + 3
             Dim far As New List(Of KeyValuePair(Of ButtonSpec, Size))
             Dim farWidth = 0
+            ' Specs wider together than the strip share it: each is narrowed alike, its text cut short.
+            Dim wanted = Specs.Where(Function(s) s.Visible).Sum(Function(s) SpecWidth(s) + 2)
+            Dim shrink = If(wanted > r.Width - 6, (r.Width - 6) / wanted, 1.0)
             For Each s In Specs
                 If Not s.Visible Then Continue For
-                Dim w = 0, h = 16
-                If s.Image IsNot Nothing Then
-                    w = s.Image.Width
-                    h = Math.Max(h, s.Image.Height)
-                End If
-                If Not String.IsNullOrEmpty(s.Text) Then
-                    Dim t = TextRenderer.MeasureText(s.Text, host.Font)
-                    w += If(w > 0, 3, 0) + t.Width
-                    h = Math.Max(h, t.Height)
-                End If
-                Dim sz As New Size(Math.Max(w, 12) + 8, Math.Max(4, Math.Min(h + 6, r.Height - 2)))
+                Dim h = 16
+                If s.Image IsNot Nothing Then h = Math.Max(h, s.Image.Height)
+                If Not String.IsNullOrEmpty(s.Text) Then h = Math.Max(h, TextRenderer.MeasureText(s.Text, host.Font).Height)
+                Dim sz As New Size(CInt(Math.Floor(SpecWidth(s) * shrink)), Math.Max(4, Math.Min(h + 6, r.Height - 2)))
                 If s.Edge = PaletteRelativeEdgeAlign.Near Then
                     rects(s) = New Rectangle(x, r.Top + (r.Height - sz.Height) \ 2, sz.Width, sz.Height)
                     x += sz.Width + 2
@@ -138,6 +134,12 @@ Namespace ComponentFactory.Krypton.Toolkit
                 fx += p.Value.Width + 2
             Next
         End Sub
+
+        Private Function SpecWidth(s As ButtonSpec) As Integer
+            Dim w = If(s.Image IsNot Nothing, s.Image.Width, 0)
+            If Not String.IsNullOrEmpty(s.Text) Then w += If(w > 0, 3, 0) + TextRenderer.MeasureText(s.Text, host.Font).Width
+            Return Math.Max(w, 12) + 8
+        End Function
 
         ' The spec under a point, if any (hidden specs are never under a point).
         Friend Function SpecAt(pt As Point) As ButtonSpec
@@ -248,7 +250,7 @@ Namespace ComponentFactory.Krypton.Toolkit
             If s.Image IsNot Nothing Then x += DrawImage(g, s.Image, x, r, enabled) + 3
             If Not String.IsNullOrEmpty(s.Text) Then
                 TextRenderer.DrawText(g, s.Text, host.Font, New Rectangle(x, r.Y, r.Right - x, r.Height), fore,
-                                      TextFormatFlags.Left Or TextFormatFlags.VerticalCenter Or TextFormatFlags.SingleLine Or TextFormatFlags.NoPrefix)
+                                      TextFormatFlags.Left Or TextFormatFlags.VerticalCenter Or TextFormatFlags.SingleLine Or TextFormatFlags.NoPrefix Or TextFormatFlags.EndEllipsis)
             ElseIf s.Image Is Nothing Then
                 DrawGlyph(g, s.Type, r, fore)
             End If
