@@ -12,7 +12,7 @@ Partial Public Class FrmProfiles
     ''' <summary>
     ''' One shared controller serves every preview entry.
     ''' </summary>
-    Private SvcController As New System.ServiceProcess.ServiceController
+    Private SvcController As New ServiceControllerEx.ServiceControllerEx
     Private LTGreen As Color = Color.FromArgb(192, 255, 192)
 #End Region
 
@@ -167,7 +167,7 @@ Partial Public Class FrmProfiles
                 If CDbl(ProfileInfo(0).Trim) >= 1.2 Then
                     FrmProgress.ProgressLabel.Text = "Ready to apply {Profile}."
                     ' The worker is started before ShowDialog because ShowDialog blocks.
-                    ' RunWorkerCompleted then updates FrmApply while it is open.
+                    ' RunWorkerCompleted then updates FrmProgress while it is open.
                     ProfileWorker.RunWorkerAsync()
                     FrmProgress.ShowDialog(Me)
                 Else
