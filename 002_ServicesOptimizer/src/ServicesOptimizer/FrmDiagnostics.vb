@@ -246,7 +246,7 @@ Public Class FrmDiagnostics
         ' Column 3 holds a literal start type for these rows, not a profile key. Only "Manuale"
         ' and "Disabilitato" are handled. Any other text leaves the row untouched.
         If ServiceStart = "Manuale" Then
-            If Sourcing.Status = ServiceControllerStatus.Running AndAlso (AppDirectories.GetServiceStartType(ServiceName) = ServiceStartMode.Automatic) Then
+            If AppDirectories.GetServiceStartType(ServiceName) = ServiceStartMode.Manual Then
                 LstServices.Items.Item(CInt(i)).SubItems.Item(1).Text = "Ottimizzato"
                 LstServices.Items.Item(CInt(i)).SubItems.Item(1).ForeColor = Color.ForestGreen
                 LstServices.Items.Item(CInt(i)).SubItems.Item(1).BackColor = BackColor1
@@ -258,7 +258,7 @@ Public Class FrmDiagnostics
                 LstServices.Items.Item(CInt(i)).Checked = True
             End If
         ElseIf ServiceStart = "Disabilitato" Then
-            If (AppDirectories.GetServiceStartType(ServiceName) = ServiceStartMode.Manual) OrElse AppDirectories.GetServiceStartType(ServiceName) = ServiceStartMode.Automatic Then
+            If AppDirectories.GetServiceStartType(ServiceName) = ServiceStartMode.Disabled Then
                 LstServices.Items.Item(CInt(i)).SubItems.Item(1).Text = "Ottimizzato"
                 LstServices.Items.Item(CInt(i)).SubItems.Item(1).ForeColor = Color.ForestGreen
                 LstServices.Items.Item(CInt(i)).SubItems.Item(1).BackColor = BackColor1
@@ -310,7 +310,7 @@ Public Class FrmDiagnostics
         If LstServices.Items.Item(CInt(i)).SubItems.Item(1).Text = "Ottimizzabile" Then
 
             Try
-                Sourcing.StartupType = "Automatico"
+                Sourcing.StartupType = "Automatic"
                 Sourcing.Start()
                 ' Waits at most two seconds. Anything thrown by the change, the start or the wait
                 ' is caught and ignored.
@@ -322,7 +322,7 @@ Public Class FrmDiagnostics
         ElseIf LstServices.Items.Item(CInt(i)).SubItems.Item(1).Text = "Non Ottimizzato" Then
 
             Try
-                Sourcing.StartupType = "Disabilitato"
+                Sourcing.StartupType = "Disabled"
                 Sourcing.Stop()
                 Sourcing.WaitForStatus(ServiceControllerStatus.Stopped, TimeSpan.FromSeconds(2))
             Catch ex As Exception
@@ -347,8 +347,9 @@ Public Class FrmDiagnostics
 
         If LstServices.Items.Item(CInt(i)).SubItems.Item(1).Text = "Ottimizzabile" Then
 
+            ' These rows carry the "Manuale" directive: the service is set to Manual.
             Try
-                Sourcing.StartupType = "Automatico"
+                Sourcing.StartupType = "Manual"
                 Sourcing.Start()
                 Sourcing.WaitForStatus(ServiceControllerStatus.Running, TimeSpan.FromSeconds(2))
             Catch ex As Exception
@@ -359,7 +360,7 @@ Public Class FrmDiagnostics
 
             ' For these rows only the start type changes. A running service is not stopped.
             Try
-                Sourcing.StartupType = "Disabilitato"
+                Sourcing.StartupType = "Disabled"
             Catch ex As Exception
 
             End Try

@@ -19,7 +19,7 @@ Public Class FrmSrvcMngr
     Private SrvcName As String
     Private SrvcDispName As String
     Private SrvcPath As String
-    Private ListedSrvc As ServiceProcess.ServiceController()
+    Private ListedSrvc As ServiceControllerEx.ServiceControllerEx()
     ''' <summary>
     ''' One ServiceControllerEx instance is shared by the UI handlers and the worker threads. Every
     ''' user sets ServiceName right before its calls and calls Close when finished.
@@ -261,9 +261,9 @@ Public Class FrmSrvcMngr
                     Ssb.AppendLine()
                 End If
                 Ssb.AppendLine("Dependencies:")
-                ' The dependency lists come from a separate plain ServiceController, closed once
+                ' The dependency lists come from a separate ServiceControllerEx, closed once
                 ' the text is built. Every name is followed by " | ", including the last one.
-                Dim sc As New System.ServiceProcess.ServiceController()
+                Dim sc As New ServiceControllerEx.ServiceControllerEx()
                 sc.ServiceName = SrvcName
                 If sc.ServicesDependedOn.Length > 0 Then
                     Dim k As Integer = 0
@@ -756,7 +756,7 @@ Public Class FrmSrvcMngr
         ' Ascending sorting then orders the rows as they are added.
         ServicesList.Visible = False
         ServicesList.Items.Clear()
-        ListedSrvc = System.ServiceProcess.ServiceController.GetServices()
+        ListedSrvc = ServiceControllerEx.ServiceControllerEx.GetServices()
         Dim i As Integer = 0
         Do Until i > ListedSrvc.Length - 1
             Dim GetName As String
@@ -799,10 +799,11 @@ Public Class FrmSrvcMngr
         ServiceCountLabel.Text = ResourceStrings.GetResourceString(-182634212) & ServicesList.Items.Count
         Try
             ' LastSelect is -1 after the form is shown and can be past the end after a delete. In
-            ' both cases the fallback selects the first item of group 0.
+            ' both cases the fallback selects the first item of group 0, or of the list when group 0
+            ' is empty (no service of its company).
             ServicesList.Items(LastSelect).Selected = True
         Catch ex As Exception
-            ServicesList.Groups.Item(0).Items.Item(0).Selected = True
+            If ServicesList.Groups.Item(0).Items.Count = 0 Then ServicesList.Items(0).Selected = True Else ServicesList.Groups.Item(0).Items.Item(0).Selected = True
         End Try
     End Sub
     '-------------------------------------------------------------------
