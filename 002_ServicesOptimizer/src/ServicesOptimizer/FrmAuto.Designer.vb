@@ -157,7 +157,7 @@ Partial Class FrmAuto
         Me.MinOptimizeRadio.Size = New System.Drawing.Size(305, 19)
         Me.MinOptimizeRadio.TabIndex = 1
         Me.MinOptimizeRadio.TabStop = True
-        Me.MinOptimizeRadio.Text = "Maximum Optimization (Recommended Optimizations)"
+        Me.MinOptimizeRadio.Text = "Minimum Optimization (Not Recommended Optimizations will not be applied)"
         Me.MinOptimizeRadio.UseVisualStyleBackColor = True
         '
         'MaxOptimizeRadio
@@ -169,7 +169,7 @@ Partial Class FrmAuto
         Me.MaxOptimizeRadio.Size = New System.Drawing.Size(397, 19)
         Me.MaxOptimizeRadio.TabIndex = 2
         Me.MaxOptimizeRadio.TabStop = True
-        Me.MaxOptimizeRadio.Text = "Minimum Optimization (Not Recommended Optimizations will not be applied)"
+        Me.MaxOptimizeRadio.Text = "Maximum Optimization (Recommended Optimizations)"
         Me.MaxOptimizeRadio.UseVisualStyleBackColor = True
         '
         'IntroLabel

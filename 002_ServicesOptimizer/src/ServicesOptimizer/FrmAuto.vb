@@ -22,7 +22,7 @@ Public Class FrmAuto
     End Sub
 
     Private Sub OptimizeButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles OptimizeButton.Click
-        ' When CheckOtherProcess returns True, no snapshot, log or change is made and only the
+        ' When IsTuningBusy returns True, no snapshot, log or change is made and only the
         ' message is shown.
         If Not AppDirectories.IsTuningBusy() Then
             If SettingsAccess.GetSettings().AutoSnapshots Then

@@ -552,7 +552,7 @@ Public Class FrmManual
             ' This branch has no Try, so an exception here leaves DoWork and the remaining combos
             ' are not applied.
             Me.ServiceController.StartupType = "manual"
-            If Me.ExportDetails = True Then Me.ExportText.AppendLine("[HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\" & CboCntrl.Tag.ToString() & "]," & Me.ServiceController.DisplayName & "]," & Me.ServiceController.Status.ToString() & """manual""")
+            If Me.ExportDetails = True Then Me.ExportText.AppendLine("[HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\" & CboCntrl.Tag.ToString() & "]," & Me.ServiceController.DisplayName & "," & """manual""")
         ElseIf CboCntrl.SelectedIndex = 2 Then
             Try
                 Me.ServiceController.StartupType = "disabled"
