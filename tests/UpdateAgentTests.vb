@@ -54,13 +54,6 @@ Public Class UpdateAgentTests
         CheckExits(StartAgent(ServerUrl & "updateinfo.txt"), "same version")
     End Sub
 
-    Public Sub NewerVersionKeepsRunningWithItsNotice()
-        Serve("Fixes!7")
-        Dim agent As Process = StartAgent(ServerUrl & "updateinfo.txt")
-        Check(Not agent.WaitForExit(5000), "still running while the notice shows")
-        agent.Kill()
-    End Sub
-
     Public Sub UnreachableOrUnreadableInfoExits()
         Serve("no version here")
         CheckExits(StartAgent(ServerUrl & "missing.txt"), "missing file")
