@@ -145,6 +145,19 @@ Public Class ServicesManagerTests
         SetService("LanmanServer", "Automatic", True)
     End Sub
 
+    Public Sub StopAfterASortStopsTheSelectedService()
+        SetService("Dnscache", "Automatic", True)
+        Dim manager As FrmSrvcMngr = OpenManager()
+        Dim item As ListViewItem = Choose(manager, "Dnscache")
+        For Each column As Integer In {0, 0}
+            Invoke(manager, "ClickedColumn", manager.ServicesList, New ColumnClickEventArgs(column))
+        Next
+        manager.StopButton.PerformClick()
+        Check(WaitFor(Function() item.SubItems(2).Text = "Stopped"), "the selected row stopped")
+        CheckEqual(ServiceProcess.ServiceControllerStatus.Stopped, New ServiceControllerEx.ServiceControllerEx() With {.ServiceName = "Dnscache"}.Status, "the selected service stopped")
+        SetService("Dnscache", "Automatic", True)
+    End Sub
+
     Public Sub StartupTypeIsSetShownAndHighlighted()
         SetService("W32Time", "Manual", False)
         Dim manager As FrmSrvcMngr = OpenManager()

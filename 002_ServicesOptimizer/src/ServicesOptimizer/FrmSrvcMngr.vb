@@ -330,6 +330,10 @@ Public Class FrmSrvcMngr
         End If
         Me.ServicesList.ListViewItemSorter = New ListViewItemComparer(e.Column, newOrder)
         Me.ServicesList.Sort()
+        ' The rows have moved: the actions use LastSelect, so it follows the selected row.
+        For Each Item As ListViewItem In Me.ServicesList.SelectedItems
+            LastSelect = Item.Index
+        Next
     End Sub
     '-------------------------------------------------------------------
     'Timer - Tick
