@@ -1,6 +1,6 @@
 ' 002 ServicesOptimizer, the profiles: the profiles manager (FrmProfiles, opened by the main window's
-' SixthButton) with its preview (FrmProfilesView), the new-profile dialog (FrmCProfile) and the
-' profile file that the main window applies (ApplyProfile). The manager's profiles are *.ssp files in
+' SixthButton) with its preview (FrmProfilesView) and its New (FrmCSnapshot), FrmManual's
+' save-as-profile dialog (FrmCProfile) and the profile file that the main window applies (ApplyProfile). The manager's profiles are *.ssp files in
 ' AppDirectories.DocumentPath3: "1.2!description!date!" and then a service name with a digit
 ' (0 Disabled, 1 Manual, 2 Automatic) and "!" for each service. FrmCProfile's extension, first line
 ' and the service names of FrmManual's combos are hidden texts: the stand-in's numbers.
@@ -121,6 +121,31 @@ Public Class ProfilesTests
         Finally
             Microsoft.Win32.Registry.LocalMachine.DeleteSubKeyTree(serviceKey)
         End Try
+    End Sub
+
+    Public Sub NewFromTheManagerWritesAProfileThatIsListedAndPreviewed()
+        WriteProfiles("Old", "1.2!o!" & Today & "!")
+        SetStartType("Spooler", "Automatic")
+        Dim manager As FrmProfiles = OpenProfiles()
+        Dim rows As String = Nothing
+        ' Any other dialog is closed, so that a wrong one fails the test and does not hold it.
+        OnDialog = Sub(f)
+                       Dim create As FrmCSnapshot = TryCast(f, FrmCSnapshot)
+                       If create IsNot Nothing Then
+                           If Not create.Visible OrElse create.TxtShotName.Text <> "" Then Return
+                           create.TxtShotName.Text = "Fresh"
+                           create.TxtShotDescription.Text = "Before the tune-up"
+                           create.BtnOK.PerformClick()
+                       ElseIf f.Visible Then
+                           If TypeOf f Is FrmProfilesView Then rows = String.Join(",", CType(f, FrmProfilesView).ListServices.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text & ": " & i.SubItems(1).Text))
+                           f.Close()
+                       End If
+                   End Sub
+        manager.NewButton.PerformClick()
+        CheckEqual("Fresh/Before the tune-up,Old/o", String.Join(",", manager.ProfileList.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text & "/" & i.SubItems(3).Text).OrderBy(Function(t) t)), "listed at once")
+        SelectProfile(manager, "Fresh")
+        manager.PreviewButton.PerformClick()
+        Check(rows.Contains("Print Spooler (Spooler): Automatic"), "previewed: " & rows)
     End Sub
 
     Public Sub PreviewShowsEachServiceWithItsSetting()

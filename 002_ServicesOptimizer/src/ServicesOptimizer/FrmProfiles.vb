@@ -118,7 +118,9 @@ Partial Public Class FrmProfiles
 
 #Region "Context menu"
     Private Sub NewItem_Click(sender As Object, e As EventArgs) Handles NewItem.Click, NewButton.Click
-        FrmCProfile.ShowDialog(Me)
+        If FrmCSnapshot.ShowDialog(Me) = DialogResult.OK Then
+            FrmProfiles_Resize()
+        End If
     End Sub
 
     Private Sub PreviewItem_Click(sender As Object, e As EventArgs) Handles PreviewItem.Click, PreviewButton.Click
