@@ -30,6 +30,11 @@ Namespace ComponentFactory.Krypton.Toolkit
             With c.Padding
                 If c.Padding <> New Padding(-1) Then Padding = New Padding(Math.Max(0, .Left), Math.Max(0, .Top), Math.Max(0, .Right), Math.Max(0, .Bottom))
             End With
+            ' The black palettes draw white text on their own dark back, as the headers do.
+            If PaletteMode = PaletteMode.Office2007Black OrElse PaletteMode = PaletteMode.Office2010Black Then
+                BackColor = Color.FromArgb(48, 48, 48)
+                ForeColor = Color.White
+            End If
             MyBase.OnCreateControl()
         End Sub
     End Class
@@ -122,7 +127,17 @@ Namespace ComponentFactory.Krypton.Toolkit
             SetStyle(ControlStyles.OptimizedDoubleBuffer Or ControlStyles.ResizeRedraw, True)
             Values = New ButtonValues(Me)
             Cursor = Cursors.Hand
+            AutoSize = True
         End Sub
+
+        ' AutoSize, as the toolkit's labels: the padding, the image and the text in their font.
+        Public Overrides Function GetPreferredSize(proposedSize As Size) As Size
+            Dim f = If(StateNormal.ShortText.Font, If(StateNormal.Font, Font))
+            Dim sz = TextRenderer.MeasureText(Text, f, Size.Empty, TextFormatFlags.SingleLine Or TextFormatFlags.NoPrefix)
+            Dim img = Values.Image
+            If img IsNot Nothing Then sz = New Size(sz.Width + img.Width + 3, Math.Max(sz.Height, img.Height))
+            Return New Size(sz.Width + Math.Max(0, StateNormal.Padding.Left), sz.Height)
+        End Function
 
         Public ReadOnly Property Values As ButtonValues
         Public ReadOnly Property StateNormal As New PaletteLabelState
