@@ -83,8 +83,9 @@ Public Class FrmCSnapshot
             shotDescription.Focus()
             Return False
         End If
-        If shotDescription.Text.Contains(Chr(34)) Then
-            MessageBox.Show("Snapshot descriptions cannot contain double quotation marks.",
+        ' "!" separates the fields of the saved snapshot.
+        If shotDescription.Text.Contains(Chr(34)) OrElse shotDescription.Text.Contains("!") Then
+            MessageBox.Show("Snapshot descriptions cannot contain double quotation marks or exclamation marks (!).",
                             My.Application.Info.Description, MessageBoxButtons.OK, MessageBoxIcon.Error)
             shotDescription.Focus()
             Return False
