@@ -12,16 +12,6 @@ Public Class ProfilesTests
     Private ReadOnly Service As New ServiceControllerEx.ServiceControllerEx()
     Private ReadOnly Today As String = Date.Now.ToString()
 
-    Private Function StartMain(ParamArray args() As String) As FrmMain
-        GetType(ApplicationServices.ConsoleApplicationBase).GetProperty("InternalCommandLine", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(My.MyProject.Application, New ObjectModel.ReadOnlyCollection(Of String)(args))
-        Dim main As FrmMain = My.MyProject.Forms.FrmMain
-        ' The end of the fade-in reads a hidden registry path that throws (see ServicesOptimizerTests).
-        main.FadeTimer.Interval = Integer.MaxValue
-        main.Show()
-        Check(WaitFor(Function() main.FadeTimer.Enabled), "start-up finished")
-        Return main
-    End Function
-
     ''' <summary>Empties the profiles folder and writes the profiles given as name, text, name, text...</summary>
     Private Sub WriteProfiles(ParamArray nameAndText() As String)
         If Directory.Exists(AppDirectories.DocumentPath3) Then Directory.Delete(AppDirectories.DocumentPath3, True)
@@ -47,9 +37,9 @@ Public Class ProfilesTests
         Return String.Join(",", list.Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(index).Text))
     End Function
 
-    Private Function StartType(ByVal name As String) As String
-        Service.ServiceName = name
-        Return Service.StartupType
+    ''' <summary>The service's Start value: 2 Automatic, 3 Manual, 4 Disabled.</summary>
+    Private Function StartType(ByVal name As String) As Integer
+        Return CInt(Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\" & name, "Start", 0))
     End Function
 
     Private Sub SetStartType(ByVal name As String, ByVal startType As String)
@@ -59,7 +49,7 @@ Public Class ProfilesTests
 
     Public Sub NewProfileLinkOpensTheManagerThatListsAndSortsTheProfiles()
         WriteProfiles("Beta", "1.2!Mike!" & Today & "!Spooler1!", "Alpha", "1.2!Zulu!" & Today & "!", "Gamma", "1.3!Echo!" & Today & "!")
-        StartMain()
+        StartMain(My.MyProject.Application, My.MyProject.Forms.FrmMain)
         Dim seen As New List(Of String)
         OnDialog = Sub(f)
                        If seen.Count > 0 OrElse Not TypeOf f Is FrmProfiles OrElse CType(f, FrmProfiles).ProfileList.Items.Count = 0 Then Return
@@ -86,7 +76,7 @@ Public Class ProfilesTests
     Public Sub ProfileSavedFromTheManualViewIsAppliedByApplyProfile()
         WriteProfiles()
         Dim file As String = AppDirectories.DocumentPath3 & "Mine-182626053"
-        Dim main As FrmMain = StartMain(file)
+        Dim main As FrmMain = StartMain(My.MyProject.Application, My.MyProject.Forms.FrmMain, file)
         main.ManualButton.PerformClick()
         Dim manual As FrmManual = My.MyProject.Forms.FrmManual
         Check(WaitFor(Function() manual.CboThemes.SelectedIndex >= 0), "choices shown")
@@ -117,7 +107,7 @@ Public Class ProfilesTests
         Try
             Invoke(main, "ApplyProfile")
             CheckEqual("new,done", String.Join(",", seen), "profile saved, then applied with the progress dialog")
-            CheckEqual("Disabled", StartType(CStr(manual.CboThemes.Tag)), "first combo's service")
+            CheckEqual(4, StartType(CStr(manual.CboThemes.Tag)), "first combo's service")
         Finally
             Microsoft.Win32.Registry.LocalMachine.DeleteSubKeyTree(serviceKey)
         End Try
@@ -181,7 +171,7 @@ Public Class ProfilesTests
         Try
             manager.ApplyButton.PerformClick()
             CheckEqual("notice,Operation completed. The profile has been applied.", String.Join(",", seen), "snapshot notice, then the progress dialog to its end")
-            CheckEqual("Disabled Automatic", StartType("Spooler") & " " & StartType("W32Time"), "services changed")
+            CheckEqual("4 2", StartType("Spooler") & " " & StartType("W32Time"), "services changed")
             Invoke(manager, "FrmProfiles_KeyDown", manager, New KeyEventArgs(Keys.F5))
             Dim snapshot As ListViewItem = manager.ProfileList.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text.StartsWith(AppDirectories.AutoSnapshotName))
             Dim saved As String = File.ReadAllText(AppDirectories.DocumentPath3 & snapshot.Text & ".ssp")

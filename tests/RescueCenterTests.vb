@@ -1,9 +1,6 @@
 ' 001 RescueCenter: FrmMain as the program builds it, on the service-manager stand-in's table and the
 ' snapshots in MyDocuments\RescueCenter. The command line is the program's own
 ' My.Application.CommandLineArgs, filled as My.Application.Run fills it from Main's arguments.
-Imports System.Collections.ObjectModel
-Imports System.Reflection
-Imports Microsoft.VisualBasic.ApplicationServices
 Imports RescueCenter
 Imports Svc = ServiceControllerEx.ServiceControllerEx
 
@@ -22,10 +19,7 @@ Public Class RescueCenterTests
 
     ''' <summary>Opens FrmMain as the program starts it, with these command-line arguments.</summary>
     Private Function Open(ByVal ParamArray args() As String) As FrmMain
-        GetType(ConsoleApplicationBase).GetProperty("InternalCommandLine", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(RescueCenter.My.MyProject.Application, New ReadOnlyCollection(Of String)(args))
-        Dim frm As New FrmMain()
-        frm.Show()
-        Return frm
+        Return StartMain(RescueCenter.My.MyProject.Application, New FrmMain(), args)
     End Function
 
     Private Function OpenSnapshots() As FrmMain
@@ -50,9 +44,10 @@ Public Class RescueCenterTests
         s.StartupType = startupType
     End Sub
 
+    ''' <summary>The service's Start value (2 Automatic, 3 Manual, 4 Disabled) and status.</summary>
     Private Function State(ByVal name As String) As String
         Dim s As New Svc() With {.ServiceName = name}
-        Return s.StartupType & " " & s.Status.ToString()
+        Return CStr(Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\" & name, "Start", 0)) & " " & s.Status.ToString()
     End Function
 
     ''' <summary>Presses FrmApply's button once the work is done; returns the status caption then.</summary>
@@ -108,7 +103,7 @@ Public Class RescueCenterTests
         SetService("W32Time", "Manual", False)
         SetService("RemoteRegistry", "Disabled", False)
         Dim frm As FrmMain = OpenSnapshots()
-        Dim inputs As String()() = {({"", "d"}), ({"a/b", "d"}), ({"Taken", "d"}), ({"New", " "}), ({"New", "say ""hi"""}), ({"New", "Before the update"})}
+        Dim inputs As String()() = {({"", "d"}), ({"a/b", "d"}), ({"Taken", "d"}), ({"New", " "}), ({"New", "say ""hi"""}), ({"New", "Now!"}), ({"New", "Before the update"})}
         Dim tried As Integer, busy As Boolean
         ' One input at a time, from the dialog's own message loop, so that its message box is
         ' answered before the next.
@@ -125,7 +120,7 @@ Public Class RescueCenterTests
                                                          End Sub))
                    End Sub
         frm.BtnNew.PerformClick()
-        Dim expected As String() = {"name first", "cannot contain", "already exists", "description first", "double quotation"}
+        Dim expected As String() = {"name first", "cannot contain", "already exists", "description first", "double quotation", "exclamation marks (!)"}
         CheckEqual(expected.Length, Messages.Count, "messages")
         For i As Integer = 0 To expected.Length - 1
             Check(Messages(i).Contains(expected(i)), "message " & i & ": " & Messages(i))
@@ -173,7 +168,7 @@ Public Class RescueCenterTests
         Dim caption As Func(Of String) = CloseApplyWhenDone()
         frm.BtnApply.PerformClick()
         Check(caption().StartsWith("Snapshot Application Successful"), "progress dialog completed")
-        CheckEqual("Disabled Stopped|Automatic Running|Manual Stopped", State("Spooler") & "|" & State("W32Time") & "|" & State("BITS"), "services")
+        CheckEqual("4 Stopped|2 Running|3 Stopped", State("Spooler") & "|" & State("W32Time") & "|" & State("BITS"), "services")
     End Sub
 
     Public Sub RescueArgumentAppliesThatFileAndCloses()
@@ -184,7 +179,7 @@ Public Class RescueCenterTests
         CloseApplyWhenDone()
         Dim frm As FrmMain = Open(given)
         Check(frm.IsDisposed, "closed after applying")
-        CheckEqual("Disabled Stopped", State("Spooler"), "Spooler")
+        CheckEqual("4 Stopped", State("Spooler"), "Spooler")
     End Sub
 
     Public Sub RestoresDefaultsFromRescueCenterOld()
@@ -195,7 +190,7 @@ Public Class RescueCenterTests
         Dim caption As Func(Of String) = CloseApplyWhenDone()
         Invoke(frm, "LnkDefaults_LinkClicked", frm.LnkDefaults, EventArgs.Empty)
         Check(caption().StartsWith("Default Restoration Successful"), "progress dialog completed")
-        CheckEqual("Automatic Running|Manual Running", State("Spooler") & "|" & State("wuauserv"), "services")
+        CheckEqual("2 Running|3 Running", State("Spooler") & "|" & State("wuauserv"), "services")
     End Sub
 
     Public Sub RestoreDefaultsWithoutRescueCenterOldSaysSo()

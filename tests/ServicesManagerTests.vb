@@ -1,7 +1,6 @@
 ' 002 ServicesOptimizer: the services manager (FrmSrvcMngr) with adding a service (FrmSrvcAdd) and
 ' the backup (FrmCSnapshot), and the diagnostics (FrmDiagnostics), on the service-manager and sc.exe
 ' stand-ins. Texts read through ResourceStrings are the stand-in's: the number as text.
-Imports System.Reflection
 Imports ComponentFactory.Krypton.Toolkit
 Imports Microsoft.Win32
 Imports ServicesOptimizer
@@ -88,11 +87,7 @@ Public Class ServicesManagerTests
         SetService("Spooler", "Automatic", True)
         SetService("wuauserv", "Manual", False)
         SetService("Browser", "Disabled", False)
-        GetType(ApplicationServices.ConsoleApplicationBase).GetProperty("InternalCommandLine", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(My.MyProject.Application, New ObjectModel.ReadOnlyCollection(Of String)({}))
-        Dim main As FrmMain = My.MyProject.Forms.FrmMain
-        main.FadeTimer.Interval = Integer.MaxValue
-        main.Show()
-        Check(WaitFor(Function() main.FadeTimer.Enabled), "main window started")
+        Dim main As FrmMain = StartMain(My.MyProject.Application, My.MyProject.Forms.FrmMain)
         Dim manager As FrmSrvcMngr = Nothing
         OnDialog = Sub(f)
             If TypeOf f Is FrmSrvcMngr AndAlso f.Visible AndAlso Not CType(f, FrmSrvcMngr).WaitTimer.Enabled Then manager = CType(f, FrmSrvcMngr) : f.Close()

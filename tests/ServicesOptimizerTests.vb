@@ -10,20 +10,6 @@ Public Class ServicesOptimizerTests
 
     Private ReadOnly Settings As My.MySettings = My.MySettings.Default
 
-    ''' <summary>
-    ''' Shows the main window with the given command line. The end of its fade-in reads a hidden
-    ''' registry path that throws with the stand-in's text, so the fade timer is kept from ticking;
-    ''' OnFadeTick is called by the tests that need it.
-    ''' </summary>
-    Private Function StartMain(ParamArray args() As String) As FrmMain
-        GetType(ApplicationServices.ConsoleApplicationBase).GetProperty("InternalCommandLine", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(My.MyProject.Application, New ObjectModel.ReadOnlyCollection(Of String)(args))
-        Dim main As FrmMain = My.MyProject.Forms.FrmMain
-        main.FadeTimer.Interval = Integer.MaxValue
-        main.Show()
-        Check(WaitFor(Function() main.FadeTimer.Enabled), "start-up finished")
-        Return main
-    End Function
-
     ''' <summary>The 13 settings of the usage profile (0 = not answered yet).</summary>
     Private Sub SetUsageProfile(ByVal value As Byte)
         For Each name As String In {"Printer", "Scanner", "TabletPC", "WinDefender", "WinFirewall", "WinBackup", "Internet", "Network", "WirelessNet", "WinAero", "Compatibility", "MediaCntr", "WinUpdate"}
@@ -62,7 +48,7 @@ Public Class ServicesOptimizerTests
         Settings.ColStatus = False
         Settings.ColSettings = True
         Settings.ColTips = True
-        Dim main As FrmMain = StartMain()
+        Dim main As FrmMain = StartMain(My.MyProject.Application, My.MyProject.Forms.FrmMain)
         CheckEqual(PaletteButtonSpecStyle.RibbonMinimize, main.HeaderButton.Type, "status group expanded")
         CheckEqual(PaletteButtonSpecStyle.RibbonExpand, main.SecondHeaderButton.Type, "settings group collapsed")
         CheckEqual(PaletteButtonSpecStyle.RibbonExpand, main.FifthHeaderButton.Type, "tips group collapsed")
@@ -74,7 +60,7 @@ Public Class ServicesOptimizerTests
         Settings.ColStatus = False
         Settings.ColSettings = False
         Settings.ColTips = False
-        Dim main As FrmMain = StartMain()
+        Dim main As FrmMain = StartMain(My.MyProject.Application, My.MyProject.Forms.FrmMain)
         Dim height As Integer = main.HeaderGroup.Height, settingsTop As Integer = main.SecondHeaderGroup.Top, tipsTop As Integer = main.ThirdHeaderGroup.Top
         main.HeaderButton.PerformClick()
         Check(Settings.ColStatus, "collapse saved")
@@ -89,7 +75,7 @@ Public Class ServicesOptimizerTests
     End Sub
 
     Public Sub TipsRotateWithTheTimerAndTheArrows()
-        Dim main As FrmMain = StartMain()
+        Dim main As FrmMain = StartMain(My.MyProject.Application, My.MyProject.Forms.FrmMain)
         Dim first As Integer = main.TipIndex
         Dim firstText As String = main.WrapLabel.Text
         Check(first >= 0 AndAlso first < 8 AndAlso firstText <> String.Empty, "a tip is shown at start")
@@ -106,7 +92,7 @@ Public Class ServicesOptimizerTests
     Public Sub ViewSwitchesOpenTheirViews()
         SetUsageProfile(1)
         For Each switch As KeyValuePair(Of String, Type) In {New KeyValuePair(Of String, Type)("-182630250", GetType(FrmAuto)), New KeyValuePair(Of String, Type)("-182630232", GetType(FrmManual)), New KeyValuePair(Of String, Type)("-182630212", GetType(FrmGameMode))}
-            Dim main As FrmMain = StartMain(switch.Key)
+            Dim main As FrmMain = StartMain(My.MyProject.Application, My.MyProject.Forms.FrmMain, switch.Key)
             CheckEqual(1, main.MdiChildren.Length, switch.Key & ": one view")
             CheckEqual(switch.Value, main.MdiChildren(0).GetType(), switch.Key & ": its view")
             Check(Not main.ContentPanel.Visible, switch.Key & ": main panel hidden")
@@ -116,7 +102,7 @@ Public Class ServicesOptimizerTests
 
     Public Sub HomeClosesTheViewAndViewsFollowTheWindowSize()
         SetUsageProfile(1)
-        Dim main As FrmMain = StartMain()
+        Dim main As FrmMain = StartMain(My.MyProject.Application, My.MyProject.Forms.FrmMain)
         main.GameModeButton.PerformClick()
         Dim view As Form = main.MdiChildren(0)
         Dim before As Size = view.Size
@@ -128,7 +114,7 @@ Public Class ServicesOptimizerTests
     End Sub
 
     Public Sub HelpWithoutTheHelpFileSaysSo()
-        Dim main As FrmMain = StartMain()
+        Dim main As FrmMain = StartMain(My.MyProject.Application, My.MyProject.Forms.FrmMain)
         main.ButtonSpec.PerformClick()
         Invoke(main, "HandleHelpKey", main, New KeyEventArgs(Keys.F1))
         CheckEqual("-182629216,-182629216", String.Join(",", Support.Messages), "help file missing, from the header and from F1")
@@ -137,7 +123,7 @@ Public Class ServicesOptimizerTests
     Public Sub OptionsAreSavedAndTheStatusRefreshed()
         SetUsageProfile(1)
         Settings.AutoUpdate = True
-        Dim main As FrmMain = StartMain()
+        Dim main As FrmMain = StartMain(My.MyProject.Application, My.MyProject.Forms.FrmMain)
         CheckEqual("On", main.EighthLabel.Text, "automatic updates shown on")
         OnDialog = Sub(f)
                        If TypeOf f Is FrmOptions AndAlso f.Visible Then
@@ -152,7 +138,7 @@ Public Class ServicesOptimizerTests
 
     Public Sub UsageProfileIsAskedBeforeAutoAndOptionsWhileUnset()
         SetUsageProfile(0)
-        Dim main As FrmMain = StartMain()
+        Dim main As FrmMain = StartMain(My.MyProject.Application, My.MyProject.Forms.FrmMain)
         CheckEqual("Not configured", main.FourteenthLabel.Text, "status of the usage profile")
         Dim seen As List(Of String) = CloseDialogs()
         main.AutoButton.PerformClick()
@@ -162,7 +148,7 @@ Public Class ServicesOptimizerTests
     End Sub
 
     Public Sub SidebarAndMenuOpenTheirDialogs()
-        Dim main As FrmMain = StartMain()
+        Dim main As FrmMain = StartMain(My.MyProject.Application, My.MyProject.Forms.FrmMain)
         Dim seen As List(Of String) = CloseDialogs()
         main.AboutButton.PerformClick()
         main.SeventhButton.PerformClick()
@@ -177,7 +163,7 @@ Public Class ServicesOptimizerTests
     End Sub
 
     Public Sub LicenceDialogRemembersDoNotShow()
-        Dim main As FrmMain = StartMain()
+        Dim main As FrmMain = StartMain(My.MyProject.Application, My.MyProject.Forms.FrmMain)
         OnDialog = Sub(f)
                        If TypeOf f Is FrmUpgrade AndAlso f.Visible Then
                            CType(f, FrmUpgrade).ChkHideDlg.Checked = True
@@ -200,7 +186,7 @@ Public Class ServicesOptimizerTests
         Next
         IO.File.SetLastWriteTime(oldAuto, Date.Now.AddDays(-15))
         IO.File.SetLastWriteTime(oldOwn, Date.Now.AddDays(-15))
-        Check(FadeTickFails(StartMain()), "end of the fade-in reads the hidden welcome flag")
+        Check(FadeTickFails(StartMain(My.MyProject.Application, My.MyProject.Forms.FrmMain)), "end of the fade-in reads the hidden welcome flag")
         Check(Not IO.File.Exists(oldAuto), "old automatic snapshot deleted")
         Check(IO.File.Exists(newAuto), "recent automatic snapshot kept")
         Check(IO.File.Exists(oldOwn), "own profile kept")
@@ -209,7 +195,7 @@ Public Class ServicesOptimizerTests
     Public Sub UpdateCheckStartsUpdateAgentWhenAutoUpdateIsOn()
         Settings.Time = 0
         Settings.AutoUpdate = True
-        Check(FadeTickFails(StartMain()), "end of the fade-in reads the hidden welcome flag")
+        Check(FadeTickFails(StartMain(My.MyProject.Application, My.MyProject.Forms.FrmMain)), "end of the fade-in reads the hidden welcome flag")
         Check(WaitFor(Function() Running("UpdateAgent.exe").Count > 0, 5000), "UpdateAgent.exe started")
         For Each pid As Integer In Running("UpdateAgent.exe")
             Try
@@ -221,7 +207,7 @@ Public Class ServicesOptimizerTests
 
     Public Sub GameModeOptionsAreSaved()
         Settings.GMPrinter = False
-        Dim main As FrmMain = StartMain()
+        Dim main As FrmMain = StartMain(My.MyProject.Application, My.MyProject.Forms.FrmMain)
         main.GameModeButton.PerformClick()
         Dim view As FrmGameMode = CType(main.MdiChildren(0), FrmGameMode)
         view.ChkPrinter.Checked = True

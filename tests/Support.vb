@@ -1,7 +1,8 @@
-' What the tests share: waiting while the forms run, answering the message boxes and modal
-' dialogs that the programs show (so none blocks a run), a checked assertion, and the folders
-' that the test command prepares (see tests/run).
+' What the tests share: starting a program's main window, waiting while the forms run, answering
+' the message boxes and modal dialogs that the programs show (so none blocks a run), a checked
+' assertion, and the folders that the test command prepares (see tests/run).
 Imports System.Reflection
+Imports Microsoft.VisualBasic.ApplicationServices
 
 Module Support
 
@@ -43,6 +44,21 @@ Module Support
             Threading.Thread.Sleep(10)
         Loop
         Return True
+    End Function
+
+    ''' <summary>
+    ''' Starts a program's main window as its start does: the command line set as My.Application.Run
+    ''' fills it from Main's arguments, then the window shown. ServicesOptimizer's fade timer is held,
+    ''' as the end of its fade-in reads a hidden registry path that throws with the stand-in's text;
+    ''' without arguments its start-up is waited for (a switch's run can end before the fade-in).
+    ''' </summary>
+    Friend Function StartMain(Of T As Form)(ByVal application As ConsoleApplicationBase, ByVal main As T, ByVal ParamArray args() As String) As T
+        GetType(ConsoleApplicationBase).GetProperty("InternalCommandLine", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(application, New ObjectModel.ReadOnlyCollection(Of String)(args))
+        Dim optimizer As ServicesOptimizer.FrmMain = TryCast(main, ServicesOptimizer.FrmMain)
+        If optimizer IsNot Nothing Then optimizer.FadeTimer.Interval = Integer.MaxValue
+        main.Show()
+        If optimizer IsNot Nothing AndAlso args.Length = 0 Then Check(WaitFor(Function() optimizer.FadeTimer.Enabled), "start-up finished")
+        Return main
     End Function
 
     Friend Sub Pump(ByVal milliseconds As Integer)

@@ -2,7 +2,6 @@
 ' from the main window as its users open them, and the progress dialog they share. The views name
 ' their services (and FrmAuto its usage-profile keys) through hidden texts: with the stand-in these
 ' are the numbers as text, so the tests enter stand-in services (and settings) under those numbers.
-Imports System.Reflection
 Imports Microsoft.Win32
 Imports ServicesOptimizer
 
@@ -10,12 +9,8 @@ Public Class TuneUpTests
 
     Private ReadOnly Settings As My.MySettings = My.MySettings.Default
 
-    ''' <summary>
-    ''' Shows the main window (My.Forms.FrmMain) with the given command line, its fade timer held:
-    ''' the end of the fade-in reads a hidden registry path that throws with the stand-in's text.
-    ''' </summary>
+    ''' <summary>Starts the main window (My.Forms.FrmMain) with the given command line, the usage profile answered.</summary>
     Private Function StartMain(ParamArray args() As String) As FrmMain
-        GetType(ApplicationServices.ConsoleApplicationBase).GetProperty("InternalCommandLine", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(My.MyProject.Application, New ObjectModel.ReadOnlyCollection(Of String)(args))
         For Each name As String In {"Printer", "Scanner", "TabletPC", "WinDefender", "WinFirewall", "WinBackup", "Internet", "Network", "WirelessNet", "WinAero", "Compatibility", "MediaCntr", "WinUpdate"}
             Settings(name) = CByte(1)
         Next
@@ -23,12 +18,7 @@ Public Class TuneUpTests
         Settings.AutoSnapshots = False
         Settings.ExportDetails = True
         Settings("WaitInterval") = 0
-        Dim main As FrmMain = My.MyProject.Forms.FrmMain
-        main.FadeTimer.Interval = Integer.MaxValue
-        main.Show()
-        ' A switch's run ends before the fade-in; its test waits for what it does.
-        If args.Length = 0 Then Check(WaitFor(Function() main.FadeTimer.Enabled), "start-up finished")
-        Return main
+        Return Support.StartMain(My.MyProject.Application, My.MyProject.Forms.FrmMain, args)
     End Function
 
     ''' <summary>Enters a service into the stand-in's table (the registry), or resets it.</summary>

@@ -62,6 +62,11 @@ Public Class UpdateAgentTests
 
     Public Sub MissingRunKeyExits()
         Serve("Fixes!7")
+        ' That registry holds the installed version 5 alone: without the Run key a newer version is
+        ' served, and only the Run-key check ends the agent.
+        Dim versionKey As String = Path.Combine(WorkDir, "emptyreg", "LocalMachine", "software", "updateinfo")
+        Directory.CreateDirectory(versionKey)
+        File.WriteAllText(Path.Combine(versionKey, "values.xml"), "<values><value name=""Version"" type=""int"">5</value></values>")
         CheckExits(StartAgent(ServerUrl & "updateinfo.txt", Path.Combine(WorkDir, "emptyreg")), "no Run key")
     End Sub
 

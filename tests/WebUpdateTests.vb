@@ -112,8 +112,9 @@ Public Class WebUpdateTests
 
     Public Sub F1KeepsTheWindowAndAltF4ClosesIt()
         Dim form As WebUpdate.FrmMain = Start("x!3!http://updates.example/pkg/myApplication.exe")
-        Invoke(form, "FrmMain_KeyDown", form, New KeyEventArgs(Keys.F1))
-        Check(Not form.IsDisposed, "F1 keeps the window")
+        Dim f1 As New KeyEventArgs(Keys.F1)
+        Invoke(form, "FrmMain_KeyDown", form, f1)
+        Check(f1.Handled AndAlso Not form.IsDisposed, "F1 handled, the window kept")
         Invoke(form, "FrmMain_KeyDown", form, New KeyEventArgs(Keys.F4 Or Keys.Alt))
         Check(WaitFor(Function() form.IsDisposed), "Alt+F4 closed")
     End Sub

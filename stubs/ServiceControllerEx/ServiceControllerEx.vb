@@ -63,18 +63,7 @@ Namespace ServiceControllerEx
         End Property
 
         ' "Automatic", "Manual" or "Disabled" in any letter case; written as Start 2, 3 or 4.
-        Public Property StartupType As String
-            Get
-                Using key As RegistryKey = OpenKey(_serviceName, False)
-                    Select Case ReadInt(key, "Start", 3)
-                        Case 0 : Return "Boot"
-                        Case 1 : Return "System"
-                        Case 2 : Return "Automatic"
-                        Case 4 : Return "Disabled"
-                        Case Else : Return "Manual"
-                    End Select
-                End Using
-            End Get
+        Public WriteOnly Property StartupType As String
             Set(ByVal value As String)
                 Using key As RegistryKey = OpenKey(_serviceName, True)
                     Select Case If(value, String.Empty).ToLowerInvariant()
@@ -121,9 +110,6 @@ Namespace ServiceControllerEx
         ' Polls the stored state until it is the one wanted; System.ServiceProcess.TimeoutException when
         ' the time runs out.
         Public Sub WaitForStatus(ByVal desiredStatus As ServiceControllerStatus, ByVal timeout As TimeSpan)
-            If Not [Enum].IsDefined(GetType(ServiceControllerStatus), desiredStatus) Then
-                Throw New InvalidEnumArgumentException("desiredStatus", CInt(desiredStatus), GetType(ServiceControllerStatus))
-            End If
             Dim clock As Stopwatch = Stopwatch.StartNew()
             Do
                 If Status = desiredStatus Then Return

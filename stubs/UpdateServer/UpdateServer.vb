@@ -46,7 +46,7 @@ Module UpdateServer
             "Content-Type: application/octet-stream" & vbCrLf & "Content-Length: " & body.Length & vbCrLf &
             "Connection: close" & vbCrLf & vbCrLf)
         stream.Write(head, 0, head.Length)
-        If request(0) <> "HEAD" Then stream.Write(body, 0, body.Length)
+        stream.Write(body, 0, body.Length)
         stream.Flush()
     End Sub
 

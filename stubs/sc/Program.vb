@@ -1,6 +1,6 @@
 ' Stand-in for Windows' sc.exe, the service control command: "create" and "delete" on the same
 ' registry-backed service table as the ServiceControllerEx stand-in (ServiceTable.vb, linked).
-'   sc create <name> binPath= <file> [DisplayName= <text>] [start= auto|demand|disabled] [depend= <a/b>]
+'   sc create <name> binPath= <file> [DisplayName= <text>] [start= auto|demand|disabled]
 '   sc delete <name>
 ' As in sc, an option name ends with "=" and its value is the next argument; a value that arrives
 ' unquoted in several arguments runs up to the next option. Answers as sc does, exit code 0 on
@@ -10,7 +10,7 @@ Imports ServiceControllerEx.ServiceTable
 
 Module ScProgram
 
-    Private ReadOnly OptionNames As String() = {"type=", "start=", "error=", "binpath=", "group=", "tag=", "depend=", "obj=", "displayname=", "password="}
+    Private ReadOnly OptionNames As String() = {"start=", "binpath=", "displayname="}
 
     Function Main(ByVal args As String()) As Integer
         Dim command As String = If(args.Length > 0, args(0).ToLowerInvariant(), String.Empty)
@@ -19,7 +19,7 @@ Module ScProgram
         Console.WriteLine("DESCRIPTION:")
         Console.WriteLine("        Stand-in for sc: creates or deletes an entry in the service table.")
         Console.WriteLine("USAGE:")
-        Console.WriteLine("        sc create <name> binPath= <file> [DisplayName= <text>] [start= auto|demand|disabled] [depend= <a/b>]")
+        Console.WriteLine("        sc create <name> binPath= <file> [DisplayName= <text>] [start= auto|demand|disabled]")
         Console.WriteLine("        sc delete <name>")
         Return 1639
     End Function
@@ -44,9 +44,7 @@ Module ScProgram
         Dim startText As String = Nothing
         If values.TryGetValue("start=", startText) Then
             Select Case startText.ToLowerInvariant()
-                Case "boot" : start = 0
-                Case "system" : start = 1
-                Case "auto", "delayed-auto" : start = 2
+                Case "auto" : start = 2
                 Case "demand" : start = 3
                 Case "disabled" : start = 4
                 Case Else : Return Fail("CreateService", 87, "The parameter is incorrect.")
@@ -57,10 +55,7 @@ Module ScProgram
         If Not ValidName(name) Then Return Fail("CreateService", 123, "The filename, directory name, or volume label syntax is incorrect.")
         Dim displayName As String = Nothing
         values.TryGetValue("displayname=", displayName)
-        Dim depend As String = Nothing
-        values.TryGetValue("depend=", depend)
-        Dim dependOn As String() = If(depend, String.Empty).Split(New Char() {"/"c}, StringSplitOptions.RemoveEmptyEntries)
-        If Not Create(name, displayName, Nothing, start, ServiceControllerStatus.Stopped, False, dependOn, binPath) Then
+        If Not Create(name, displayName, Nothing, start, ServiceControllerStatus.Stopped, False, Nothing, binPath) Then
             Return Fail("CreateService", 1073, "The specified service already exists.")
         End If
         Console.WriteLine("[SC] CreateService SUCCESS")
