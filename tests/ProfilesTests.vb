@@ -37,11 +37,6 @@ Public Class ProfilesTests
         Return String.Join(",", list.Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(index).Text))
     End Function
 
-    ''' <summary>The service's Start value: 2 Automatic, 3 Manual, 4 Disabled.</summary>
-    Private Function StartType(ByVal name As String) As Integer
-        Return CInt(Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\" & name, "Start", 0))
-    End Function
-
     Private Sub SetStartType(ByVal name As String, ByVal startType As String)
         Service.ServiceName = name
         Service.StartupType = startType

@@ -44,12 +44,6 @@ Public Class RescueCenterTests
         s.StartupType = startupType
     End Sub
 
-    ''' <summary>The service's Start value (2 Automatic, 3 Manual, 4 Disabled) and status.</summary>
-    Private Function State(ByVal name As String) As String
-        Dim s As New Svc() With {.ServiceName = name}
-        Return CStr(Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\" & name, "Start", 0)) & " " & s.Status.ToString()
-    End Function
-
     ''' <summary>Presses FrmApply's button once the work is done; returns the status caption then.</summary>
     Private Function CloseApplyWhenDone() As Func(Of String)
         Dim caption As String = Nothing
@@ -168,7 +162,7 @@ Public Class RescueCenterTests
         Dim caption As Func(Of String) = CloseApplyWhenDone()
         frm.BtnApply.PerformClick()
         Check(caption().StartsWith("Snapshot Application Successful"), "progress dialog completed")
-        CheckEqual("4 Stopped|2 Running|3 Stopped", State("Spooler") & "|" & State("W32Time") & "|" & State("BITS"), "services")
+        CheckEqual("4 Stopped|2 Running|3 Stopped", StartAndStatus("Spooler") & "|" & StartAndStatus("W32Time") & "|" & StartAndStatus("BITS"), "services")
     End Sub
 
     Public Sub RescueArgumentAppliesThatFileAndCloses()
@@ -179,7 +173,7 @@ Public Class RescueCenterTests
         CloseApplyWhenDone()
         Dim frm As FrmMain = Open(given)
         Check(frm.IsDisposed, "closed after applying")
-        CheckEqual("4 Stopped", State("Spooler"), "Spooler")
+        CheckEqual("4 Stopped", StartAndStatus("Spooler"), "Spooler")
     End Sub
 
     Public Sub RestoresDefaultsFromRescueCenterOld()
@@ -190,7 +184,7 @@ Public Class RescueCenterTests
         Dim caption As Func(Of String) = CloseApplyWhenDone()
         Invoke(frm, "LnkDefaults_LinkClicked", frm.LnkDefaults, EventArgs.Empty)
         Check(caption().StartsWith("Default Restoration Successful"), "progress dialog completed")
-        CheckEqual("2 Running|3 Running", State("Spooler") & "|" & State("wuauserv"), "services")
+        CheckEqual("2 Running|3 Running", StartAndStatus("Spooler") & "|" & StartAndStatus("wuauserv"), "services")
     End Sub
 
     Public Sub RestoreDefaultsWithoutRescueCenterOldSaysSo()

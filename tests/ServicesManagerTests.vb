@@ -27,10 +27,6 @@ Public Class ServicesManagerTests
         Choose.Selected = True
     End Function
 
-    Private Function StartType(ByVal service As String) As Integer
-        Return CInt(Registry.GetValue(Services & service, "Start", 0))
-    End Function
-
     ''' <summary>Puts a service of the stand-in's table in the state a test starts from.</summary>
     Private Sub SetService(ByVal service As String, ByVal type As String, ByVal running As Boolean)
         Dim controller As New ServiceControllerEx.ServiceControllerEx() With {.ServiceName = service}

@@ -61,6 +61,16 @@ Module Support
         Return main
     End Function
 
+''' <summary>A service's Start value in the stand-in's table (the registry): 2 Automatic, 3 Manual, 4 Disabled.</summary>
+    Friend Function StartType(ByVal name As String) As Integer
+        Return CInt(Microsoft.Win32.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\" & name, "Start", 0))
+    End Function
+
+    ''' <summary>A service's Start value and status, as "4 Stopped".</summary>
+    Friend Function StartAndStatus(ByVal name As String) As String
+        Return StartType(name) & " " & New ServiceControllerEx.ServiceControllerEx() With {.ServiceName = name}.Status.ToString()
+    End Function
+
     Friend Sub Pump(ByVal milliseconds As Integer)
         WaitFor(Function() False, milliseconds)
     End Sub

@@ -31,11 +31,6 @@ Public Class TuneUpTests
         End Using
     End Sub
 
-    Private Function StartOf(ByVal name As String) As String
-        Dim service As New ServiceControllerEx.ServiceControllerEx() With {.ServiceName = name}
-        Return CInt(Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\" & name, "Start", 0)) & " " & service.Status.ToString()
-    End Function
-
     ''' <summary>
     ''' Waits for the progress dialog to complete, then presses its report link (which writes the
     ''' report and closes it) or its OK button. Returns the report's text, or Nothing.
@@ -100,9 +95,9 @@ Public Class TuneUpTests
         Dim finish As Func(Of String) = CompleteProgress(True)
         view.BtnOptimize.PerformClick()
         Dim report As String = finish()
-        CheckEqual("2 Running", StartOf("-182644876"), "automatic and started")
-        CheckEqual("4 Stopped", StartOf("-182648649"), "disabled and stopped")
-        CheckEqual("3 Running", StartOf("-182648470"), "manual, left running")
+        CheckEqual("2 Running", StartAndStatus("-182644876"), "automatic and started")
+        CheckEqual("4 Stopped", StartAndStatus("-182648649"), "disabled and stopped")
+        CheckEqual("3 Running", StartAndStatus("-182648470"), "manual, left running")
         Check(report.Contains("[HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\-182644876],Service -182644876,""automatic"""), "report: automatic line")
         Check(report.Contains("[HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\-182648470],Service -182648470,""manual"""), "report: manual line")
         Check(report.Contains("[HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\-182648649],Service -182648649,""disabled"""), "report: disabled line")
@@ -129,15 +124,15 @@ Public Class TuneUpTests
         Dim finish As Func(Of String) = CompleteProgress(False)
         view.OptimizeButton.PerformClick()
         finish()
-        CheckEqual("2 Running", StartOf("-182631446"), "automatic and started")
-        CheckEqual("3 Stopped", StartOf("-182631674"), "manual and stopped")
-        CheckEqual("4 Stopped", StartOf("-182631336"), "compatibility 2: disabled")
-        CheckEqual("2 Running", StartOf("-182630939"), "minimum level leaves it")
+        CheckEqual("2 Running", StartAndStatus("-182631446"), "automatic and started")
+        CheckEqual("3 Stopped", StartAndStatus("-182631674"), "manual and stopped")
+        CheckEqual("4 Stopped", StartAndStatus("-182631336"), "compatibility 2: disabled")
+        CheckEqual("2 Running", StartAndStatus("-182630939"), "minimum level leaves it")
         view.MaxOptimizeRadio.Checked = True
         finish = CompleteProgress(True)
         view.OptimizeButton.PerformClick()
         Dim report As String = finish()
-        CheckEqual("4 Stopped", StartOf("-182630939"), "maximum level disables it")
+        CheckEqual("4 Stopped", StartAndStatus("-182630939"), "maximum level disables it")
         Check(report.Contains("-182630674-182630939-182630657Service -182630939-182630526"), "log line of the maximum level in the report")
         Check(report.Contains("-182630674-182631446-182630657Service -182631446-182630897"), "log line of the automatic service in the report")
     End Sub
@@ -216,8 +211,8 @@ Public Class TuneUpTests
         Dim finish As Func(Of String) = CompleteProgress(False)
         main.FirstButton.PerformClick()
         finish()
-        CheckEqual("2 Running", StartOf("-182644876"), "automatic and started")
-        CheckEqual("3 Running", StartOf("-182648577"), "manual")
+        CheckEqual("2 Running", StartAndStatus("-182644876"), "automatic and started")
+        CheckEqual("3 Running", StartAndStatus("-182648577"), "manual")
     End Sub
 
     Public Sub UnattendedAutoOptimisationRunsToTheEnd()
@@ -231,7 +226,7 @@ Public Class TuneUpTests
             Dim finish As Func(Of String) = CompleteProgress(False)
             StartMain("-182617659")
             finish()
-            CheckEqual("4 Stopped", StartOf("-182631336"), "compatibility 2: disabled")
+            CheckEqual("4 Stopped", StartAndStatus("-182631336"), "compatibility 2: disabled")
             ' The closing at the end reads the licence notice's flag under a hidden registry path.
             Check(WaitFor(Function() errors.Any(Function(x) TypeOf x Is ArgumentException AndAlso x.StackTrace.Contains("ConfirmClose"))), "closed, up to the hidden registry path")
         Finally
