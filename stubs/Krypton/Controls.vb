@@ -130,10 +130,16 @@ Namespace ComponentFactory.Krypton.Toolkit
             AutoSize = True
         End Sub
 
+        ' The font the text is drawn and measured in.
+        Private ReadOnly Property TextFont As Font
+            Get
+                Return If(StateNormal.ShortText.Font, If(StateNormal.Font, Font))
+            End Get
+        End Property
+
         ' AutoSize, as the toolkit's labels: the padding, the image and the text in their font.
         Public Overrides Function GetPreferredSize(proposedSize As Size) As Size
-            Dim f = If(StateNormal.ShortText.Font, If(StateNormal.Font, Font))
-            Dim sz = TextRenderer.MeasureText(Text, f, Size.Empty, TextFormatFlags.SingleLine Or TextFormatFlags.NoPrefix)
+            Dim sz = TextRenderer.MeasureText(Text, TextFont, Size.Empty, TextFormatFlags.SingleLine Or TextFormatFlags.NoPrefix)
             Dim img = Values.Image
             If img IsNot Nothing Then sz = New Size(sz.Width + img.Width + 3, Math.Max(sz.Height, img.Height))
             Return New Size(sz.Width + Math.Max(0, StateNormal.Padding.Left), sz.Height)
@@ -191,7 +197,7 @@ Namespace ComponentFactory.Krypton.Toolkit
                 x += img.Width + 3
             End If
             Dim underline = LinkBehavior = KryptonLinkBehavior.AlwaysUnderline OrElse (LinkBehavior = KryptonLinkBehavior.HoverUnderline AndAlso hover)
-            Dim f = If(StateNormal.ShortText.Font, If(StateNormal.Font, Font))
+            Dim f = TextFont
             Dim r As New Rectangle(x, 0, Math.Max(0, Width - x), Height)
             TextRenderer.DrawText(e.Graphics, Text, f, r, color, TextFormatFlags.Left Or TextFormatFlags.VerticalCenter Or TextFormatFlags.SingleLine Or TextFormatFlags.EndEllipsis Or TextFormatFlags.NoPrefix)
             ' The underline is drawn as a line: Mono's text rendering drops a font's underline.
