@@ -138,7 +138,9 @@ Namespace ComponentFactory.Krypton.Toolkit
         End Property
 
         ' AutoSize, as the toolkit's labels: the padding, the image and the text in their font.
+        ' At exit Mono's finalizers lay out forms whose fonts are already freed: the size stays.
         Public Overrides Function GetPreferredSize(proposedSize As Size) As Size
+            If Environment.HasShutdownStarted Then Return Size
             Dim sz = TextRenderer.MeasureText(Text, TextFont, Size.Empty, TextFormatFlags.SingleLine Or TextFormatFlags.NoPrefix)
             Dim img = Values.Image
             If img IsNot Nothing Then sz = New Size(sz.Width + img.Width + 3, Math.Max(sz.Height, img.Height))
