@@ -163,6 +163,18 @@ Public Class RescueCenterTests
         frm.BtnApply.PerformClick()
         Check(caption().StartsWith("Snapshot Application Successful"), "progress dialog completed")
         CheckEqual("4 Stopped|2 Running|3 Stopped", StartAndStatus("Spooler") & "|" & StartAndStatus("W32Time") & "|" & StartAndStatus("BITS"), "services")
+        ' Fax needs the Print Spooler, which the same snapshot disables: it can't start, the dialog
+        ' says so, and the entries after it are still applied.
+        Snapshot("Conflict", "2!x!d!Spooler3!Fax1!W32Time2")
+        Invoke(frm, "FrmMain_KeyDown", frm, New KeyEventArgs(Keys.F5))
+        For Each item As ListViewItem In frm.LstSnapshots.Items
+            item.Selected = item.Text = "Conflict"
+        Next
+        Answers.Enqueue(DialogResult.Yes)
+        caption = CloseApplyWhenDone()
+        frm.BtnApply.PerformClick()
+        Check(caption().StartsWith("Snapshot Application Failed") AndAlso caption().Contains("Fax"), "failure shown: " & caption())
+        CheckEqual(3, StartType("W32Time"), "later entry applied")
     End Sub
 
     Public Sub RescueArgumentAppliesThatFileAndCloses()
@@ -185,6 +197,16 @@ Public Class RescueCenterTests
         Invoke(frm, "LnkDefaults_LinkClicked", frm.LnkDefaults, EventArgs.Empty)
         Check(caption().StartsWith("Default Restoration Successful"), "progress dialog completed")
         CheckEqual("2 Running|3 Running", StartAndStatus("Spooler") & "|" & StartAndStatus("wuauserv"), "services")
+        ' Windows Audio can't start while the service it needs is disabled: the dialog says so,
+        ' and the defaults after it are still restored.
+        SetService("AudioEndpointBuilder", "Disabled", False)
+        SetService("RemoteRegistry", "Manual", False)
+        Answers.Enqueue(DialogResult.Yes)
+        caption = CloseApplyWhenDone()
+        Invoke(frm, "LnkDefaults_LinkClicked", frm.LnkDefaults, EventArgs.Empty)
+        SetService("AudioEndpointBuilder", "Automatic", True)
+        Check(caption().StartsWith("Default Restoration Failed") AndAlso caption().Contains("AudioSrv"), "failure shown: " & caption())
+        CheckEqual(4, StartType("RemoteRegistry"), "later entry restored")
     End Sub
 
     Public Sub RestoreDefaultsWithoutRescueCenterOldSaysSo()

@@ -304,22 +304,28 @@ Public Class FrmMain
     Dim file As New StreamReader(Application.StartupPath + "\RescueCenter.old", System.Text.Encoding.Default)
     Dim ds() As String = file.ReadToEnd().Split(New Char() {"!"c})
     file.Close()
-    Try
-      ' The defaults file has no header fields and is applied from field 0. One Try wraps the
-      ' whole loop, so the first exception stops all later entries.
-      For i = 0 To ds.Length - 1
+    ' The defaults file has no header fields and is applied from field 0. An entry that fails is
+    ' kept as the result, and the later entries are still applied.
+    For i = 0 To ds.Length - 1
+      Try
         sysgenConfig(ds(i).Trim)
-      Next
-    Catch ex As Exception
-    End Try
+      Catch ex As Exception
+        e.Result = ex
+      End Try
+    Next
     ' Holds the worker for five seconds before the completed handler marks the dialog finished.
     System.Threading.Thread.Sleep(5000)
   End Sub
 
   Private Sub BWDefaults_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BWDefaults.RunWorkerCompleted
-    FrmApply.Text = "Complete!"
-    FrmApply.PicStatus.Image = My.Resources.Alert_icon_Green_Ctrl
-    FrmApply.BtnEdit0.Text = "Default Restoration Successful" & Environment.NewLine & Environment.NewLine
+    If e.Error IsNot Nothing OrElse e.Result IsNot Nothing Then
+      FrmApply.Text = "Failed!"
+      FrmApply.BtnEdit0.Text = "Default Restoration Failed" & Environment.NewLine & Environment.NewLine & CType(If(e.Error, e.Result), Exception).Message
+    Else
+      FrmApply.Text = "Complete!"
+      FrmApply.PicStatus.Image = My.Resources.Alert_icon_Green_Ctrl
+      FrmApply.BtnEdit0.Text = "Default Restoration Successful" & Environment.NewLine & Environment.NewLine
+    End If
     FrmApply.PgBar.Value = 100
     FrmApply.BtnApply.Enabled = True
   End Sub
@@ -332,15 +338,22 @@ Public Class FrmMain
       Try
         sysgenConfig(ds(i).Trim)
       Catch ex As Exception
+        e.Result = ex
       End Try
     Next
     System.Threading.Thread.Sleep(5000)
   End Sub
 
   Private Sub BWSnapshot_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BWSnapshot.RunWorkerCompleted
-    FrmApply.Text = "Complete!"
-    FrmApply.PicStatus.Image = My.Resources.Alert_icon_Green_Ctrl
-    FrmApply.BtnEdit0.Text = "Snapshot Application Successful" & Environment.NewLine & Environment.NewLine
+    ' The error of an unreadable file, or the last entry that could not be applied.
+    If e.Error IsNot Nothing OrElse e.Result IsNot Nothing Then
+      FrmApply.Text = "Failed!"
+      FrmApply.BtnEdit0.Text = "Snapshot Application Failed" & Environment.NewLine & Environment.NewLine & CType(If(e.Error, e.Result), Exception).Message
+    Else
+      FrmApply.Text = "Complete!"
+      FrmApply.PicStatus.Image = My.Resources.Alert_icon_Green_Ctrl
+      FrmApply.BtnEdit0.Text = "Snapshot Application Successful" & Environment.NewLine & Environment.NewLine
+    End If
     FrmApply.PgBar.Value = 100
     FrmApply.BtnApply.Enabled = True
   End Sub
@@ -478,15 +491,16 @@ Public Class FrmMain
           sc.StartupType = "Automatic"
           If sc.Status = ServiceControllerStatus.Stopped OrElse sc.Status = ServiceControllerStatus.StopPending Then
             sc.Start()
-            ' If the two-second wait runs out it throws, and the Catch below swallows it, so a
-            ' slow service is left starting.
+            ' If the two-second wait runs out it throws, and the entry counts as failed.
             sc.WaitForStatus(ServiceControllerStatus.Running, TimeSpan.FromSeconds(2))
           End If
         Catch generalFailure As Exception
+          sc.Close()
+          Throw
         End Try
       ElseIf String.Compare(config, cmd + "2", True) = 0 Then
-        ' This branch has no Try. A failure escapes to the caller, which swallows it per entry in
-        ' BWSnapshot_DoWork but abandons the remaining entries in BWDefaults_DoWork.
+        ' A failure here, as in the other branches, goes to the caller, which notes it for the
+        ' entry and goes on with the next.
         sc.StartupType = "Manual"
       ElseIf String.Compare(config, cmd + "3", True) = 0 Then
         Try
@@ -496,6 +510,8 @@ Public Class FrmMain
             sc.WaitForStatus(ServiceControllerStatus.Stopped, TimeSpan.FromSeconds(2))
           End If
         Catch generalFailure As Exception
+          sc.Close()
+          Throw
         End Try
       End If
       sc.Close()
