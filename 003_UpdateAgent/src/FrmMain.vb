@@ -106,13 +106,15 @@ Public Class FrmMain
     End Sub
 
     ''' <summary>
-    ''' True only for "HKLM:\" when the subkey opens for writing.
+    ''' True only for "HKLM:\" when the subkey exists. It is only read, so a user without
+    ''' administrator rights passes too.
     ''' </summary>
     Private Function RegAct(ByVal root As String, ByVal subKey As String) As Object
         Select Case root
             Case "HKLM:\"
-                Dim keyAct As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey(subKey, True)
+                Dim keyAct As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey(subKey, False)
                 If keyAct IsNot Nothing Then
+                    keyAct.Close()
                     Return True
                 End If
             Case Else
