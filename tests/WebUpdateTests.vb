@@ -54,6 +54,45 @@ Public Class WebUpdateTests
         KillStarted()
     End Sub
 
+    ''' <summary>
+    ''' A proxy that answers every request with the server folder's file of that name, with no
+    ''' length, as a server that streams its answer does; its port.
+    ''' </summary>
+    Private Function ServeWithoutLength() As Integer
+        Dim listener As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        listener.Start()
+        Dim serve As New Threading.Thread(Sub()
+            Do
+                Using client As Net.Sockets.TcpClient = listener.AcceptTcpClient(), stream As Net.Sockets.NetworkStream = client.GetStream()
+                    Dim reader As New StreamReader(stream)
+                    Dim target As String = reader.ReadLine().Split(" "c)(1)
+                    Do While reader.ReadLine() <> ""
+                    Loop
+                    Dim answer As Byte() = Text.Encoding.ASCII.GetBytes("HTTP/1.0 200 OK" & vbCrLf & "Connection: close" & vbCrLf & vbCrLf).Concat(File.ReadAllBytes(Path.Combine(ServerDir, target.Substring(target.LastIndexOf("/"c) + 1)))).ToArray()
+                    stream.Write(answer, 0, answer.Length)
+                End Using
+            Loop
+        End Sub) With {.IsBackground = True}
+        serve.Start()
+        Return CType(listener.LocalEndpoint, Net.IPEndPoint).Port
+    End Function
+
+    Public Sub PackageOfUnknownLengthIsDownloadedAndStarted()
+        File.Delete(Package)
+        File.Copy(Path.Combine(Here, "myApplication.exe"), Path.Combine(ServerDir, "myApplication.exe"), True)
+        Dim proxy As Net.IWebProxy = Net.WebRequest.DefaultWebProxy
+        Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:" & ServeWithoutLength())
+        Try
+            Dim form As WebUpdate.FrmMain = Start("x!4!http://updates.example/pkg/myApplication.exe")
+            Check(WaitFor(Function() form.IsDisposed OrElse form.BtnRetry.Enabled), "check finished")
+            Check(form.IsDisposed, "window closed after the download: " & form.LblLatestVer.Text)
+        Finally
+            Net.WebRequest.DefaultWebProxy = proxy
+        End Try
+        Check(File.ReadAllBytes(Package).SequenceEqual(File.ReadAllBytes(Path.Combine(ServerDir, "myApplication.exe"))), "package downloaded")
+        KillStarted()
+    End Sub
+
     Public Sub MissingOrForeignMyApplicationIsBroken()
         Dim app As String = Path.Combine(Here, "myApplication.exe")
         File.Move(app, app & ".bak")

@@ -176,21 +176,14 @@ Public Class FrmMain
     Private Sub BWChkUpdate_DoWork(ByVal sender As Object,
                                    ByVal e As System.ComponentModel.DoWorkEventArgs) _
                                    Handles BWChkUpdate.DoWork
-        Control.CheckForIllegalCrossThreadCalls = False
         Try
             My.Computer.Network.DownloadFile(
                 "http://updates.example/repo/winf5/updategm.txt",
                 tempFile)
         Catch ex As Exception
-            If IsHidden Then _
-                Me.Close()
-            LblLatestVer.Text = "Error connecting to server"
-            LblLatestVer.ForeColor = Color.OrangeRed
-            LblLatestVer.Image = My.Resources.Ricon_error
-            IsAnimStopped = True
+            ' The window shows the error on its own thread.
             IsFailedBefore = True
-            BtnRetry.Enabled = True
-            BtnRetry.Focus()
+            Me.Invoke(New InvokeDelegate(AddressOf DownloadFailed))
         End Try
     End Sub
 
@@ -252,7 +245,7 @@ Public Class FrmMain
 
                 If Me.IsHidden = False Then
                     System.Diagnostics.Process.Start(packageDestPath & "\myApplication.exe")
-                    Me.Close()
+                    Me.Invoke(New InvokeDelegate(AddressOf Close))
                 Else
                     Dim MB As DialogResult = MessageBox.Show("Latest package successfully downloaded." &
                         ControlChars.NewLine & "Do you want to install the latest version?", My.Application.Info.Description,
@@ -261,11 +254,11 @@ Public Class FrmMain
                     'install the latest version.
                     If MB = Windows.Forms.DialogResult.Yes Then
                         System.Diagnostics.Process.Start(packageDestPath & "\myApplication.exe")
-                        Me.Close()
+                        Me.Invoke(New InvokeDelegate(AddressOf Close))
 
                         'exit form.
                     Else
-                        Me.Close()
+                        Me.Invoke(New InvokeDelegate(AddressOf Close))
                     End If
                 End If
             Else
@@ -309,35 +302,40 @@ Public Class FrmMain
 
         Dim n As Integer ' Counter to calculate average bytes per second.
         ' Download:
-        Do Until Me.BWDownload.CancellationPending
-            ' Initialize stopwatch to begin sampling download speed.
-            downLoader.Start()
+        Try
+            Do Until Me.BWDownload.CancellationPending
+                ' Initialize stopwatch to begin sampling download speed.
+                downLoader.Start()
 
-            ReDim buffer(4095)
-            bytesRead = objWResponse.GetResponseStream().Read(buffer, 0, 4096)
-            totalBytesRead += bytesRead
+                ReDim buffer(4095)
+                bytesRead = objWResponse.GetResponseStream().Read(buffer, 0, 4096)
+                totalBytesRead += bytesRead
 
-            percentDone = CShort((CLng(totalBytesRead) * 100) / fileLength)
-            Me.Invoke(progressDelegate, percentDone)
-
-            If bytesRead = 0 Then
-                ' The function ends here.
-                Exit Do
-            Else
-                objFStream.Write(buffer, 0, bytesRead)
-                downLoader.Stop()
-                n += 1
-                If n >= 5 Then
-                    ' Calculate the bytes per second.
-                    bytesPerSecond = 20480 / (downLoader.ElapsedMilliseconds / 1000)
-                    downLoader.Reset()
-                    n = 0
+                ' A length that the server does not send (-1), or 0, gets no progress.
+                If fileLength > 0 Then
+                    percentDone = CShort((CLng(totalBytesRead) * 100) / fileLength)
+                    Me.Invoke(progressDelegate, percentDone)
                 End If
-            End If
-        Loop
 
-        objWResponse.GetResponseStream().Close()
-        objFStream.Close()
+                If bytesRead = 0 Then
+                    ' The function ends here.
+                    Exit Do
+                Else
+                    objFStream.Write(buffer, 0, bytesRead)
+                    downLoader.Stop()
+                    n += 1
+                    If n >= 5 Then
+                        ' Calculate the bytes per second.
+                        bytesPerSecond = 20480 / (downLoader.ElapsedMilliseconds / 1000)
+                        downLoader.Reset()
+                        n = 0
+                    End If
+                End If
+            Loop
+        Finally
+            objWResponse.GetResponseStream().Close()
+            objFStream.Close()
+        End Try
 
         If Me.BWDownload.CancellationPending Then
             Try
