@@ -118,6 +118,7 @@ Public Class ServicesManagerTests
 
     Public Sub ButtonsPauseResumeRestartStopAndStartTheService()
         SetService("LanmanServer", "Automatic", True)
+        SetService("W32Time", "Manual", False)
         Dim manager As FrmSrvcMngr = OpenManager()
         Dim item As ListViewItem = Choose(manager, "LanmanServer")
         manager.PauseButton.PerformClick()
@@ -126,7 +127,12 @@ Public Class ServicesManagerTests
         Check(WaitFor(Function() item.SubItems(2).Text = "Running"), "resumed")
         manager.RestartMenuItem.PerformClick()
         CheckEqual("-182638658", item.SubItems(2).Text, "restarting")
+        ' Another row chosen while the service restarts doesn't take over the restart.
+        Check(WaitFor(Function() StartAndStatus("LanmanServer") = "2 Stopped"), "stopped for the restart")
+        Choose(manager, "W32Time")
         Check(WaitFor(Function() item.SubItems(2).Text = "Running"), "restarted")
+        CheckEqual("2 Running|3 Stopped", StartAndStatus("LanmanServer") & "|" & StartAndStatus("W32Time"), "the restarted service, the one chosen meanwhile")
+        Choose(manager, "LanmanServer")
         manager.StopButton.PerformClick()
         Check(WaitFor(Function() item.SubItems(2).Text = "Stopped") AndAlso manager.StartButton.Enabled = ButtonEnabled.True, "stopped, start offered")
         ' Start or resume is chosen by comparing the row's status with a hidden text: with the
@@ -259,6 +265,7 @@ Public Class ServicesManagerTests
         SetService("UmRdpService", "Automatic", True)
         SetService("BITS", "Disabled", False)
         SetService("WlanSvc", "Manual", False)
+        RunSc("create HomeGroupListener binPath= C:\homegroup.exe DisplayName= Gruppo home")
         Dim diagnostics As FrmDiagnostics = My.MyProject.Forms.FrmDiagnostics
         diagnostics.Show()
         Dim restore As Action = Analyse(diagnostics)
@@ -266,12 +273,15 @@ Public Class ServicesManagerTests
             Dim status As Func(Of Integer, String) = Function(i) diagnostics.LstServices.Items(i).SubItems(1).Text & If(diagnostics.LstServices.Items(i).Checked, "+", "")
             CheckEqual("Non Trovato|Ottimizzato|Ottimizzabile+|-182627372+", String.Join("|", {status(1), status(17), status(28), status(25)}), "Spooler (taken out), BITS, UmRdpService, WlanSvc")
             CheckEqual("Ottimizza", diagnostics.BtnDiagnose.Text, "optimise offered")
+            ' A service removed before the optimisation can't be changed: its row stays flagged.
+            RunSc("delete HomeGroupListener")
             diagnostics.BtnDiagnose.PerformClick()
             Check(WaitFor(Function() Not diagnostics.BWFix.IsBusy), "optimised")
             CheckEqual("4,3,4", StartType("BITS") & "," & StartType("UmRdpService") & "," & StartType("WlanSvc"), "start types after the optimisation")
-            CheckEqual("Ottimizzato|Ottimizzato", status(28) & "|" & status(25), "rows optimised")
+            CheckEqual("Ottimizzato|Ottimizzato|-182627372+", status(28) & "|" & status(25) & "|" & status(30), "rows optimised, the removed one's flagged")
         Finally
             restore()
+            RunSc("delete HomeGroupListener")
             SetService("BITS", "Manual", False)
             SetService("WlanSvc", "Manual", False)
             SetService("UmRdpService", "Manual", False)

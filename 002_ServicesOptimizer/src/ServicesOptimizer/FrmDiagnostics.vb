@@ -157,13 +157,13 @@ Public Class FrmDiagnostics
     Private Sub BWDiagnostics_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BWDiagnostics.DoWork
         ' Rows 0-16 are the "Servizi normali" group and 17-30 the "Servizi supplementari" group,
         ' in the order the designer adds them. Adding or moving a list item means changing these
-        ' bounds here and in BWFix_DoWork.
+        ' bounds here and in BWFix_DoWork. The rows are read and marked on the UI thread.
         For i As Byte = 0 To 16
-            CheckStatus(i)
+            Me.Invoke(New Action(Of Byte)(AddressOf CheckStatus), i)
         Next
 
         For k As Byte = 17 To 30
-            CheckStartup(k)
+            Me.Invoke(New Action(Of Byte)(AddressOf CheckStartup), k)
         Next
 
         ' Keeps the wait dialog open for at least the configured interval, in milliseconds, even
@@ -277,14 +277,14 @@ Public Class FrmDiagnostics
     Private Sub BWFix_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BWFix.DoWork
         For i As Byte = 0 To 16
             ' Only checked rows are fixed. The ItemChecked handler keeps "Ottimizzato" and "Non
-            ' Trovato" rows unchecked.
-            If LstServices.Items.Item(CInt(i)).Checked Then
+            ' Trovato" rows unchecked. The check mark is read on the UI thread.
+            If CBool(Me.Invoke(New Func(Of Integer, Boolean)(Function(row) LstServices.Items.Item(row).Checked), CInt(i))) Then
                 FixStatus(i)
             End If
         Next
 
         For k As Byte = 17 To 30
-            If LstServices.Items.Item(CInt(k)).Checked Then
+            If CBool(Me.Invoke(New Func(Of Integer, Boolean)(Function(row) LstServices.Items.Item(row).Checked), CInt(k))) Then
                 FixStartup(k)
             End If
         Next
@@ -312,11 +312,11 @@ Public Class FrmDiagnostics
             Try
                 Sourcing.StartupType = "Automatic"
                 Sourcing.Start()
-                ' Waits at most two seconds. Anything thrown by the change, the start or the wait
-                ' is caught and ignored.
+                ' Waits at most two seconds. When the change, the start or the wait throws, the
+                ' row stays as it is unless the start type was changed.
                 Sourcing.WaitForStatus(ServiceControllerStatus.Running, TimeSpan.FromSeconds(2))
             Catch ex As Exception
-
+                If AppDirectories.GetServiceStartType(ServiceName) <> ServiceStartMode.Automatic Then Exit Sub
             End Try
 
         ElseIf LstServices.Items.Item(CInt(i)).SubItems.Item(1).Text = "Non Ottimizzato" Then
@@ -326,18 +326,20 @@ Public Class FrmDiagnostics
                 Sourcing.Stop()
                 Sourcing.WaitForStatus(ServiceControllerStatus.Stopped, TimeSpan.FromSeconds(2))
             Catch ex As Exception
-
+                If AppDirectories.GetServiceStartType(ServiceName) <> ServiceStartMode.Disabled Then Exit Sub
             End Try
 
         End If
 
-        ' The row is marked optimized and unchecked whatever the outcome above, because caught
-        ' errors are not reported.
-        LstServices.Items.Item(CInt(i)).BackColor = Color.White
-        LstServices.Items.Item(CInt(i)).SubItems.Item(1).Text = "Ottimizzato"
-        LstServices.Items.Item(CInt(i)).SubItems.Item(1).ForeColor = Color.ForestGreen
-        LstServices.Items.Item(CInt(i)).SubItems.Item(1).BackColor = BackColor1
-        LstServices.Items.Item(CInt(i)).Checked = False
+        ' The row is marked optimized and unchecked, on the UI thread, once the start type that
+        ' the analysis checks is the one set above.
+        Me.Invoke(New MethodInvoker(Sub()
+            LstServices.Items.Item(CInt(i)).BackColor = Color.White
+            LstServices.Items.Item(CInt(i)).SubItems.Item(1).Text = "Ottimizzato"
+            LstServices.Items.Item(CInt(i)).SubItems.Item(1).ForeColor = Color.ForestGreen
+            LstServices.Items.Item(CInt(i)).SubItems.Item(1).BackColor = BackColor1
+            LstServices.Items.Item(CInt(i)).Checked = False
+        End Sub))
         Sourcing.Close()
     End Sub
 
@@ -353,7 +355,7 @@ Public Class FrmDiagnostics
                 Sourcing.Start()
                 Sourcing.WaitForStatus(ServiceControllerStatus.Running, TimeSpan.FromSeconds(2))
             Catch ex As Exception
-
+                If AppDirectories.GetServiceStartType(ServiceName) <> ServiceStartMode.Manual Then Exit Sub
             End Try
 
         ElseIf LstServices.Items.Item(CInt(i)).SubItems.Item(1).Text = ResourceStrings.GetResourceString(-182627372) Then
@@ -362,16 +364,18 @@ Public Class FrmDiagnostics
             Try
                 Sourcing.StartupType = "Disabled"
             Catch ex As Exception
-
+                Exit Sub
             End Try
 
         End If
 
-        LstServices.Items.Item(CInt(i)).BackColor = Color.White
-        LstServices.Items.Item(CInt(i)).SubItems.Item(1).Text = "Ottimizzato"
-        LstServices.Items.Item(CInt(i)).SubItems.Item(1).ForeColor = Color.ForestGreen
-        LstServices.Items.Item(CInt(i)).SubItems.Item(1).BackColor = BackColor1
-        LstServices.Items.Item(CInt(i)).Checked = False
+        Me.Invoke(New MethodInvoker(Sub()
+            LstServices.Items.Item(CInt(i)).BackColor = Color.White
+            LstServices.Items.Item(CInt(i)).SubItems.Item(1).Text = "Ottimizzato"
+            LstServices.Items.Item(CInt(i)).SubItems.Item(1).ForeColor = Color.ForestGreen
+            LstServices.Items.Item(CInt(i)).SubItems.Item(1).BackColor = BackColor1
+            LstServices.Items.Item(CInt(i)).Checked = False
+        End Sub))
         Sourcing.Close()
     End Sub
 

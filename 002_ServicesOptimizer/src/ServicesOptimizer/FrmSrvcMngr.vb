@@ -21,10 +21,15 @@ Public Class FrmSrvcMngr
     Private SrvcPath As String
     Private ListedSrvc As ServiceControllerEx.ServiceControllerEx()
     ''' <summary>
-    ''' One ServiceControllerEx instance is shared by the UI handlers and the worker threads. Every
-    ''' user sets ServiceName right before its calls and calls Close when finished.
+    ''' One ServiceControllerEx instance is shared by the UI handlers; each worker thread has its
+    ''' own. Every user sets ServiceName right before its calls and calls Close when finished.
     ''' </summary>
     Dim Service As ServiceControllerEx.ServiceControllerEx = New ServiceControllerEx.ServiceControllerEx()
+    ''' <summary>
+    ''' The worker threads change the rows and buttons on the UI thread through its context, which
+    ''' is still there when the dialog has been closed in the meantime.
+    ''' </summary>
+    Private ReadOnly UiThread As SynchronizationContext = SynchronizationContext.Current
     ''' <summary>
     ''' The colour for Automatic rows is used by ShowHighlight, SrvcAtmtc and LoadSrvc. Changing it
     ''' here changes it in all three.
@@ -612,7 +617,7 @@ Public Class FrmSrvcMngr
     'Thrd - Start Service
     '-------------------------------------------------------------------
     Private Sub StartThrd()
-        Control.CheckForIllegalCrossThreadCalls = False
+        Dim Service As New ServiceControllerEx.ServiceControllerEx()
         ' The row index is copied once at entry. If the user selects another row while the service
         ' changes state, the status update still goes to the row that was acted on.
         Dim i As Integer = LastSelect
@@ -629,29 +634,31 @@ Public Class FrmSrvcMngr
             ' If the request or the wait fails, the Catch still writes whatever status the service
             ' reports at that moment into the row.
             Service.WaitForStatus(ServiceProcess.ServiceControllerStatus.Running, TimeSpan.FromMilliseconds(2000))
-            Me.ServicesList.Items(i).SubItems(2).Text = Service.Status.ToString
-            ' Button and menu states are only refreshed if the user is still on the same row.
-            ' Otherwise they would show the wrong service's state.
-            If LastSelect = i Then
-                If Service.Status = ServiceProcess.ServiceControllerStatus.Running OrElse Service.Status = _
-                ServiceProcess.ServiceControllerStatus.StartPending Then
-                    StopButton.Enabled = ButtonEnabled.True
-                    StartButton.Enabled = ButtonEnabled.False
-                    StartMenuItem.Enabled = False
-                    StopMenuItem.Enabled = True
-                    ResumeMenuItem.Enabled = False
-                    RestartMenuItem.Enabled = True
-                    If Service.CanPauseAndContinue = True Then
-                        PauseButton.Enabled = ButtonEnabled.True
-                        PauseMenuItem.Enabled = True
-                    Else
-                        PauseButton.Enabled = ButtonEnabled.False
-                        PauseMenuItem.Enabled = False
+            UiThread.Send(Sub(state)
+                Me.ServicesList.Items(i).SubItems(2).Text = Service.Status.ToString
+                ' Button and menu states are only refreshed if the user is still on the same row.
+                ' Otherwise they would show the wrong service's state.
+                If LastSelect = i Then
+                    If Service.Status = ServiceProcess.ServiceControllerStatus.Running OrElse Service.Status = _
+                    ServiceProcess.ServiceControllerStatus.StartPending Then
+                        StopButton.Enabled = ButtonEnabled.True
+                        StartButton.Enabled = ButtonEnabled.False
+                        StartMenuItem.Enabled = False
+                        StopMenuItem.Enabled = True
+                        ResumeMenuItem.Enabled = False
+                        RestartMenuItem.Enabled = True
+                        If Service.CanPauseAndContinue = True Then
+                            PauseButton.Enabled = ButtonEnabled.True
+                            PauseMenuItem.Enabled = True
+                        Else
+                            PauseButton.Enabled = ButtonEnabled.False
+                            PauseMenuItem.Enabled = False
+                        End If
                     End If
                 End If
-            End If
+            End Sub, Nothing)
         Catch ex As Exception
-            Me.ServicesList.Items(i).SubItems(2).Text = Service.Status.ToString
+            UiThread.Send(Sub(state) Me.ServicesList.Items(i).SubItems(2).Text = Service.Status.ToString, Nothing)
         End Try
         Service.Close()
     End Sub
@@ -659,28 +666,30 @@ Public Class FrmSrvcMngr
     'Thrd - Stop Service
     '-------------------------------------------------------------------
     Private Sub StopThrd()
-        Control.CheckForIllegalCrossThreadCalls = False
+        Dim Service As New ServiceControllerEx.ServiceControllerEx()
         Dim i As Integer = LastSelect
         Try
             Service.ServiceName = Me.ServicesList.Items(i).SubItems(1).Text
             Service.Stop()
             Service.WaitForStatus(ServiceProcess.ServiceControllerStatus.Stopped, TimeSpan.FromMilliseconds(2000))
-            Me.ServicesList.Items(i).SubItems(2).Text = Service.Status.ToString
-            If LastSelect = i Then
-                If Service.Status = ServiceProcess.ServiceControllerStatus.Stopped OrElse Service.Status = _
-                ServiceProcess.ServiceControllerStatus.StopPending Then
-                    StopButton.Enabled = ButtonEnabled.False
-                    StartButton.Enabled = ButtonEnabled.True
-                    PauseButton.Enabled = ButtonEnabled.False
-                    StartMenuItem.Enabled = True
-                    StopMenuItem.Enabled = False
-                    ResumeMenuItem.Enabled = False
-                    RestartMenuItem.Enabled = False
-                    PauseMenuItem.Enabled = False
+            UiThread.Send(Sub(state)
+                Me.ServicesList.Items(i).SubItems(2).Text = Service.Status.ToString
+                If LastSelect = i Then
+                    If Service.Status = ServiceProcess.ServiceControllerStatus.Stopped OrElse Service.Status = _
+                    ServiceProcess.ServiceControllerStatus.StopPending Then
+                        StopButton.Enabled = ButtonEnabled.False
+                        StartButton.Enabled = ButtonEnabled.True
+                        PauseButton.Enabled = ButtonEnabled.False
+                        StartMenuItem.Enabled = True
+                        StopMenuItem.Enabled = False
+                        ResumeMenuItem.Enabled = False
+                        RestartMenuItem.Enabled = False
+                        PauseMenuItem.Enabled = False
+                    End If
                 End If
-            End If
+            End Sub, Nothing)
         Catch ex As Exception
-            Me.ServicesList.Items(i).SubItems(2).Text = Service.Status.ToString
+            UiThread.Send(Sub(state) Me.ServicesList.Items(i).SubItems(2).Text = Service.Status.ToString, Nothing)
         End Try
         Service.Close()
     End Sub
@@ -688,28 +697,30 @@ Public Class FrmSrvcMngr
     'Thrd - Pause Service
     '-------------------------------------------------------------------
     Private Sub PauseSrvc()
-        Control.CheckForIllegalCrossThreadCalls = False
+        Dim Service As New ServiceControllerEx.ServiceControllerEx()
         Dim i As Integer = LastSelect
         Try
             Service.ServiceName = Me.ServicesList.Items(i).SubItems(1).Text
             Service.Pause()
             Service.WaitForStatus(ServiceProcess.ServiceControllerStatus.Paused, TimeSpan.FromMilliseconds(2000))
-            Me.ServicesList.Items(i).SubItems(2).Text = Service.Status.ToString
-            If LastSelect = i Then
-                If Service.Status = ServiceProcess.ServiceControllerStatus.Paused OrElse Service.Status = _
-                ServiceProcess.ServiceControllerStatus.PausePending Then
-                    StopButton.Enabled = ButtonEnabled.False
-                    StartButton.Enabled = ButtonEnabled.True
-                    PauseButton.Enabled = ButtonEnabled.False
-                    StartMenuItem.Enabled = False
-                    StopMenuItem.Enabled = False
-                    ResumeMenuItem.Enabled = True
-                    RestartMenuItem.Enabled = False
-                    PauseMenuItem.Enabled = False
+            UiThread.Send(Sub(state)
+                Me.ServicesList.Items(i).SubItems(2).Text = Service.Status.ToString
+                If LastSelect = i Then
+                    If Service.Status = ServiceProcess.ServiceControllerStatus.Paused OrElse Service.Status = _
+                    ServiceProcess.ServiceControllerStatus.PausePending Then
+                        StopButton.Enabled = ButtonEnabled.False
+                        StartButton.Enabled = ButtonEnabled.True
+                        PauseButton.Enabled = ButtonEnabled.False
+                        StartMenuItem.Enabled = False
+                        StopMenuItem.Enabled = False
+                        ResumeMenuItem.Enabled = True
+                        RestartMenuItem.Enabled = False
+                        PauseMenuItem.Enabled = False
+                    End If
                 End If
-            End If
+            End Sub, Nothing)
         Catch ex As Exception
-            Me.ServicesList.Items(i).SubItems(2).Text = Service.Status.ToString
+            UiThread.Send(Sub(state) Me.ServicesList.Items(i).SubItems(2).Text = Service.Status.ToString, Nothing)
         End Try
         Service.Close()
     End Sub
@@ -717,7 +728,7 @@ Public Class FrmSrvcMngr
     'Restart Services
     '-------------------------------------------------
     Private Sub Restart()
-        Control.CheckForIllegalCrossThreadCalls = False
+        Dim Service As New ServiceControllerEx.ServiceControllerEx()
         Dim i As Integer = LastSelect
         Try
             Service.ServiceName = Me.ServicesList.Items(i).SubItems(1).Text
@@ -728,27 +739,29 @@ Public Class FrmSrvcMngr
             System.Threading.Thread.Sleep(2000)
             Service.Start()
             Service.WaitForStatus(ServiceProcess.ServiceControllerStatus.Running, TimeSpan.FromMilliseconds(2000))
-            Me.ServicesList.Items(i).SubItems(2).Text = Service.Status.ToString
-            If LastSelect = i Then
-                If Service.Status = ServiceProcess.ServiceControllerStatus.Running OrElse Service.Status = _
-                ServiceProcess.ServiceControllerStatus.StartPending Then
-                    StopButton.Enabled = ButtonEnabled.True
-                    StartButton.Enabled = ButtonEnabled.False
-                    StartMenuItem.Enabled = False
-                    StopMenuItem.Enabled = True
-                    ResumeMenuItem.Enabled = False
-                    RestartMenuItem.Enabled = True
-                    If Service.CanPauseAndContinue = True Then
-                        PauseButton.Enabled = ButtonEnabled.True
-                        PauseMenuItem.Enabled = True
-                    Else
-                        PauseButton.Enabled = ButtonEnabled.False
-                        PauseMenuItem.Enabled = False
+            UiThread.Send(Sub(state)
+                Me.ServicesList.Items(i).SubItems(2).Text = Service.Status.ToString
+                If LastSelect = i Then
+                    If Service.Status = ServiceProcess.ServiceControllerStatus.Running OrElse Service.Status = _
+                    ServiceProcess.ServiceControllerStatus.StartPending Then
+                        StopButton.Enabled = ButtonEnabled.True
+                        StartButton.Enabled = ButtonEnabled.False
+                        StartMenuItem.Enabled = False
+                        StopMenuItem.Enabled = True
+                        ResumeMenuItem.Enabled = False
+                        RestartMenuItem.Enabled = True
+                        If Service.CanPauseAndContinue = True Then
+                            PauseButton.Enabled = ButtonEnabled.True
+                            PauseMenuItem.Enabled = True
+                        Else
+                            PauseButton.Enabled = ButtonEnabled.False
+                            PauseMenuItem.Enabled = False
+                        End If
                     End If
                 End If
-            End If
+            End Sub, Nothing)
         Catch ex As Exception
-            Me.ServicesList.Items(i).SubItems(2).Text = Service.Status.ToString
+            UiThread.Send(Sub(state) Me.ServicesList.Items(i).SubItems(2).Text = Service.Status.ToString, Nothing)
         End Try
         Service.Close()
     End Sub
