@@ -274,14 +274,14 @@ Public Class ServicesManagerTests
             CheckEqual("Non Trovato|Ottimizzato|Ottimizzabile+|-182627372+", String.Join("|", {status(1), status(17), status(28), status(25)}), "Spooler (taken out), BITS, UmRdpService, WlanSvc")
             CheckEqual("Ottimizza", diagnostics.BtnDiagnose.Text, "optimise offered")
             ' A service removed before the optimisation can't be changed: its row stays flagged.
-            RunSc("delete HomeGroupListener")
+            TakeOut({"HomeGroupListener"})
             diagnostics.BtnDiagnose.PerformClick()
             Check(WaitFor(Function() Not diagnostics.BWFix.IsBusy), "optimised")
             CheckEqual("4,3,4", StartType("BITS") & "," & StartType("UmRdpService") & "," & StartType("WlanSvc"), "start types after the optimisation")
             CheckEqual("Ottimizzato|Ottimizzato|-182627372+", status(28) & "|" & status(25) & "|" & status(30), "rows optimised, the removed one's flagged")
         Finally
             restore()
-            RunSc("delete HomeGroupListener")
+            TakeOut({"HomeGroupListener"})
             SetService("BITS", "Manual", False)
             SetService("WlanSvc", "Manual", False)
             SetService("UmRdpService", "Manual", False)
