@@ -23,6 +23,7 @@ Public Class FrmCSnapshot
     End Sub
 
     Private Sub FrmCSnapshot_HelpButtonClicked(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles MyBase.HelpButtonClicked
+        e.Cancel = True ' the help is shown here; no context-help pointer
         If File.Exists(Application.StartupPath + "\Rescue Center.chm") Then
             Help.ShowHelp(Me, Application.StartupPath + "\Rescue Center.chm",
                           HelpNavigator.Topic, "CreateSS.htm")

@@ -115,10 +115,12 @@ Module AppDirectories
 
     ''' <summary>
     ''' Applies a profile in CsvCreator's layout: digit 0, 1 or 2 makes the service Disabled,
-    ''' Manual or Automatic. Services that are not installed are skipped.
+    ''' Manual or Automatic. Services that are not installed are skipped; when an installed one
+    ''' can't be changed, the others are still applied and its error is thrown at the end.
     ''' </summary>
     Friend Sub DB_SetProfile(ByVal file As String)
         Dim entries() As String = IO.File.ReadAllText(file, System.Text.Encoding.Default).Split("!"c)
+        Dim failure As Exception = Nothing
         For X As Integer = 3 To entries.Length - 1
             Dim entry As String = entries(X).Trim()
             If entry.Length > 1 AndAlso "012".Contains(entry.Substring(entry.Length - 1)) Then
@@ -126,10 +128,12 @@ Module AppDirectories
                     svcEx.ServiceName = entry.Substring(0, entry.Length - 1)
                     svcEx.StartupType = {"Disabled", "Manual", "Automatic"}(CInt(entry.Substring(entry.Length - 1)))
                 Catch ex As Exception
+                    If GetProfileType(entry.Substring(0, entry.Length - 1)) <> 0 Then failure = ex
                 End Try
                 svcEx.Close()
             End If
         Next
+        If failure IsNot Nothing Then Throw failure
     End Sub
 
 End Module

@@ -46,10 +46,10 @@ Friend NotInheritable Class ListViewItemComparer
                     ' text.
                     Return DateTime.Compare(CType(ItemText1, Date), CType(ItemText2, Date))
                 ElseIf IsNumeric(ItemText1) AndAlso IsNumeric(ItemText2) Then
-                    ' CType rounds decimals to the nearest even integer, so "2.5" becomes 2.
-                    ' Values outside the Integer range throw OverflowException.
-                    Dim firstNUM As Integer = CType(ItemText1, Integer)
-                    Return (firstNUM.CompareTo(CType(ItemText2, Integer)))
+                    ' Compared as Double, so fractions such as "1.2" and large values keep their
+                    ' order.
+                    Dim firstNUM As Double = CType(ItemText1, Double)
+                    Return (firstNUM.CompareTo(CType(ItemText2, Double)))
                 Else
                     ' Culture-sensitive and case-sensitive.
                     Return String.Compare(ItemText1, ItemText2)
@@ -61,8 +61,8 @@ Friend NotInheritable Class ListViewItemComparer
                 If IsDate(ItemText1) AndAlso IsDate(ItemText2) Then
                     Return DateTime.Compare(CType(ItemText2, Date), CType(ItemText1, Date))
                 ElseIf IsNumeric(ItemText1) AndAlso IsNumeric(ItemText2) Then
-                    Dim secondNUM As Integer = CType(ItemText2, Integer)
-                    Return (secondNUM.CompareTo(CType(ItemText1, Integer)))
+                    Dim secondNUM As Double = CType(ItemText2, Double)
+                    Return (secondNUM.CompareTo(CType(ItemText1, Double)))
                 Else
                     Return String.Compare(ItemText2, ItemText1)
                 End If

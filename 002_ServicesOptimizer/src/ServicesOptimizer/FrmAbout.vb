@@ -21,6 +21,7 @@ Public Class FrmAbout
 	End Sub
 
 	Private Sub FrmAbout_HelpButtonClicked(sender As Object, e As CancelEventArgs) Handles Me.HelpButtonClicked
+		e.Cancel = True ' the help is shown here; no context-help pointer
 		If IO.File.Exists(Application.StartupPath + ResourceStrings.GetResourceString(-182629506)) Then
 			Help.ShowHelp(Me, Application.StartupPath + ResourceStrings.GetResourceString(-182629506), HelpNavigator.Topic, ResourceStrings.GetResourceString(-182629234))
 		Else

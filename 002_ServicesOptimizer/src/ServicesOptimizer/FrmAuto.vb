@@ -9,7 +9,7 @@ Public Class FrmAuto
     Protected Overrides ReadOnly Property CreateParams() As CreateParams
         Get
             Dim cp As CreateParams = MyBase.CreateParams
-            cp.ExStyle = &H2000000 ' WS_EX_COMPOSITED
+            cp.ExStyle = cp.ExStyle Or &H2000000 ' WS_EX_COMPOSITED
             Return cp
         End Get
     End Property
@@ -34,8 +34,8 @@ Public Class FrmAuto
                 End If
             End If
             'Start logging system changes
-            If SettingsAccess.GetSettings().ExportDetails Then
-                EnableLog = True
+            EnableLog = SettingsAccess.GetSettings().ExportDetails
+            If EnableLog Then
                 ' Clearing keeps entries from an earlier run on this form out of the new log.
                 LogBuilder.Clear()
                 LogBuilder.AppendLine(ResourceStrings.GetResourceString(-182632199))
@@ -152,6 +152,8 @@ Public Class FrmAuto
             ' lines are added only when logging is on.
             AppDirectories.ReportText = LogBuilder.ToString
             My.Forms.FrmProgress.ServiceReportLink.Visible = True
+        Else
+            My.Forms.FrmProgress.ServiceReportLink.Visible = False
         End If
         'Enable close button in progress indicator
         My.Forms.FrmProgress.OkButton.Enabled = True

@@ -27,6 +27,7 @@ Public Class FrmCProfile
     End Sub
 
     Private Sub helpRequestedButton(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.HelpButtonClicked
+        e.Cancel = True ' the help is shown here; no context-help pointer
         If IO.File.Exists(Application.StartupPath & ResourceStrings.GetResourceString(-182629506)) Then
             Help.ShowHelp(Me, Application.StartupPath & ResourceStrings.GetResourceString(-182629506), HelpNavigator.Topic, ResourceStrings.GetResourceString(-182626081))
         Else

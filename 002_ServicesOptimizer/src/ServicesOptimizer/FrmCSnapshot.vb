@@ -64,6 +64,7 @@ Public Class FrmCSnapshot
     Private Sub FrmCSnapshot_HelpRequested(ByVal sender As Object, _
                                            ByVal hlpevent As System.ComponentModel.CancelEventArgs) _
                                        Handles MyBase.HelpButtonClicked
+        hlpevent.Cancel = True ' the help is shown here; no context-help pointer
 
         ' // Check if the Window's Help File Exists.
 

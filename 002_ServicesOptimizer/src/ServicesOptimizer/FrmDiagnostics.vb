@@ -34,6 +34,7 @@ Public Class FrmDiagnostics
     End Sub
 
     Private Sub FrmDiagnostics_HelpButtonClicked(ByVal sender As Object, ByVal e As CancelEventArgs) Handles Me.HelpButtonClicked
+        e.Cancel = True ' the help is shown here; no context-help pointer
         If File.Exists(Application.StartupPath & "\HelpFile.chm") Then
             Help.ShowHelp(Me, Application.StartupPath & "\HelpFile.chm", HelpNavigator.Topic, "/doc/optimization.htm")
         Else

@@ -23,7 +23,7 @@ Public Class FrmManual
             Dim cp As CreateParams = MyBase.CreateParams
             ' Sets WS_EX_COMPOSITED so the form and its child controls are painted
             ' double-buffered. This cuts flicker when the tab pages and list views redraw.
-            cp.ExStyle = &H2000000
+            cp.ExStyle = cp.ExStyle Or &H2000000
             Return cp
         End Get
     End Property
@@ -105,8 +105,8 @@ Public Class FrmManual
                 End If
             End If
 
-            If SettingsAccess.GetSettings().ExportDetails Then
-                Me.ExportDetails = True
+            Me.ExportDetails = SettingsAccess.GetSettings().ExportDetails
+            If Me.ExportDetails Then
                 ' ExportText is reused across runs, so it is cleared before the new header is
                 ' written. AutoTuneCombo then appends one line per applied service.
                 Me.ExportText.Clear()
@@ -443,7 +443,7 @@ Public Class FrmManual
             CboCntrl.SelectedIndex = 2
         Else
             CboCntrl.Enabled = False
-            CboCntrl.Items.Add("No Available")
+            If CboCntrl.Items.Count < 4 Then CboCntrl.Items.Add("No Available")
             CboCntrl.SelectedIndex = 3
         End If
     End Sub
@@ -502,6 +502,8 @@ Public Class FrmManual
         My.Forms.FrmProgress.Text = "Оптимизация Завершена"
         My.Forms.FrmProgress.IconPicture.Image = Resources2.dil
         My.Forms.FrmProgress.ProgressLabel.Text = "Вы можете изменить состояние служб в любое время"
+        ' A service that could not be set to Manual ends the run; the dialog says so.
+        If e.Error IsNot Nothing Then My.Forms.FrmProgress.ProgressLabel.Text = "Не удалось изменить службу: " & e.Error.Message
         My.Forms.FrmProgress.ProgressBar.Value = 100
         If Me.ExportDetails = True Then
             Me.ExportText.AppendLine(vbCrLf)
@@ -509,6 +511,8 @@ Public Class FrmManual
             Me.ExportText.AppendLine("*** http://www.software-author.example/servicesoptimizer for support")
             AppDirectories.ReportText = Me.ExportText.ToString()
             My.Forms.FrmProgress.ServiceReportLink.Visible = True
+        Else
+            My.Forms.FrmProgress.ServiceReportLink.Visible = False
         End If
         My.Forms.FrmProgress.OkButton.Enabled = True
         ' Re-selecting item 0 of the current list refreshes the info box, so it shows the status

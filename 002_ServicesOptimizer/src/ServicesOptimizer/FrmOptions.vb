@@ -2,6 +2,7 @@ Namespace ServicesOptimizer
 Public Class FrmOptions
 
     Private Sub FrmOptions_HelpButtonClicked(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.HelpButtonClicked
+        e.Cancel = True ' the help is shown here; no context-help pointer
 
         'Open help file and go to the corresponding page or show a popup warning message if help file is missing
         If IO.File.Exists(Application.StartupPath & "\Help.chm") Then

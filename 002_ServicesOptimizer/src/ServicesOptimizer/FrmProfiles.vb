@@ -36,6 +36,7 @@ Partial Public Class FrmProfiles
     End Sub
 
     Private Sub FrmProfiles_HelpButtonClicked(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.HelpButtonClicked
+        e.Cancel = True ' the help is shown here; no context-help pointer
         If IO.File.Exists(Application.StartupPath & "\ServicesOptimizer.chm") Then
             Help.ShowHelp(Me, Application.StartupPath & "\ServicesOptimizer.chm", HelpNavigator.Topic, "Profiles.htm")
         Else
@@ -167,7 +168,7 @@ Partial Public Class FrmProfiles
                 ProfileInfo = ProfileText.Split(CChar("!"))
                 SReader.Close()
                 If CDbl(ProfileInfo(0).Trim) >= 1.2 Then
-                    FrmProgress.ProgressLabel.Text = "Ready to apply {Profile}."
+                    FrmProgress.ProgressLabel.Text = "Ready to apply " & Path.GetFileNameWithoutExtension(ProFile) & "."
                     ' The worker is started before ShowDialog because ShowDialog blocks.
                     ' RunWorkerCompleted then updates FrmProgress while it is open.
                     ProfileWorker.RunWorkerAsync()
@@ -372,9 +373,14 @@ Partial Public Class FrmProfiles
     End Sub
 
     Private Sub ProfileWorker_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles ProfileWorker.RunWorkerCompleted
-        FrmProgress.Text = "Operation completed"
-        FrmProgress.IconPicture.Image = Resources2.TrkApply
-        FrmProgress.ProgressLabel.Text = "Operation completed. The profile has been applied."
+        If e.Error IsNot Nothing Then
+            FrmProgress.Text = "Operation failed"
+            FrmProgress.ProgressLabel.Text = "Unable to apply the profile." & vbCrLf & e.Error.Message
+        Else
+            FrmProgress.Text = "Operation completed"
+            FrmProgress.IconPicture.Image = Resources2.TrkApply
+            FrmProgress.ProgressLabel.Text = "Operation completed. The profile has been applied."
+        End If
         ' The bar is set to full and Cancel is re-enabled so the user can close the dialog.
         FrmProgress.ProgressBar.Value = 100
         FrmProgress.OkButton.Enabled = True

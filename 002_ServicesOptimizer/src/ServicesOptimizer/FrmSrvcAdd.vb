@@ -34,6 +34,7 @@ Public Class FrmSrvcAdd
     End Sub
 
     Private Sub FrmSrvcAdd_HelpButtonClicked(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.HelpButtonClicked
+        e.Cancel = True ' the help is shown here; no context-help pointer
 
         If IO.File.Exists(Application.StartupPath & FileIO.Help) Then
 

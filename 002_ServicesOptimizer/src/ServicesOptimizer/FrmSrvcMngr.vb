@@ -108,6 +108,7 @@ Public Class FrmSrvcMngr
     '-------------------------------------------------------------------
     Private Sub ShowHelp(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) _
     Handles Me.HelpButtonClicked
+        e.Cancel = True ' the help is shown here; no context-help pointer
         If System.IO.File.Exists(Application.StartupPath & ResourceStrings.GetResourceString(-182629506)) Then
             Help.ShowHelp(Me, Application.StartupPath & ResourceStrings.GetResourceString(-182629506), HelpNavigator.Topic, ResourceStrings.GetResourceString(-182636897))
         Else

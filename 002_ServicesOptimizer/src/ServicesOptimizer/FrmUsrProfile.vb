@@ -191,6 +191,7 @@ Public Class FrmUsrProfile
     ''' <param name="e"></param>
     ''' <remarks></remarks>
     Private Sub HelpButtonOfForm(ByVal Sender As Object, ByVal e As CancelEventArgs) Handles Me.HelpButtonClicked
+        e.Cancel = True ' the help is shown here; no context-help pointer
         ' The help button checks for the file and shows a message when it is missing. F1 calls
         ' ShowHelp without this check.
         If IO.File.Exists(Application.StartupPath & "\Tool.chm") Then
