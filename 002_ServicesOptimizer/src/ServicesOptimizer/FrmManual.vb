@@ -502,7 +502,7 @@ Public Class FrmManual
         My.Forms.FrmProgress.Text = "Оптимизация Завершена"
         My.Forms.FrmProgress.IconPicture.Image = Resources2.dil
         My.Forms.FrmProgress.ProgressLabel.Text = "Вы можете изменить состояние служб в любое время"
-        ' A service that could not be set to Manual ends the run; the dialog says so.
+        ' An error, such as a service that can't be set to Manual, ends the run; the dialog says so.
         If e.Error IsNot Nothing Then My.Forms.FrmProgress.ProgressLabel.Text = "Не удалось изменить службу: " & e.Error.Message
         My.Forms.FrmProgress.ProgressBar.Value = 100
         If Me.ExportDetails = True Then
