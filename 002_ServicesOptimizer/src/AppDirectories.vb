@@ -128,7 +128,7 @@ Module AppDirectories
                     svcEx.ServiceName = entry.Substring(0, entry.Length - 1)
                     svcEx.StartupType = {"Disabled", "Manual", "Automatic"}(CInt(entry.Substring(entry.Length - 1)))
                 Catch ex As Exception
-                    If GetProfileType(entry.Substring(0, entry.Length - 1)) <> 0 Then failure = ex
+                    If GetProfileType(svcEx.ServiceName) <> 0 Then failure = ex
                 End Try
                 svcEx.Close()
             End If
