@@ -5,7 +5,7 @@ Public Class FrmMain
     Dim intThisVersion As Integer
     Dim strDescription As String
 
-    Private Sub Me_Initialized(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+    Private Sub FrmMain_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         Me.Visible = False
         CheckUpdates()
     End Sub
@@ -49,7 +49,7 @@ Public Class FrmMain
         End If
 
         'Checks if the registry key is set 
-        If RegAct("HKLM:\", "software\Microsoft\Windows\CurrentVersion\Run") = False Then
+        If RegKeyExists("HKLM:\", "software\Microsoft\Windows\CurrentVersion\Run") = False Then
             'if not set then close this app 
             End
         End If
@@ -81,7 +81,6 @@ Public Class FrmMain
             readStream.Close()
 
             strBuffer = strStream.Split("!")
-            UBound(strBuffer, 1)
 
             'put infos in vars 
             strDescription = strBuffer(0).Trim
@@ -109,12 +108,12 @@ Public Class FrmMain
     ''' True only for "HKLM:\" when the subkey exists. It is only read, so a user without
     ''' administrator rights passes too.
     ''' </summary>
-    Private Function RegAct(ByVal root As String, ByVal subKey As String) As Object
+    Private Function RegKeyExists(ByVal root As String, ByVal subKey As String) As Boolean
         Select Case root
             Case "HKLM:\"
-                Dim keyAct As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey(subKey, False)
-                If keyAct IsNot Nothing Then
-                    keyAct.Close()
+                Dim key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey(subKey, False)
+                If key IsNot Nothing Then
+                    key.Close()
                     Return True
                 End If
             Case Else
