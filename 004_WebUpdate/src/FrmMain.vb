@@ -139,7 +139,7 @@ Public Class FrmMain
         PicAnim2.Visible = False
         PicAnim3.Visible = False
         PicAnim4.Visible = False
-        i = 0
+        animFrame = 0
         IsAnimStopped = False
         TmrAnim.Enabled = True
 
@@ -247,12 +247,12 @@ Public Class FrmMain
                     System.Diagnostics.Process.Start(packageDestPath & "\myApplication.exe")
                     Me.Invoke(New InvokeDelegate(AddressOf Close))
                 Else
-                    Dim MB As DialogResult = MessageBox.Show("Latest package successfully downloaded." &
+                    Dim answer As DialogResult = MessageBox.Show("Latest package successfully downloaded." &
                         ControlChars.NewLine & "Do you want to install the latest version?", My.Application.Info.Description,
                                                MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1, 0, False)
 
                     'install the latest version.
-                    If MB = Windows.Forms.DialogResult.Yes Then
+                    If answer = Windows.Forms.DialogResult.Yes Then
                         System.Diagnostics.Process.Start(packageDestPath & "\myApplication.exe")
                         Me.Invoke(New InvokeDelegate(AddressOf Close))
 
@@ -296,7 +296,7 @@ Public Class FrmMain
         Dim objFStream As New System.IO.FileStream(FilePathName, IO.FileMode.Create)
 
         ' Track total bytes to estimate download speed.
-        Dim downLoader As New Stopwatch
+        Dim speedWatch As New Stopwatch
         Dim bytesPerSecond As Double
         bytesPerSecond = -1
 
@@ -305,7 +305,7 @@ Public Class FrmMain
         Try
             Do Until Me.BWDownload.CancellationPending
                 ' Initialize stopwatch to begin sampling download speed.
-                downLoader.Start()
+                speedWatch.Start()
 
                 ReDim buffer(4095)
                 bytesRead = objWResponse.GetResponseStream().Read(buffer, 0, 4096)
@@ -322,12 +322,12 @@ Public Class FrmMain
                     Exit Do
                 Else
                     objFStream.Write(buffer, 0, bytesRead)
-                    downLoader.Stop()
+                    speedWatch.Stop()
                     n += 1
                     If n >= 5 Then
                         ' Calculate the bytes per second.
-                        bytesPerSecond = 20480 / (downLoader.ElapsedMilliseconds / 1000)
-                        downLoader.Reset()
+                        bytesPerSecond = 20480 / (speedWatch.ElapsedMilliseconds / 1000)
+                        speedWatch.Reset()
                         n = 0
                     End If
                 End If
@@ -374,34 +374,34 @@ Public Class FrmMain
     End Sub
 
     ' Animation timer
-    Private i As Byte
+    Private animFrame As Byte
 
     Private Sub TmrAnim_Tick(ByVal sender As Object, ByVal e As EventArgs) _
                              Handles TmrAnim.Tick
-        If i = 0 Then
+        If animFrame = 0 Then
             PicAnim1.Visible = False
             PicAnim2.Visible = False
             PicAnim3.Visible = False
             PicAnim4.Visible = True
-            i = 1
-        ElseIf i = 1 Then
+            animFrame = 1
+        ElseIf animFrame = 1 Then
             PicAnim1.Visible = False
             PicAnim2.Visible = False
             PicAnim3.Visible = True
             PicAnim4.Visible = True
-            i = 2
-        ElseIf i = 2 Then
+            animFrame = 2
+        ElseIf animFrame = 2 Then
             PicAnim1.Visible = False
             PicAnim2.Visible = True
             PicAnim3.Visible = True
             PicAnim4.Visible = True
-            i = 3
-        ElseIf i = 3 Then
+            animFrame = 3
+        ElseIf animFrame = 3 Then
             PicAnim1.Visible = True
             PicAnim2.Visible = True
             PicAnim3.Visible = True
             PicAnim4.Visible = True
-            i = 4
+            animFrame = 4
             If IsAnimStopped Then _
                 TmrAnim.Stop()
         Else
@@ -409,7 +409,7 @@ Public Class FrmMain
             PicAnim2.Visible = False
             PicAnim3.Visible = False
             PicAnim4.Visible = False
-            i = 0
+            animFrame = 0
         End If
     End Sub
 
