@@ -49,9 +49,9 @@ Public Class RescueCenterTests
         Dim caption As String = Nothing
         OnDialog = Sub(f)
                        Dim dlg As FrmApply = TryCast(f, FrmApply)
-                       If dlg IsNot Nothing AndAlso dlg.BtnApply.Enabled Then
-                           caption = dlg.BtnEdit0.Text
-                           dlg.BtnApply.PerformClick()
+                       If dlg IsNot Nothing AndAlso dlg.BtnOK.Enabled Then
+                           caption = dlg.LblStatus.Text
+                           dlg.BtnOK.PerformClick()
                        End If
                    End Sub
         Return Function() caption

@@ -23,9 +23,9 @@ Partial Class FrmApply
   <System.Diagnostics.DebuggerStepThrough()> _
   Private Sub InitializeComponent()
     Me.PicStatus = New System.Windows.Forms.PictureBox()
-    Me.BtnEdit0 = New System.Windows.Forms.Label()
+    Me.LblStatus = New System.Windows.Forms.Label()
     Me.PgBar = New System.Windows.Forms.ProgressBar()
-    Me.BtnApply = New System.Windows.Forms.Button()
+    Me.BtnOK = New System.Windows.Forms.Button()
     CType(Me.PicStatus, System.ComponentModel.ISupportInitialize).BeginInit()
     Me.SuspendLayout()
     '
@@ -38,12 +38,12 @@ Partial Class FrmApply
     Me.PicStatus.TabIndex = 0
     Me.PicStatus.TabStop = False
     '
-    'BtnEdit0
+    'LblStatus
     '
-    Me.BtnEdit0.Location = New System.Drawing.Point(60, 15)
-    Me.BtnEdit0.Name = "BtnEdit0"
-    Me.BtnEdit0.Size = New System.Drawing.Size(290, 45)
-    Me.BtnEdit0.TabIndex = 1
+    Me.LblStatus.Location = New System.Drawing.Point(60, 15)
+    Me.LblStatus.Name = "LblStatus"
+    Me.LblStatus.Size = New System.Drawing.Size(290, 45)
+    Me.LblStatus.TabIndex = 1
     '
     'PgBar
     '
@@ -52,29 +52,29 @@ Partial Class FrmApply
     Me.PgBar.Size = New System.Drawing.Size(335, 18)
     Me.PgBar.TabIndex = 2
     '
-    'BtnApply
+    'BtnOK
     '
-    Me.BtnApply.DialogResult = System.Windows.Forms.DialogResult.OK
-    Me.BtnApply.Enabled = False
-    Me.BtnApply.Location = New System.Drawing.Point(265, 96)
-    Me.BtnApply.Name = "BtnApply"
-    Me.BtnApply.Size = New System.Drawing.Size(85, 25)
-    Me.BtnApply.TabIndex = 3
-    Me.BtnApply.Text = "OK"
-    Me.BtnApply.UseVisualStyleBackColor = True
+    Me.BtnOK.DialogResult = System.Windows.Forms.DialogResult.OK
+    Me.BtnOK.Enabled = False
+    Me.BtnOK.Location = New System.Drawing.Point(265, 96)
+    Me.BtnOK.Name = "BtnOK"
+    Me.BtnOK.Size = New System.Drawing.Size(85, 25)
+    Me.BtnOK.TabIndex = 3
+    Me.BtnOK.Text = "OK"
+    Me.BtnOK.UseVisualStyleBackColor = True
     '
     'FrmApply
     '
-    Me.AcceptButton = Me.BtnApply
+    Me.AcceptButton = Me.BtnOK
     Me.AutoScaleDimensions = New System.Drawing.SizeF(96.0!, 96.0!)
     Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Dpi
     Me.BackColor = System.Drawing.Color.White
     Me.ClientSize = New System.Drawing.Size(365, 150)
     Me.ControlBox = False
     Me.Controls.Add(Me.PicStatus)
-    Me.Controls.Add(Me.BtnEdit0)
+    Me.Controls.Add(Me.LblStatus)
     Me.Controls.Add(Me.PgBar)
-    Me.Controls.Add(Me.BtnApply)
+    Me.Controls.Add(Me.BtnOK)
     Me.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
     Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
     Me.Name = "FrmApply"
@@ -87,7 +87,7 @@ Partial Class FrmApply
 
   End Sub
   Friend WithEvents PicStatus As System.Windows.Forms.PictureBox
-  Friend WithEvents BtnEdit0 As System.Windows.Forms.Label
+  Friend WithEvents LblStatus As System.Windows.Forms.Label
   Friend WithEvents PgBar As System.Windows.Forms.ProgressBar
-  Friend WithEvents BtnApply As System.Windows.Forms.Button
+  Friend WithEvents BtnOK As System.Windows.Forms.Button
 End Class

@@ -1,6 +1,6 @@
 ''' <summary>
 ''' The progress dialog of an apply or a restore. FrmMain sets its caption, runs the work and, when
-''' it completes, fills it in and enables BtnApply, which closes it.
+''' it completes, fills it in and enables BtnOK, which closes it.
 ''' </summary>
 Public Class FrmApply
 

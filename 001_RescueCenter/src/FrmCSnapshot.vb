@@ -35,7 +35,7 @@ Public Class FrmCSnapshot
 
     Private Sub BtnOK_Click(sender As Object, e As EventArgs) Handles BtnOK.Click
         If CheckTxts(TxtShotName, TxtShotDescription) Then
-            SaveSS(TxtShotName.Text & ".rescue", TxtShotDescription.Text)
+            SaveSnapshot(TxtShotName.Text & ".rescue", TxtShotDescription.Text)
             ' The dialog closes only here, so it stays open after a failed check.
             DialogResult = Windows.Forms.DialogResult.OK
         End If
@@ -70,8 +70,8 @@ Public Class FrmCSnapshot
             shotName.Focus()
             Return False
         End If
-        Dim ssPath As String = _snapshotFolder & shotName.Text & ".rescue"
-        If File.Exists(ssPath) Then
+        Dim snapshotPath As String = _snapshotFolder & shotName.Text & ".rescue"
+        If File.Exists(snapshotPath) Then
             MessageBox.Show("The snapshot you are trying to create already exists.",
                             My.Application.Info.Description, MessageBoxButtons.OK, MessageBoxIcon.Error)
             shotName.Focus()
@@ -94,7 +94,7 @@ Public Class FrmCSnapshot
         Return True
     End Function
 
-    Private Sub SaveSS(fileName As String, ssDescription As String)
+    Private Sub SaveSnapshot(fileName As String, description As String)
         'Set up saving of file
         If Not Directory.Exists(_snapshotFolder) Then Directory.CreateDirectory(_snapshotFolder)
         ' False overwrites any existing file; Encoding.Default is the system ANSI code page, so
@@ -103,11 +103,10 @@ Public Class FrmCSnapshot
         'Write the file
         With sw
             ' FrmMain's layout: version 2, description, date, then one entry per service.
-            .Write("2!" & ssDescription & "!" & My.Computer.Clock.LocalTime.ToString)
-            Dim x As ServiceControllerEx.ServiceControllerEx() = ServiceControllerEx.ServiceControllerEx.GetServices()
-            For Each NxService As ServiceControllerEx.ServiceControllerEx In x
+            .Write("2!" & description & "!" & My.Computer.Clock.LocalTime.ToString)
+            For Each service As ServiceControllerEx.ServiceControllerEx In ServiceControllerEx.ServiceControllerEx.GetServices()
                 ' Each entry is the name and the startup digit, such as "Spooler1".
-                If ServiceStartupType(NxService.ServiceName) <> "" Then .Write("!" & NxService.ServiceName & ServiceStartupType(NxService.ServiceName))
+                If ServiceStartupType(service.ServiceName) <> "" Then .Write("!" & service.ServiceName & ServiceStartupType(service.ServiceName))
             Next
             .Close()
         End With

@@ -25,7 +25,7 @@ Public Class FrmMain
   '####################################     GUI     ##########################################
   '###########################################################################################
   Private OldColumn As ColumnHeader
-  Private LightGreen As Color = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+  Private LightGreen As Color = System.Drawing.Color.FromArgb(192, 255, 192)
 
   Private Sub FrmMain_Load(sender As Object, e As EventArgs) Handles MyBase.Load
     Try
@@ -56,7 +56,7 @@ Public Class FrmMain
   ''' </summary>
   Private Sub FrmMain_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
     If e.KeyCode = Keys.F5 Then
-      Initialize()
+      LoadSnapshots()
       e.Handled = True
     ElseIf e.KeyCode = Keys.Delete Then
       If TabMain.SelectedIndex = 1 Then
@@ -106,7 +106,7 @@ Public Class FrmMain
   Private Sub TabMain_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TabMain.SelectedIndexChanged
     ' Index 1 is the Snapshots tab, and opening it rereads the folder.
     If TabMain.SelectedIndex = 1 Then
-      Initialize()
+      LoadSnapshots()
     End If
   End Sub
 
@@ -122,7 +122,7 @@ Public Class FrmMain
         MessageBox.Show("Could not find default setting information. Reinstalling the software will likely solve this problem.", My.Application.Info.Description, MessageBoxButtons.OK, MessageBoxIcon.Error)
 
       Else
-        FrmApply.BtnEdit0.Text = "Restoring default settings"
+        FrmApply.LblStatus.Text = "Restoring default settings"
         ' The worker starts before ShowDialog because ShowDialog blocks. RunWorkerCompleted then
         ' updates the modal dialog on the UI thread.
         BWDefaults.RunWorkerAsync()
@@ -134,7 +134,7 @@ Public Class FrmMain
   Private Sub LnkNewSnapshot_LinkClicked(sender As Object, e As EventArgs) Handles LnkNewSnapshot.LinkClicked, BtnNew.Click
 
     If FrmCSnapshot.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-      Initialize()
+      LoadSnapshots()
     End If
 
   End Sub
@@ -147,12 +147,12 @@ Public Class FrmMain
 
   Private Sub LstSnapshots_SelectedIndexChanged(sender As Object, e As EventArgs) Handles LstSnapshots.SelectedIndexChanged
     Dim selecteditems As Integer = 0
-    Dim wert As Integer
+    Dim lastIndex As Integer
 
-    ' After the loop, wert is Count - 1, which is 0 in the single-selection case used below. With
+    ' After the loop, lastIndex is Count - 1, which is 0 in the single-selection case used below. With
     ' nothing selected, the buttons and FilePath stay as they were.
     For i = 0 To LstSnapshots.SelectedItems.Count - 1
-      wert = i
+      lastIndex = i
       selecteditems += 1
     Next
 
@@ -166,7 +166,7 @@ Public Class FrmMain
       BtnPreview.Enabled = ComponentFactory.Krypton.Toolkit.ButtonEnabled.[True]
       ' The item text is the file name without extension, as set in Initialize, so adding
       ' ".rescue" rebuilds the full path.
-      FilePath = Snapshotspath + LstSnapshots.Items.Item(LstSnapshots.SelectedItems.Item(wert).Index).Text + ".rescue"
+      FilePath = Snapshotspath + LstSnapshots.Items.Item(LstSnapshots.SelectedItems.Item(lastIndex).Index).Text + ".rescue"
     End If
   End Sub
 
@@ -217,18 +217,18 @@ Public Class FrmMain
     Try
 
       Dim file As New StreamReader(FilePath, System.Text.Encoding.Default)
-      Dim ds As String() = file.ReadToEnd().Split(New Char() {"!"c})
+      Dim fields As String() = file.ReadToEnd().Split(New Char() {"!"c})
       file.Close()
 
       ' The first field is the format version. The String is converted to a number for this
       ' comparison, and non-numeric text throws into the Catch below. Fields 1 and 2 are listing
       ' metadata, so services start at field 3.
-      If ds(0).Trim >= 2 Then
+      If fields(0).Trim >= 2 Then
 
         FrmPreview.lstPreview.Items.Clear()
 
-        For i = 3 To ds.Length - 1
-          sysgenpreview(ds(i).Trim)
+        For i = 3 To fields.Length - 1
+          PreviewEntry(fields(i).Trim)
         Next
 
         FrmPreview.ShowDialog(Me)
@@ -238,7 +238,7 @@ Public Class FrmMain
                       "Reinstalling the software will likely solve this problem.", My.Application.Info.Description, MessageBoxButtons.OK, MessageBoxIcon.Error)
       End If
 
-    Catch IOex As Exception
+    Catch ex As Exception
       MessageBox.Show("Could not read the file." & Environment.NewLine & Environment.NewLine &
                       "Reinstalling the software will likely solve this problem.", My.Application.Info.Description, MessageBoxButtons.OK, MessageBoxIcon.Error)
     End Try
@@ -249,11 +249,11 @@ Public Class FrmMain
       Try
 
         Dim file As New StreamReader(FilePath, System.Text.Encoding.Default)
-        Dim ds As String() = file.ReadToEnd().Split(New Char() {"!"c})
+        Dim fields As String() = file.ReadToEnd().Split(New Char() {"!"c})
         file.Close()
 
-        If ds(0).Trim >= 2 Then
-          FrmApply.BtnEdit0.Text = "Applying Snapshot Settings"
+        If fields(0).Trim >= 2 Then
+          FrmApply.LblStatus.Text = "Applying Snapshot Settings"
           BWSnapshot.RunWorkerAsync()
           FrmApply.ShowDialog(Me)
 
@@ -262,7 +262,7 @@ Public Class FrmMain
                       "Reinstalling the software will likely solve this problem.", My.Application.Info.Description, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End If
 
-      Catch IOex As Exception
+      Catch ex As Exception
         MessageBox.Show("Could not read the file." & Environment.NewLine & Environment.NewLine &
                         "Reinstalling the software will likely solve this problem.", My.Application.Info.Description, MessageBoxButtons.OK, MessageBoxIcon.Error)
       End Try
@@ -276,7 +276,7 @@ Public Class FrmMain
       Process.Start("explorer.exe", FilePath)
     Catch ex As Exception
       ' The file may no longer exist, so the list is reloaded.
-      Initialize()
+      LoadSnapshots()
     End Try
   End Sub
   Private Sub BtnDelete_Click(sender As Object, e As EventArgs) Handles BtnDelete.Click
@@ -291,7 +291,7 @@ Public Class FrmMain
         Catch ex As Exception
         End Try
       Next
-      Initialize()
+      LoadSnapshots()
     End If
   End Sub
 
@@ -302,13 +302,13 @@ Public Class FrmMain
 
   Private Sub BWDefaults_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BWDefaults.DoWork
     Dim file As New StreamReader(Application.StartupPath + "\RescueCenter.old", System.Text.Encoding.Default)
-    Dim ds() As String = file.ReadToEnd().Split(New Char() {"!"c})
+    Dim fields() As String = file.ReadToEnd().Split(New Char() {"!"c})
     file.Close()
     ' The defaults file has no header fields and is applied from field 0. An entry that fails is
     ' kept as the result, and the later entries are still applied.
-    For i = 0 To ds.Length - 1
+    For i = 0 To fields.Length - 1
       Try
-        sysgenConfig(ds(i).Trim)
+        ApplyEntry(fields(i).Trim)
       Catch ex As Exception
         e.Result = ex
       End Try
@@ -320,23 +320,23 @@ Public Class FrmMain
   Private Sub BWDefaults_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BWDefaults.RunWorkerCompleted
     If e.Error IsNot Nothing OrElse e.Result IsNot Nothing Then
       FrmApply.Text = "Failed!"
-      FrmApply.BtnEdit0.Text = "Default Restoration Failed" & Environment.NewLine & Environment.NewLine & CType(If(e.Error, e.Result), Exception).Message
+      FrmApply.LblStatus.Text = "Default Restoration Failed" & Environment.NewLine & Environment.NewLine & CType(If(e.Error, e.Result), Exception).Message
     Else
       FrmApply.Text = "Complete!"
       FrmApply.PicStatus.Image = My.Resources.Alert_icon_Green_Ctrl
-      FrmApply.BtnEdit0.Text = "Default Restoration Successful" & Environment.NewLine & Environment.NewLine
+      FrmApply.LblStatus.Text = "Default Restoration Successful" & Environment.NewLine & Environment.NewLine
     End If
     FrmApply.PgBar.Value = 100
-    FrmApply.BtnApply.Enabled = True
+    FrmApply.BtnOK.Enabled = True
   End Sub
 
   Private Sub BWSnapshot_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BWSnapshot.DoWork
     Dim file As New StreamReader(FilePath, System.Text.Encoding.Default)
-    Dim ds() As String = file.ReadToEnd().Split(New Char() {"!"c})
+    Dim fields() As String = file.ReadToEnd().Split(New Char() {"!"c})
     file.Close()
-    For i = 3 To ds.Length - 1
+    For i = 3 To fields.Length - 1
       Try
-        sysgenConfig(ds(i).Trim)
+        ApplyEntry(fields(i).Trim)
       Catch ex As Exception
         e.Result = ex
       End Try
@@ -348,21 +348,21 @@ Public Class FrmMain
     ' The error of an unreadable file, or the last entry that could not be applied.
     If e.Error IsNot Nothing OrElse e.Result IsNot Nothing Then
       FrmApply.Text = "Failed!"
-      FrmApply.BtnEdit0.Text = "Snapshot Application Failed" & Environment.NewLine & Environment.NewLine & CType(If(e.Error, e.Result), Exception).Message
+      FrmApply.LblStatus.Text = "Snapshot Application Failed" & Environment.NewLine & Environment.NewLine & CType(If(e.Error, e.Result), Exception).Message
     Else
       FrmApply.Text = "Complete!"
       FrmApply.PicStatus.Image = My.Resources.Alert_icon_Green_Ctrl
-      FrmApply.BtnEdit0.Text = "Snapshot Application Successful" & Environment.NewLine & Environment.NewLine
+      FrmApply.LblStatus.Text = "Snapshot Application Successful" & Environment.NewLine & Environment.NewLine
     End If
     FrmApply.PgBar.Value = 100
-    FrmApply.BtnApply.Enabled = True
+    FrmApply.BtnOK.Enabled = True
   End Sub
 
 
   '###########################################################################################
-  '####################################   SYSGENS   ##########################################
+  '####################################   ENTRIES   ##########################################
   '###########################################################################################
-  Private Sub Initialize()
+  Private Sub LoadSnapshots()
 
     ' Created on demand so GetFiles below does not fail on a first run.
     If Not Directory.Exists(Snapshotspath) Then
@@ -371,30 +371,30 @@ Public Class FrmMain
 
     LstSnapshots.BeginUpdate()
     LstSnapshots.Items.Clear()
-    Dim x As New DirectoryInfo(Snapshotspath)
-    Dim files() As FileInfo = x.GetFiles("*.rescue", SearchOption.TopDirectoryOnly)
+    Dim folder As New DirectoryInfo(Snapshotspath)
+    Dim files() As FileInfo = folder.GetFiles("*.rescue", SearchOption.TopDirectoryOnly)
     For Each file As FileInfo In files
 
       Dim lvi As New ListViewItem()
       lvi.Text = Path.GetFileNameWithoutExtension(file.FullName)
 
       Dim fileobj As New StreamReader(file.FullName, System.Text.Encoding.Default)
-      Dim ds As String() = fileobj.ReadToEnd().Split(New Char() {"!"c})
+      Dim fields As String() = fileobj.ReadToEnd().Split(New Char() {"!"c})
       fileobj.Close()
 
       Try
         ' Field 2 fills the Date column and field 1 fills the Description column. Each has its own
         ' Try, so a short file still lists with fewer columns.
-        lvi.SubItems.Add(ds(2).Trim)
+        lvi.SubItems.Add(fields(2).Trim)
       Catch ex As Exception
 
       End Try
 
       Try
-        lvi.SubItems.Add(ds(1).Trim)
+        lvi.SubItems.Add(fields(1).Trim)
         ' Field 1 also picks the group: "default" in any case goes to Archived Snapshots
         ' (Groups(1)), and anything else goes to Running Snapshots (Groups(0)).
-        If ds(1).Trim.ToLower = "default" Then
+        If fields(1).Trim.ToLower = "default" Then
           lvi.Group = LstSnapshots.Groups(1)
         Else
           lvi.Group = LstSnapshots.Groups(0)
@@ -423,18 +423,18 @@ Public Class FrmMain
   End Sub
 
   ''' <summary>
-  ''' Builds one preview row per entry using the same name-plus-digit format as sysgenConfig. It
+  ''' Builds one preview row per entry using the same name-plus-digit format as ApplyEntry. It
   ''' never changes a service, and a name that cannot be read is listed as Not Installed.
   ''' </summary>
-  Private Sub sysgenpreview(config As String)
+  Private Sub PreviewEntry(config As String)
     If config.Length - 1 > 0 Then
       Dim lvi As New ListViewItem
-      Dim cln As String = config.Substring(0, config.Length - 1)
+      Dim serviceName As String = config.Substring(0, config.Length - 1)
       Try
-        sc.ServiceName = cln
+        sc.ServiceName = serviceName
         Dim x As Boolean = sc.CanPauseAndContinue
       Catch ex As Exception
-        lvi.Text = cln
+        lvi.Text = serviceName
         lvi.SubItems.Add("Not Installed")
         lvi.BackColor = Color.Gainsboro
         lvi.ImageKey = "Low"
@@ -442,18 +442,18 @@ Public Class FrmMain
         sc.Close()
         Return
       End Try
-      lvi.Text = sc.DisplayName & " (" & cln & ")"
-      ' The compare ignores case, and because cln is config minus its last character, only that
+      lvi.Text = sc.DisplayName & " (" & serviceName & ")"
+      ' The compare ignores case, and because serviceName is config minus its last character, only that
       ' final digit decides the branch.
-      If String.Compare(config, cln + "1", True) = 0 Then
+      If String.Compare(config, serviceName + "1", True) = 0 Then
         lvi.SubItems.Add("To Enable")
         lvi.BackColor = LightGreen
         lvi.ImageKey = "Normal"
-      ElseIf String.Compare(config, cln + "2", True) = 0 Then
+      ElseIf String.Compare(config, serviceName + "2", True) = 0 Then
         lvi.SubItems.Add("Manual Startup")
         lvi.BackColor = Color.LemonChiffon
         lvi.ImageKey = "ManualStartup"
-      ElseIf String.Compare(config, cln + "3", True) = 0 Then
+      ElseIf String.Compare(config, serviceName + "3", True) = 0 Then
         lvi.SubItems.Add("To Disable")
         lvi.BackColor = Color.MistyRose
         lvi.ImageKey = "High"
@@ -473,12 +473,12 @@ Public Class FrmMain
   ''' "Spooler3" disables and stops the service named Spooler. Entries shorter than two characters
   ''' are skipped.
   ''' </summary>
-  Private Sub sysgenConfig(ByVal config As String)
-    Dim cmd As String
+  Private Sub ApplyEntry(ByVal config As String)
+    Dim serviceName As String
     If config.Length - 1 > 0 Then
-      cmd = config.Substring(0, config.Length - 1)
+      serviceName = config.Substring(0, config.Length - 1)
       Try
-        sc.ServiceName = cmd
+        sc.ServiceName = serviceName
         ' The value is not used. Reading it only checks that the service name resolves, and a
         ' throw here drops the entry without changes.
         Dim x As Boolean = sc.CanPauseAndContinue
@@ -486,7 +486,7 @@ Public Class FrmMain
         sc.Close()
         Return
       End Try
-      If String.Compare(config, cmd + "1", True) = 0 Then
+      If String.Compare(config, serviceName + "1", True) = 0 Then
         Try
           sc.StartupType = "Automatic"
           If sc.Status = ServiceControllerStatus.Stopped OrElse sc.Status = ServiceControllerStatus.StopPending Then
@@ -498,11 +498,11 @@ Public Class FrmMain
           sc.Close()
           Throw
         End Try
-      ElseIf String.Compare(config, cmd + "2", True) = 0 Then
+      ElseIf String.Compare(config, serviceName + "2", True) = 0 Then
         ' A failure here, as in the other branches, goes to the caller, which notes it for the
         ' entry and goes on with the next.
         sc.StartupType = "Manual"
-      ElseIf String.Compare(config, cmd + "3", True) = 0 Then
+      ElseIf String.Compare(config, serviceName + "3", True) = 0 Then
         Try
           sc.StartupType = "Disabled"
           If sc.Status = ServiceControllerStatus.Running OrElse sc.Status = ServiceControllerStatus.StartPending Then
