@@ -29,7 +29,7 @@ Module AppDirectories
     ''' True once the usage profile was saved: none of its 13 settings is still 0.
     ''' </summary>
     Friend Function IsConfigured() As Boolean
-        With SettingsAccess.GetSettings()
+        With My.Settings
             Return .Printer <> 0 AndAlso .Scanner <> 0 AndAlso .TabletPC <> 0 AndAlso .WinDefender <> 0 AndAlso
                 .WinFirewall <> 0 AndAlso .WinBackup <> 0 AndAlso .Internet <> 0 AndAlso .Network <> 0 AndAlso
                 .WirelessNet <> 0 AndAlso .WinAero <> 0 AndAlso .Compatibility <> 0 AndAlso .MediaCntr <> 0 AndAlso .WinUpdate <> 0

@@ -25,7 +25,7 @@ Public Class FrmAuto
         ' When IsTuningBusy returns True, no snapshot, log or change is made and only the
         ' message is shown.
         If Not AppDirectories.IsTuningBusy() Then
-            If SettingsAccess.GetSettings().AutoSnapshots Then
+            If My.Settings.AutoSnapshots Then
                 AppDirectories.TakeSnapshot()
                 ' A missing registry value reads as 0, so the snapshot dialog is shown unless the
                 ' value is exactly 1.
@@ -34,7 +34,7 @@ Public Class FrmAuto
                 End If
             End If
             'Start logging system changes
-            EnableLog = SettingsAccess.GetSettings().ExportDetails
+            EnableLog = My.Settings.ExportDetails
             If EnableLog Then
                 ' Clearing keeps entries from an earlier run on this form out of the new log.
                 LogBuilder.Clear()
@@ -109,9 +109,9 @@ Public Class FrmAuto
         AutoTuneUpChanges(ResourceStrings.GetResourceString(-182631349), ResourceStrings.GetResourceString(-182631365))
         ' Compatibility 1 follows the user's setting, 2 disables the service, and any other value
         ' leaves it alone.
-        If SettingsAccess.GetSettings().Compatibility = 1 Then
+        If My.Settings.Compatibility = 1 Then
             AutoTuneUpChanges(ResourceStrings.GetResourceString(-182631336), ResourceStrings.GetResourceString(-182631321))
-        ElseIf SettingsAccess.GetSettings().Compatibility = 2 Then
+        ElseIf My.Settings.Compatibility = 2 Then
             AutoTuneUpChanges(ResourceStrings.GetResourceString(-182631336), True)
         End If
         AutoTuneUpChanges(ResourceStrings.GetResourceString(-182631301), ResourceStrings.GetResourceString(-182631029))
@@ -133,7 +133,7 @@ Public Class FrmAuto
         End If
 
         ' This delays completion by WaitInterval milliseconds after the last change.
-        System.Threading.Thread.Sleep(SettingsAccess.GetSettings().WaitInterval)
+        System.Threading.Thread.Sleep(My.Settings.WaitInterval)
 
     End Sub
 
@@ -173,7 +173,7 @@ Public Class FrmAuto
         ' A value of 1 means Automatic and start, 2 means Manual and stop, and any other value
         ' leaves the service untouched. A non-numeric value, or one outside 0 to 255, makes CByte
         ' throw here outside any Try, which ends DoWork early.
-        If CByte(SettingsAccess.GetSettings().Item(StartType)) = 1 Then
+        If CByte(My.Settings.Item(StartType)) = 1 Then
             Try
                 CtrlSvc.StartupType = "Automatic"
                 ' The service is started only from Stopped or StopPending. Running and
@@ -190,7 +190,7 @@ Public Class FrmAuto
                 If EnableLog Then LogBuilder.AppendLine(ResourceStrings.GetResourceString(-182630674) + ServName + ResourceStrings.GetResourceString(-182630657) + CtrlSvc.DisplayName + ResourceStrings.GetResourceString(-182630897))
             Catch ex As Exception
             End Try
-        ElseIf CByte(SettingsAccess.GetSettings().Item(StartType)) = 2 Then
+        ElseIf CByte(My.Settings.Item(StartType)) = 2 Then
             Try
                 CtrlSvc.StartupType = "Manual"
                 If CtrlSvc.Status = ServiceProcess.ServiceControllerStatus.Running _

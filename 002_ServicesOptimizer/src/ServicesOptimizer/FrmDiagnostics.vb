@@ -58,7 +58,7 @@ Public Class FrmDiagnostics
                 ' enabled by the worker's completion handler.
                 BWDiagnostics.RunWorkerAsync()
             Else
-                If SettingsAccess.GetSettings().AutoSnapshots Then
+                If My.Settings.AutoSnapshots Then
                     AppDirectories.TakeSnapshot()
                     ' The restore point dialog appears unless the registry value is exactly 1. A
                     ' missing value reads as 0, so the dialog is shown.
@@ -169,7 +169,7 @@ Public Class FrmDiagnostics
 
         ' Keeps the wait dialog open for at least the configured interval, in milliseconds, even
         ' when the checks finish quickly.
-        Thread.Sleep(SettingsAccess.GetSettings().WaitInterval)
+        Thread.Sleep(My.Settings.WaitInterval)
     End Sub
 
     Private Sub BWDiagnostics_RunWorkerCompleted(ByVal sender As Object, ByVal e As RunWorkerCompletedEventArgs) Handles BWDiagnostics.RunWorkerCompleted
@@ -202,7 +202,7 @@ Public Class FrmDiagnostics
 
         ' A profile value of 1 requires the Automatic start type, and 2 accepts Manual or
         ' Disabled. Any other value leaves the status column and the check box as they were.
-        If CByte(SettingsAccess.GetSettings().Item(ServiceStart)) = 1 Then
+        If CByte(My.Settings.Item(ServiceStart)) = 1 Then
             If AppDirectories.GetServiceStartType(ServiceName) = ServiceStartMode.Automatic Then
                 LstServices.Items.Item(CInt(i)).SubItems.Item(1).Text = "Ottimizzato"
                 LstServices.Items.Item(CInt(i)).SubItems.Item(1).ForeColor = Color.ForestGreen
@@ -214,7 +214,7 @@ Public Class FrmDiagnostics
                 LstServices.Items.Item(CInt(i)).SubItems.Item(1).BackColor = Color.LemonChiffon
                 LstServices.Items.Item(CInt(i)).Checked = True
             End If
-        ElseIf CByte(SettingsAccess.GetSettings().Item(ServiceStart)) = 2 Then
+        ElseIf CByte(My.Settings.Item(ServiceStart)) = 2 Then
             If AppDirectories.GetServiceStartType(ServiceName) = ServiceStartMode.Manual OrElse AppDirectories.GetServiceStartType(ServiceName) = ServiceStartMode.Disabled Then
                 LstServices.Items.Item(CInt(i)).SubItems.Item(1).Text = "Ottimizzato"
                 LstServices.Items.Item(CInt(i)).SubItems.Item(1).ForeColor = Color.ForestGreen
@@ -290,7 +290,7 @@ Public Class FrmDiagnostics
             End If
         Next
 
-        Thread.Sleep(SettingsAccess.GetSettings().WaitInterval)
+        Thread.Sleep(My.Settings.WaitInterval)
     End Sub
 
     Private Sub BWFix_RunWorkerCompleted(ByVal sender As Object, ByVal e As RunWorkerCompletedEventArgs) Handles BWFix.RunWorkerCompleted

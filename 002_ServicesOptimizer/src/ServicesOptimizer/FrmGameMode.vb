@@ -9,15 +9,15 @@ Public Class FrmGameMode
     Private Sub FrmGameMode_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         For Each box As CheckBox In {ChkPrinter, ChkScanner, ChkTabletPC, ChkThemes, ChkAero, ChkNetwork, ChkWinSearch,
                                      ChkMediaCntr, ChkWinUpdate, ChkDefrag, ChkDiagnostics, ChkOther, ChkMemDefrag, ChkTasks}
-            box.Checked = CBool(SettingsAccess.GetSettings()(CStr(box.Tag)))
+            box.Checked = CBool(My.Settings(CStr(box.Tag)))
         Next
     End Sub
 
     Private Sub OptionChanged(sender As Object, e As EventArgs) Handles ChkPrinter.CheckedChanged, ChkScanner.CheckedChanged, ChkTabletPC.CheckedChanged, ChkThemes.CheckedChanged, ChkAero.CheckedChanged, _
         ChkNetwork.CheckedChanged, ChkWinSearch.CheckedChanged, ChkMediaCntr.CheckedChanged, ChkWinUpdate.CheckedChanged, ChkDefrag.CheckedChanged, _
         ChkDiagnostics.CheckedChanged, ChkOther.CheckedChanged, ChkMemDefrag.CheckedChanged, ChkTasks.CheckedChanged
-        SettingsAccess.GetSettings()(CStr(CType(sender, CheckBox).Tag)) = CType(sender, CheckBox).Checked
-        SettingsAccess.GetSettings().Save()
+        My.Settings(CStr(CType(sender, CheckBox).Tag)) = CType(sender, CheckBox).Checked
+        My.Settings.Save()
     End Sub
 
     Private Sub CloseButton_Click(sender As Object, e As EventArgs) Handles CloseButton.Click

@@ -33,7 +33,7 @@ Public Class FrmManual
     End Sub
 
     Private Sub FrmManual_Load(sender As Object, e As EventArgs) Handles Me.Load
-        If SettingsAccess.GetSettings().QueryNet = 0 AndAlso SettingsAccess.GetSettings().UseBlackViper = False Then
+        If My.Settings.QueryNet = 0 AndAlso My.Settings.UseBlackViper = False Then
             Me.BtnSearch.Visible = False
         Else
             Me.BtnSearch.Visible = True
@@ -41,15 +41,15 @@ Public Class FrmManual
         ' QueryNet picks the search URL prefix: 1, 2 or 3 each set sUrl, and any other value hides
         ' the search item. MnuSearch.Items(0) is ItmSearchEngine and Items(1) is ItmBlackViper,
         ' following the designer's AddRange order.
-        If SettingsAccess.GetSettings().QueryNet = 1 Then
+        If My.Settings.QueryNet = 1 Then
             Me.MnuSearch.Items(0).Visible = True
             Me.MnuSearch.Items(0).Text = "Искать через Internet Explorer"
             sUrl = "http://www.google.com/search?q="
-        ElseIf SettingsAccess.GetSettings().QueryNet = 2 Then
+        ElseIf My.Settings.QueryNet = 2 Then
             Me.MnuSearch.Items(0).Visible = True
             Me.MnuSearch.Items(0).Text = "Искать через Fire Fox"
             sUrl = "http://www.google.com/search?client=firefox-a&rls=org.mozilla:en-US:official&channel=s&q="
-        ElseIf SettingsAccess.GetSettings().QueryNet = 3 Then
+        ElseIf My.Settings.QueryNet = 3 Then
             Me.MnuSearch.Items(0).Visible = True
             Me.MnuSearch.Items(0).Text = "Искать через встроенный WebBrowser"
             sUrl = ResourceStrings.GetResourceString(-182647269)
@@ -57,12 +57,12 @@ Public Class FrmManual
             Me.MnuSearch.Items(0).Visible = False
         End If
 
-        If SettingsAccess.GetSettings().UseBlackViper Then
+        If My.Settings.UseBlackViper Then
             Me.MnuSearch.Items(1).Visible = True
         Else
             Me.MnuSearch.Items(1).Visible = False
         End If
-        If SettingsAccess.GetSettings().ShowSrvcInfo Then
+        If My.Settings.ShowSrvcInfo Then
             Me.ShowSrvcInfo = True
         Else
             Me.ShowSrvcInfo = False
@@ -96,7 +96,7 @@ Public Class FrmManual
         ' Only one tuning run may be active. While AppDirectories reports busy, the user just gets
         ' a message.
         If Not AppDirectories.IsTuningBusy() Then
-            If SettingsAccess.GetSettings().AutoSnapshots Then
+            If My.Settings.AutoSnapshots Then
                 AppDirectories.TakeSnapshot()
                 ' After a restore point is started, FrmRestorePoint is shown unless this registry
                 ' value reads exactly 1. A missing value defaults to 0, so the dialog is shown.
@@ -105,7 +105,7 @@ Public Class FrmManual
                 End If
             End If
 
-            Me.ExportDetails = SettingsAccess.GetSettings().ExportDetails
+            Me.ExportDetails = My.Settings.ExportDetails
             If Me.ExportDetails Then
                 ' ExportText is reused across runs, so it is cleared before the new header is
                 ' written. AutoTuneCombo then appends one line per applied service.
@@ -491,7 +491,7 @@ Public Class FrmManual
         Me.AutoTuneCombo(Me.CboWebClient)
         Me.AutoTuneCombo(Me.CboWinTime)
         Me.AutoTuneCombo(Me.CboWirelessNet)
-        System.Threading.Thread.Sleep(SettingsAccess.GetSettings().WaitInterval)
+        System.Threading.Thread.Sleep(My.Settings.WaitInterval)
     End Sub
 
     ''' <summary>

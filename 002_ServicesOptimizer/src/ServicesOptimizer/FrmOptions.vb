@@ -73,39 +73,39 @@ Public Class FrmOptions
     Private Sub FrmOptions_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         'Set the checkbox depending on the setting
-        If SettingsAccess.GetSettings().AutoUpdate = True Then
+        If My.Settings.AutoUpdate = True Then
             Me.ChkAutoUpdate.Checked = True
         Else
             Me.ChkAutoUpdate.Checked = False
         End If
 
-        If SettingsAccess.GetSettings().AutoSnapshots = True Then
+        If My.Settings.AutoSnapshots = True Then
             Me.ChkAutoSnapshots.Checked = True
 
             ' Time is stored in days and must match a CboTime entry. Any other value, including 0,
             ' leaves deletion off, which also clears and disables CboTime.
-            If SettingsAccess.GetSettings().Time = 2 Then
+            If My.Settings.Time = 2 Then
                 Me.ChkDelSnapshots.Checked = True
                 Me.CboTime.SelectedIndex = 0
-            ElseIf SettingsAccess.GetSettings().Time = 3 Then
+            ElseIf My.Settings.Time = 3 Then
                 Me.ChkDelSnapshots.Checked = True
                 Me.CboTime.SelectedIndex = 1
-            ElseIf SettingsAccess.GetSettings().Time = 4 Then
+            ElseIf My.Settings.Time = 4 Then
                 Me.ChkDelSnapshots.Checked = True
                 Me.CboTime.SelectedIndex = 2
-            ElseIf SettingsAccess.GetSettings().Time = 7 Then
+            ElseIf My.Settings.Time = 7 Then
                 Me.ChkDelSnapshots.Checked = True
                 Me.CboTime.SelectedIndex = 3
-            ElseIf SettingsAccess.GetSettings().Time = 14 Then
+            ElseIf My.Settings.Time = 14 Then
                 Me.ChkDelSnapshots.Checked = True
                 Me.CboTime.SelectedIndex = 4
-            ElseIf SettingsAccess.GetSettings().Time = 30 Then
+            ElseIf My.Settings.Time = 30 Then
                 Me.ChkDelSnapshots.Checked = True
                 Me.CboTime.SelectedIndex = 5
-            ElseIf SettingsAccess.GetSettings().Time = 60 Then
+            ElseIf My.Settings.Time = 60 Then
                 Me.ChkDelSnapshots.Checked = True
                 Me.CboTime.SelectedIndex = 6
-            ElseIf SettingsAccess.GetSettings().Time = 90 Then
+            ElseIf My.Settings.Time = 90 Then
                 Me.ChkDelSnapshots.Checked = True
                 Me.CboTime.SelectedIndex = 7
             Else
@@ -120,19 +120,19 @@ Public Class FrmOptions
             Me.ChkDelSnapshots.Checked = False
         End If
 
-        If SettingsAccess.GetSettings().ShowSrvcInfo = True Then
+        If My.Settings.ShowSrvcInfo = True Then
             Me.ChkShowSrvcInfo.Checked = True
         Else
             Me.ChkShowSrvcInfo.Checked = False
         End If
 
-        If SettingsAccess.GetSettings().UseBlackViper = True Then
+        If My.Settings.UseBlackViper = True Then
             Me.ChkUseBlackViper.Checked = True
         Else
             Me.ChkUseBlackViper.Checked = False
         End If
 
-        If SettingsAccess.GetSettings().ExportDetails = True Then
+        If My.Settings.ExportDetails = True Then
             Me.ChkExportDetails.Checked = True
         Else
             Me.ChkExportDetails.Checked = False
@@ -140,13 +140,13 @@ Public Class FrmOptions
 
         ' QueryNet 0 means off and 1 to 3 map to CboQueryNet indexes 0 to 2; checking the box
         ' first selects index 0, which the lines below then override.
-        If SettingsAccess.GetSettings().QueryNet = 1 Then
+        If My.Settings.QueryNet = 1 Then
             Me.ChkQueryNet.Checked = True
             Me.CboQueryNet.SelectedIndex = 0
-        ElseIf SettingsAccess.GetSettings().QueryNet = 2 Then
+        ElseIf My.Settings.QueryNet = 2 Then
             Me.ChkQueryNet.Checked = True
             Me.CboQueryNet.SelectedIndex = 1
-        ElseIf SettingsAccess.GetSettings().QueryNet = 3 Then
+        ElseIf My.Settings.QueryNet = 3 Then
             Me.ChkQueryNet.Checked = True
             Me.CboQueryNet.SelectedIndex = 2
         Else
@@ -162,70 +162,70 @@ Public Class FrmOptions
 
         'Assign on/off to setting depening if the checkbox is checked
         If Me.ChkAutoUpdate.Checked = True Then
-            SettingsAccess.GetSettings().AutoUpdate = True
+            My.Settings.AutoUpdate = True
         Else
-            SettingsAccess.GetSettings().AutoUpdate = False
+            My.Settings.AutoUpdate = False
         End If
 
         If Me.ChkAutoSnapshots.Checked = True Then
-            SettingsAccess.GetSettings().AutoSnapshots = True
+            My.Settings.AutoSnapshots = True
         Else
-            SettingsAccess.GetSettings().AutoSnapshots = False
+            My.Settings.AutoSnapshots = False
         End If
 
         ' These indexes follow the CboTime item order, so index 3 saves 7 days; reordering the
         ' items must be mirrored here and in Load.
         If Me.CboTime.SelectedIndex = 0 Then
-            SettingsAccess.GetSettings().Time = 2
+            My.Settings.Time = 2
         ElseIf Me.CboTime.SelectedIndex = 1 Then
-            SettingsAccess.GetSettings().Time = 3
+            My.Settings.Time = 3
         ElseIf Me.CboTime.SelectedIndex = 2 Then
-            SettingsAccess.GetSettings().Time = 4
+            My.Settings.Time = 4
         ElseIf Me.CboTime.SelectedIndex = 3 Then
-            SettingsAccess.GetSettings().Time = 7
+            My.Settings.Time = 7
         ElseIf Me.CboTime.SelectedIndex = 4 Then
-            SettingsAccess.GetSettings().Time = 14
+            My.Settings.Time = 14
         ElseIf Me.CboTime.SelectedIndex = 5 Then
-            SettingsAccess.GetSettings().Time = 30
+            My.Settings.Time = 30
         ElseIf Me.CboTime.SelectedIndex = 6 Then
-            SettingsAccess.GetSettings().Time = 60
+            My.Settings.Time = 60
         ElseIf Me.CboTime.SelectedIndex = 7 Then
-            SettingsAccess.GetSettings().Time = 90
+            My.Settings.Time = 90
         Else
-            SettingsAccess.GetSettings().Time = 0
+            My.Settings.Time = 0
         End If
 
         If Me.ChkShowSrvcInfo.Checked = True Then
-            SettingsAccess.GetSettings().ShowSrvcInfo = True
+            My.Settings.ShowSrvcInfo = True
         Else
-            SettingsAccess.GetSettings().ShowSrvcInfo = False
+            My.Settings.ShowSrvcInfo = False
         End If
 
         If Me.ChkUseBlackViper.Checked = True Then
-            SettingsAccess.GetSettings().UseBlackViper = True
+            My.Settings.UseBlackViper = True
         Else
-            SettingsAccess.GetSettings().UseBlackViper = False
+            My.Settings.UseBlackViper = False
         End If
 
         If Me.ChkExportDetails.Checked = True Then
-            SettingsAccess.GetSettings().ExportDetails = True
+            My.Settings.ExportDetails = True
         Else
-            SettingsAccess.GetSettings().ExportDetails = False
+            My.Settings.ExportDetails = False
         End If
 
         ' Index 2, Advanced, saves 3; no selection saves 0.
         If Me.CboQueryNet.SelectedIndex = 0 Then
-            SettingsAccess.GetSettings().QueryNet = 1
+            My.Settings.QueryNet = 1
         ElseIf Me.CboQueryNet.SelectedIndex = 1 Then
-            SettingsAccess.GetSettings().QueryNet = 2
+            My.Settings.QueryNet = 2
         ElseIf Me.CboQueryNet.SelectedIndex = 2 Then
-            SettingsAccess.GetSettings().QueryNet = 3
+            My.Settings.QueryNet = 3
         Else
-            SettingsAccess.GetSettings().QueryNet = 0
+            My.Settings.QueryNet = 0
         End If
 
         'Save settings and refresh the main window
-        SettingsAccess.GetSettings().Save()
+        My.Settings.Save()
 
         ' Refresh the main window so it reflects the saved settings.
         My.Forms.FrmMain.UpdateStatus()

@@ -153,7 +153,7 @@ Partial Public Class FrmProfiles
 
     Private Sub ApplyItem_Click(sender As Object, e As EventArgs) Handles ApplyItem.Click, ApplyButton.Click
         If Not AppDirectories.IsTuningBusy() Then
-            If SettingsAccess.GetSettings().AutoSnapshots Then
+            If My.Settings.AutoSnapshots Then
                 AppDirectories.TakeSnapshot()
                 ' The reminder is shown unless the registry value is 1. A missing value reads as
                 ' 0.

@@ -55,18 +55,18 @@ Public Class FrmSrvcMngr
     Private Sub LoadForm(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         ' QueryNet values 1 to 3 each pick a lookup site. Any other value hides the search
         ' commands and leaves SrvcPath empty.
-        If SettingsAccess.GetSettings().QueryNet = 1 OrElse SettingsAccess.GetSettings().QueryNet = 2 OrElse SettingsAccess.GetSettings().QueryNet = 3 Then
+        If My.Settings.QueryNet = 1 OrElse My.Settings.QueryNet = 2 OrElse My.Settings.QueryNet = 3 Then
             SearchButton.Visible = True
             SearchMenuItem.Visible = True
         Else
             SearchButton.Visible = False
             SearchMenuItem.Visible = False
         End If
-        If SettingsAccess.GetSettings().QueryNet = 1 Then
+        If My.Settings.QueryNet = 1 Then
             SrvcPath = "http://www.tasklist.it/search?query="
-        ElseIf SettingsAccess.GetSettings().QueryNet = 2 Then
+        ElseIf My.Settings.QueryNet = 2 Then
             SrvcPath = "http://www.computerhope.com/jargon.htm#"
-        ElseIf SettingsAccess.GetSettings().QueryNet = 3 Then
+        ElseIf My.Settings.QueryNet = 3 Then
             SrvcPath = "http://www.liutilities.com/products/wintaskspro/processlibrary/search.aspx?find="
         Else
             SrvcPath = String.Empty
@@ -75,7 +75,7 @@ Public Class FrmSrvcMngr
         ServicesList.Visible = False
         ' When the info pane is collapsed, ClickedItem skips building the description and
         ' dependency text.
-        If SettingsAccess.GetSettings().ShowSrvcInfo = False Then
+        If My.Settings.ShowSrvcInfo = False Then
             SplitPanel.Panel2Collapsed = True
         Else
             SplitPanel.Panel2Collapsed = False

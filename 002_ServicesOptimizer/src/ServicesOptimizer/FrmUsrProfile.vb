@@ -31,48 +31,48 @@ Public Class FrmUsrProfile
     ''' <remarks></remarks>
     Private Sub FrmUsrProfile_Load(sender As Object, e As EventArgs) Handles Me.Load
         'Load Settings
-        If SettingsAccess.GetSettings().Printer = 1 Then
+        If My.Settings.Printer = 1 Then
             ' Stored values map 1 to item 0 (enabled) and 2 to item 1 (disabled). Any other value
             ' leaves the combo with no selection, so Save refuses until the user picks one. The
             ' same mapping repeats for every setting below.
             CboPrinter.SelectedIndex = 0
-        ElseIf SettingsAccess.GetSettings().Printer = 2 Then
+        ElseIf My.Settings.Printer = 2 Then
             CboPrinter.SelectedIndex = 1
         Else
             CboPrinter.SelectedIndex = -1
         End If
-        If SettingsAccess.GetSettings().Scanner = 1 Then
+        If My.Settings.Scanner = 1 Then
             CboScanner.SelectedIndex = 0
-        ElseIf SettingsAccess.GetSettings().Scanner = 2 Then
+        ElseIf My.Settings.Scanner = 2 Then
             CboScanner.SelectedIndex = 1
         Else
             CboScanner.SelectedIndex = -1
         End If
-        If SettingsAccess.GetSettings().TabletPC = 1 Then
+        If My.Settings.TabletPC = 1 Then
             CboTabletPC.SelectedIndex = 0
-        ElseIf SettingsAccess.GetSettings().TabletPC = 2 Then
+        ElseIf My.Settings.TabletPC = 2 Then
             CboTabletPC.SelectedIndex = 1
         Else
             CboTabletPC.SelectedIndex = -1
         End If
 
-        If SettingsAccess.GetSettings().WinDefender = 1 Then
+        If My.Settings.WinDefender = 1 Then
             CboWinDefender.SelectedIndex = 0
-        ElseIf SettingsAccess.GetSettings().WinDefender = 2 Then
+        ElseIf My.Settings.WinDefender = 2 Then
             CboWinDefender.SelectedIndex = 1
         Else
             CboWinDefender.SelectedIndex = -1
         End If
-        If SettingsAccess.GetSettings().WinFirewall = 1 Then
+        If My.Settings.WinFirewall = 1 Then
             CboWinFirewall.SelectedIndex = 0
-        ElseIf SettingsAccess.GetSettings().WinFirewall = 2 Then
+        ElseIf My.Settings.WinFirewall = 2 Then
             CboWinFirewall.SelectedIndex = 1
         Else
             CboWinFirewall.SelectedIndex = -1
         End If
-        If SettingsAccess.GetSettings().WinBackup = 1 Then
+        If My.Settings.WinBackup = 1 Then
             CboWinBackup.SelectedIndex = 0
-        ElseIf SettingsAccess.GetSettings().WinBackup = 2 Then
+        ElseIf My.Settings.WinBackup = 2 Then
             CboWinBackup.SelectedIndex = 1
         Else
             CboWinBackup.SelectedIndex = -1
@@ -81,52 +81,52 @@ Public Class FrmUsrProfile
         ' Internet must be loaded before Network and WirelessNet. Setting it fires
         ' CboInternet_SelectedIndexChanged, which overwrites those two combos. The loads that
         ' follow then put their stored values back.
-        If SettingsAccess.GetSettings().Internet = 1 Then
+        If My.Settings.Internet = 1 Then
             CboInternet.SelectedIndex = 0
-        ElseIf SettingsAccess.GetSettings().Internet = 2 Then
+        ElseIf My.Settings.Internet = 2 Then
             CboInternet.SelectedIndex = 1
         Else
             CboInternet.SelectedIndex = -1
         End If
-        If SettingsAccess.GetSettings().Network = 1 Then
+        If My.Settings.Network = 1 Then
             CboNetwork.SelectedIndex = 0
-        ElseIf SettingsAccess.GetSettings().Network = 2 Then
+        ElseIf My.Settings.Network = 2 Then
             CboNetwork.SelectedIndex = 1
         Else
             CboNetwork.SelectedIndex = -1
         End If
-        If SettingsAccess.GetSettings().WirelessNet = 1 Then
+        If My.Settings.WirelessNet = 1 Then
             CboWirelessNet.SelectedIndex = 0
-        ElseIf SettingsAccess.GetSettings().WirelessNet = 2 Then
+        ElseIf My.Settings.WirelessNet = 2 Then
             CboWirelessNet.SelectedIndex = 1
         Else
             CboWirelessNet.SelectedIndex = -1
         End If
 
-        If SettingsAccess.GetSettings().WinAero = 1 Then
+        If My.Settings.WinAero = 1 Then
             CboWinAero.SelectedIndex = 0
-        ElseIf SettingsAccess.GetSettings().WinAero = 2 Then
+        ElseIf My.Settings.WinAero = 2 Then
             CboWinAero.SelectedIndex = 1
         Else
             CboWinAero.SelectedIndex = -1
         End If
-        If SettingsAccess.GetSettings().Compatibility = 1 Then
+        If My.Settings.Compatibility = 1 Then
             CboCompatibility.SelectedIndex = 0
-        ElseIf SettingsAccess.GetSettings().Compatibility = 2 Then
+        ElseIf My.Settings.Compatibility = 2 Then
             CboCompatibility.SelectedIndex = 1
         Else
             CboCompatibility.SelectedIndex = -1
         End If
-        If SettingsAccess.GetSettings().MediaCntr = 1 Then
+        If My.Settings.MediaCntr = 1 Then
             CboMediaCntr.SelectedIndex = 0
-        ElseIf SettingsAccess.GetSettings().MediaCntr = 2 Then
+        ElseIf My.Settings.MediaCntr = 2 Then
             CboMediaCntr.SelectedIndex = 1
         Else
             CboMediaCntr.SelectedIndex = -1
         End If
-        If SettingsAccess.GetSettings().WinUpdate = 1 Then
+        If My.Settings.WinUpdate = 1 Then
             CboWinUpdate.SelectedIndex = 0
-        ElseIf SettingsAccess.GetSettings().WinUpdate = 2 Then
+        ElseIf My.Settings.WinUpdate = 2 Then
             CboWinUpdate.SelectedIndex = 1
         Else
             CboWinUpdate.SelectedIndex = -1
@@ -266,115 +266,115 @@ Public Class FrmUsrProfile
             ' when all twelve combos have a choice. BtnOK has no DialogResult of its own. The
             ' dialog therefore closes only when DialogResult is set to OK after saving, and a
             ' failed check leaves it open.
-            SettingsAccess.GetSettings().Printer = 1
+            My.Settings.Printer = 1
         ElseIf CboPrinter.SelectedIndex = 1 Then
-            SettingsAccess.GetSettings().Printer = 2
+            My.Settings.Printer = 2
         Else
             WarnWhenCmBoxEmpty(CboPrinter, BtnColHardware)
             Exit Sub
         End If
         If CboScanner.SelectedIndex = 0 Then
-            SettingsAccess.GetSettings().Scanner = 1
+            My.Settings.Scanner = 1
         ElseIf CboScanner.SelectedIndex = 1 Then
-            SettingsAccess.GetSettings().Scanner = 2
+            My.Settings.Scanner = 2
         Else
             WarnWhenCmBoxEmpty(CboScanner, BtnColHardware)
             Exit Sub
         End If
         If CboTabletPC.SelectedIndex = 0 Then
-            SettingsAccess.GetSettings().TabletPC = 1
+            My.Settings.TabletPC = 1
         ElseIf CboTabletPC.SelectedIndex = 1 Then
-            SettingsAccess.GetSettings().TabletPC = 2
+            My.Settings.TabletPC = 2
         Else
             WarnWhenCmBoxEmpty(CboTabletPC, BtnColHardware)
             Exit Sub
         End If
         'Security Group
         If CboWinDefender.SelectedIndex = 0 Then
-            SettingsAccess.GetSettings().WinDefender = 1
+            My.Settings.WinDefender = 1
         ElseIf CboWinDefender.SelectedIndex = 1 Then
-            SettingsAccess.GetSettings().WinDefender = 2
+            My.Settings.WinDefender = 2
         Else
             WarnWhenCmBoxEmpty(CboWinDefender, BtnColSecurity)
             Exit Sub
         End If
         If CboWinFirewall.SelectedIndex = 0 Then
-            SettingsAccess.GetSettings().WinFirewall = 1
+            My.Settings.WinFirewall = 1
         ElseIf CboWinFirewall.SelectedIndex = 1 Then
-            SettingsAccess.GetSettings().WinFirewall = 2
+            My.Settings.WinFirewall = 2
         Else
             WarnWhenCmBoxEmpty(CboWinFirewall, BtnColSecurity)
             Exit Sub
         End If
         If CboWinBackup.SelectedIndex = 0 Then
-            SettingsAccess.GetSettings().WinBackup = 1
+            My.Settings.WinBackup = 1
         ElseIf CboWinBackup.SelectedIndex = 1 Then
-            SettingsAccess.GetSettings().WinBackup = 2
+            My.Settings.WinBackup = 2
         Else
             WarnWhenCmBoxEmpty(CboWinBackup, BtnColSecurity)
             Exit Sub
         End If
         'Network Group
         If CboInternet.SelectedIndex = 0 Then
-            SettingsAccess.GetSettings().Internet = 1
+            My.Settings.Internet = 1
         ElseIf CboInternet.SelectedIndex = 1 Then
-            SettingsAccess.GetSettings().Internet = 2
+            My.Settings.Internet = 2
         Else
             WarnWhenCmBoxEmpty(CboInternet, BtnColNetwork)
             Exit Sub
         End If
         If CboNetwork.SelectedIndex = 0 Then
-            SettingsAccess.GetSettings().Network = 1
+            My.Settings.Network = 1
         ElseIf CboNetwork.SelectedIndex = 1 Then
-            SettingsAccess.GetSettings().Network = 2
+            My.Settings.Network = 2
         Else
             WarnWhenCmBoxEmpty(CboNetwork, BtnColNetwork)
             Exit Sub
         End If
         If CboWirelessNet.SelectedIndex = 0 Then
-            SettingsAccess.GetSettings().WirelessNet = 1
+            My.Settings.WirelessNet = 1
         ElseIf CboWirelessNet.SelectedIndex = 1 Then
-            SettingsAccess.GetSettings().WirelessNet = 2
+            My.Settings.WirelessNet = 2
         Else
             WarnWhenCmBoxEmpty(CboWirelessNet, BtnColNetwork)
             Exit Sub
         End If
         'Function Group
         If CboWinAero.SelectedIndex = 0 Then
-            SettingsAccess.GetSettings().WinAero = 1
+            My.Settings.WinAero = 1
         ElseIf CboWinAero.SelectedIndex = 1 Then
-            SettingsAccess.GetSettings().WinAero = 2
+            My.Settings.WinAero = 2
         Else
             WarnWhenCmBoxEmpty(CboWinAero, BtnColFunctions)
             Exit Sub
         End If
         If CboCompatibility.SelectedIndex = 0 Then
-            SettingsAccess.GetSettings().Compatibility = 1
+            My.Settings.Compatibility = 1
         ElseIf CboCompatibility.SelectedIndex = 1 Then
-            SettingsAccess.GetSettings().Compatibility = 2
+            My.Settings.Compatibility = 2
         Else
             WarnWhenCmBoxEmpty(CboCompatibility, BtnColFunctions)
             Exit Sub
         End If
         If CboMediaCntr.SelectedIndex = 0 Then
-            SettingsAccess.GetSettings().MediaCntr = 1
+            My.Settings.MediaCntr = 1
         ElseIf CboMediaCntr.SelectedIndex = 1 Then
-            SettingsAccess.GetSettings().MediaCntr = 2
+            My.Settings.MediaCntr = 2
         Else
             WarnWhenCmBoxEmpty(CboMediaCntr, BtnColFunctions)
             Exit Sub
         End If
         If CboWinUpdate.SelectedIndex = 0 Then
-            SettingsAccess.GetSettings().WinUpdate = 1
+            My.Settings.WinUpdate = 1
         ElseIf CboWinUpdate.SelectedIndex = 1 Then
-            SettingsAccess.GetSettings().WinUpdate = 2
+            My.Settings.WinUpdate = 2
         Else
             WarnWhenCmBoxEmpty(CboWinUpdate, BtnColFunctions)
             Exit Sub
         End If
 
         'save Settings
-        SettingsAccess.GetSettings().Save()
+        My.Settings.Save()
         'Animate service list
         MainGui.AnimateDsp()
         'Set Dialogue Result to OK
