@@ -68,15 +68,4 @@ Module Links
 
 End Module
 
-''' <summary>
-''' The main window, as the dialogs call it.
-''' </summary>
-Friend NotInheritable Class MainGui
-
-    Friend Shared Sub AnimateDsp()
-        My.Forms.FrmMain.UpdateStatus()
-    End Sub
-
-End Class
-
 End Namespace

@@ -33,24 +33,6 @@ Friend Module Resources2
         End Get
     End Property
 
-    Friend ReadOnly Property Global_CheckComplete() As Global.System.Drawing.Bitmap
-        Get
-            Return Complete
-        End Get
-    End Property
-
-    Friend ReadOnly Property dil() As Global.System.Drawing.Bitmap
-        Get
-            Return Complete
-        End Get
-    End Property
-
-    Friend ReadOnly Property TrkApply() As Global.System.Drawing.Bitmap
-        Get
-            Return Complete
-        End Get
-    End Property
-
     '''<summary>
     '''  The image of the progress dialogs while they work.
     '''</summary>

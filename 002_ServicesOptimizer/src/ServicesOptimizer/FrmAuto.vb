@@ -141,7 +141,7 @@ Public Class FrmAuto
     Private Sub AutoTuneWorker_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles AutoTuneWorker.RunWorkerCompleted
 
         My.Forms.FrmProgress.Text = ResourceStrings.GetResourceString(-182631045)
-        My.Forms.FrmProgress.IconPicture.Image = Resources2.Global_CheckComplete
+        My.Forms.FrmProgress.IconPicture.Image = Resources2.Complete
         My.Forms.FrmProgress.ProgressLabel.Text = ResourceStrings.GetResourceString(-182630776)
         My.Forms.FrmProgress.ProgressBar.Value = 100
         If EnableLog Then

@@ -500,7 +500,7 @@ Public Class FrmManual
     ''' </summary>
     Private Sub BWManTuneUp_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles BWManTuneUp.RunWorkerCompleted
         My.Forms.FrmProgress.Text = "Оптимизация Завершена"
-        My.Forms.FrmProgress.IconPicture.Image = Resources2.dil
+        My.Forms.FrmProgress.IconPicture.Image = Resources2.Complete
         My.Forms.FrmProgress.ProgressLabel.Text = "Вы можете изменить состояние служб в любое время"
         ' An error, such as a service that can't be set to Manual, ends the run; the dialog says so.
         If e.Error IsNot Nothing Then My.Forms.FrmProgress.ProgressLabel.Text = "Не удалось изменить службу: " & e.Error.Message
@@ -630,123 +630,5 @@ Public Class FrmManual
         End Try
     End Sub
 
-    ''' <summary>
-    ''' The 38 service combos by number, in the order of ListCombo and BWManTuneUp_DoWork, as
-    ''' FrmCProfile writes them.
-    ''' </summary>
-    Friend Function Service01() As ComboBox
-        Return Me.CboThemes
-    End Function
-    Friend Function Service02() As ComboBox
-        Return Me.CboWinAero
-    End Function
-    Friend Function Service03() As ComboBox
-        Return Me.CboMediaCntr
-    End Function
-    Friend Function Service04() As ComboBox
-        Return Me.CboMediaShare
-    End Function
-    Friend Function Service05() As ComboBox
-        Return Me.CboWinSearch
-    End Function
-    Friend Function Service06() As ComboBox
-        Return Me.CboCompatibility
-    End Function
-    Friend Function Service07() As ComboBox
-        Return Me.CboDiagnostics
-    End Function
-    Friend Function Service08() As ComboBox
-        Return Me.CboPrinter
-    End Function
-    Friend Function Service09() As ComboBox
-        Return Me.CboScanner
-    End Function
-    Friend Function Service10() As ComboBox
-        Return Me.CboTabletPC
-    End Function
-    Friend Function Service11() As ComboBox
-        Return Me.CboSystemEvent
-    End Function
-    Friend Function Service12() As ComboBox
-        Return Me.CboSecondLogon
-    End Function
-    Friend Function Service13() As ComboBox
-        Return Me.CboErrReport
-    End Function
-    Friend Function Service14() As ComboBox
-        Return Me.CboDefrag
-    End Function
-    Friend Function Service15() As ComboBox
-        Return Me.CboBlueTooth
-    End Function
-    Friend Function Service16() As ComboBox
-        Return Me.CboDiskSpot
-    End Function
-    Friend Function Service17() As ComboBox
-        Return Me.CboHyperV
-    End Function
-    Friend Function Service18() As ComboBox
-        Return Me.CboSecCntr
-    End Function
-    Friend Function Service19() As ComboBox
-        Return Me.CboWinUpdate
-    End Function
-    Friend Function Service20() As ComboBox
-        Return Me.CboWinDefender
-    End Function
-    Friend Function Service21() As ComboBox
-        Return Me.CboWinFirewall
-    End Function
-    Friend Function Service22() As ComboBox
-        Return Me.CboWinBackup
-    End Function
-    Friend Function Service23() As ComboBox
-        Return Me.CboRmtReg
-    End Function
-    Friend Function Service24() As ComboBox
-        Return Me.CboIPSec
-    End Function
-    Friend Function Service25() As ComboBox
-        Return Me.CboDHCP
-    End Function
-    Friend Function Service26() As ComboBox
-        Return Me.CboDNS
-    End Function
-    Friend Function Service27() As ComboBox
-        Return Me.CboWorkstation
-    End Function
-    Friend Function Service28() As ComboBox
-        Return Me.CboComputerBrowser
-    End Function
-    Friend Function Service29() As ComboBox
-        Return Me.CboFunctionDiscovery
-    End Function
-    Friend Function Service30() As ComboBox
-        Return Me.CboServer
-    End Function
-    Friend Function Service31() As ComboBox
-        Return Me.CboNetBIOSHelper
-    End Function
-    Friend Function Service32() As ComboBox
-        Return Me.CboTerminal
-    End Function
-    Friend Function Service33() As ComboBox
-        Return Me.CboUPnP
-    End Function
-    Friend Function Service34() As ComboBox
-        Return Me.CboOfflineFiles
-    End Function
-    Friend Function Service35() As ComboBox
-        Return Me.CboIPv6
-    End Function
-    Friend Function Service36() As ComboBox
-        Return Me.CboWebClient
-    End Function
-    Friend Function Service37() As ComboBox
-        Return Me.CboWinTime
-    End Function
-    Friend Function Service38() As ComboBox
-        Return Me.CboWirelessNet
-    End Function
 End Class
 End Namespace

@@ -378,7 +378,7 @@ Partial Public Class FrmProfiles
             FrmProgress.ProgressLabel.Text = "Unable to apply the profile." & vbCrLf & e.Error.Message
         Else
             FrmProgress.Text = "Operation completed"
-            FrmProgress.IconPicture.Image = Resources2.TrkApply
+            FrmProgress.IconPicture.Image = Resources2.Complete
             FrmProgress.ProgressLabel.Text = "Operation completed. The profile has been applied."
         End If
         ' The bar is set to full and Cancel is re-enabled so the user can close the dialog.

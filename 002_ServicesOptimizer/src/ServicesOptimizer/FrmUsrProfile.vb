@@ -375,8 +375,8 @@ Public Class FrmUsrProfile
 
         'save Settings
         My.Settings.Save()
-        'Animate service list
-        MainGui.AnimateDsp()
+        'Refresh the main window's status
+        My.Forms.FrmMain.UpdateStatus()
         'Set Dialogue Result to OK
         DialogResult = System.Windows.Forms.DialogResult.OK
     End Sub
