@@ -1,7 +1,7 @@
 ' 002 ServicesOptimizer, the profiles: the profiles manager (FrmProfiles, opened by the main window's
 ' SixthButton) with its preview (FrmProfilesView) and its New (FrmCSnapshot), FrmManual's
 ' save-as-profile dialog (FrmCProfile) and the profile file that the main window applies (ApplyProfile). The manager's profiles are *.ssp files in
-' AppDirectories.DocumentPath3: "1.2!description!date!" and then a service name with a digit
+' AppDirectories.SnapshotsPath: "1.2!description!date!" and then a service name with a digit
 ' (0 Disabled, 1 Manual, 2 Automatic) and "!" for each service. FrmCProfile's extension, first line
 ' and the service names of FrmManual's combos are hidden texts: the stand-in's numbers.
 Imports System.Reflection
@@ -14,10 +14,10 @@ Public Class ProfilesTests
 
     ''' <summary>Empties the profiles folder and writes the profiles given as name, text, name, text...</summary>
     Private Sub WriteProfiles(ParamArray nameAndText() As String)
-        If Directory.Exists(AppDirectories.DocumentPath3) Then Directory.Delete(AppDirectories.DocumentPath3, True)
-        Directory.CreateDirectory(AppDirectories.DocumentPath3)
+        If Directory.Exists(AppDirectories.SnapshotsPath) Then Directory.Delete(AppDirectories.SnapshotsPath, True)
+        Directory.CreateDirectory(AppDirectories.SnapshotsPath)
         For i As Integer = 0 To nameAndText.Length - 1 Step 2
-            File.WriteAllText(AppDirectories.DocumentPath3 & nameAndText(i) & ".ssp", nameAndText(i + 1))
+            File.WriteAllText(AppDirectories.SnapshotsPath & nameAndText(i) & ".ssp", nameAndText(i + 1))
         Next
     End Sub
 
@@ -70,7 +70,7 @@ Public Class ProfilesTests
     ''' </summary>
     Public Sub ProfileSavedFromTheManualViewIsAppliedByApplyProfile()
         WriteProfiles()
-        Dim file As String = AppDirectories.DocumentPath3 & "Mine-182626053"
+        Dim file As String = AppDirectories.SnapshotsPath & "Mine-182626053"
         Dim main As FrmMain = StartMain(My.MyProject.Application, My.MyProject.Forms.FrmMain, file)
         main.ManualButton.PerformClick()
         Dim manual As FrmManual = My.MyProject.Forms.FrmManual
@@ -169,7 +169,7 @@ Public Class ProfilesTests
             CheckEqual("4 2", StartType("Spooler") & " " & StartType("W32Time"), "services changed")
             Invoke(manager, "FrmProfiles_KeyDown", manager, New KeyEventArgs(Keys.F5))
             Dim snapshot As ListViewItem = manager.ProfileList.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text.StartsWith(AppDirectories.AutoSnapshotName))
-            Dim saved As String = File.ReadAllText(AppDirectories.DocumentPath3 & snapshot.Text & ".ssp")
+            Dim saved As String = File.ReadAllText(AppDirectories.SnapshotsPath & snapshot.Text & ".ssp")
             Check(saved.Contains("!Spooler2!") AndAlso saved.Contains("!W32Time1!"), "the snapshot holds the start types from before: " & saved)
         Finally
             ' Back to the stand-in's first state, which other tests expect.
@@ -184,13 +184,13 @@ Public Class ProfilesTests
         SelectProfile(manager, "Drop")
         Answers.Enqueue(DialogResult.No)
         manager.DeleteButton.PerformClick()
-        Check(File.Exists(AppDirectories.DocumentPath3 & "Drop.ssp"), "kept when not confirmed")
+        Check(File.Exists(AppDirectories.SnapshotsPath & "Drop.ssp"), "kept when not confirmed")
         Answers.Enqueue(DialogResult.Yes)
         manager.DeleteButton.PerformClick()
         CheckEqual("Keep Profiles: 1", Column(manager.ProfileList, 0) & " " & manager.CountLabel.Text, "deleted and the list reloaded")
         Answers.Enqueue(DialogResult.Yes)
         manager.DeleteButton.PerformClick()
-        CheckEqual(0, Directory.GetFiles(AppDirectories.DocumentPath3).Length, "last one deleted")
+        CheckEqual(0, Directory.GetFiles(AppDirectories.SnapshotsPath).Length, "last one deleted")
         Check(manager.ApplyButton.Enabled = ComponentFactory.Krypton.Toolkit.ButtonEnabled.[False] AndAlso manager.ProfileList.ContextMenuStrip Is Nothing, "nothing left to act on")
         Check(Messages(0).EndsWith("Drop"), "the profile named in the question")
     End Sub
@@ -229,7 +229,7 @@ Public Class ProfilesTests
         ChooseFile(manager.ImportDialog, Path.Combine(outside, "Mine.ssp"))
         manager.ImportButton.PerformClick()
         CheckEqual("A profile with the same file name already exists. Action aborted.", String.Join("|", Messages), "existing name refused")
-        Check(File.ReadAllText(AppDirectories.DocumentPath3 & "Mine.ssp").Contains("!Mine!"), "own profile kept")
+        Check(File.ReadAllText(AppDirectories.SnapshotsPath & "Mine.ssp").Contains("!Mine!"), "own profile kept")
     End Sub
 
 End Class

@@ -237,7 +237,7 @@ Public Class ServicesManagerTests
             backup.BtnOK.PerformClick()
         End Sub)
         manager.BackupButton.PerformClick()
-        Dim saved As String = IO.File.ReadAllText(AppDirectories.DocumentPath3 & "Backup9.ssp")
+        Dim saved As String = IO.File.ReadAllText(AppDirectories.SnapshotsPath & "Backup9.ssp")
         Check(saved.StartsWith("1.2!Before the changes!") AndAlso saved.Contains("!Spooler2!") AndAlso saved.Contains("!wuauserv1!") AndAlso saved.Contains("!Browser0!"), "start types saved: " & saved)
         Dim profiles As FrmProfiles = My.MyProject.Forms.FrmProfiles
         profiles.Show()
@@ -298,9 +298,9 @@ Public Class ServicesManagerTests
         diagnostics.Show()
         Analyse(diagnostics)()
         Settings("WaitInterval") = wait
-        Dim before As String() = If(IO.Directory.Exists(AppDirectories.DocumentPath4), IO.Directory.GetFiles(AppDirectories.DocumentPath4, "ServiceLog_*.txt"), New String() {})
+        Dim before As String() = If(IO.Directory.Exists(AppDirectories.BackupPath), IO.Directory.GetFiles(AppDirectories.BackupPath, "ServiceLog_*.txt"), New String() {})
         diagnostics.BtnExport.PerformClick()
-        Dim written As String() = IO.Directory.GetFiles(AppDirectories.DocumentPath4, "ServiceLog_*.txt").Except(before).ToArray()
+        Dim written As String() = IO.Directory.GetFiles(AppDirectories.BackupPath, "ServiceLog_*.txt").Except(before).ToArray()
         CheckEqual(1, written.Length, "one log written")
         Dim log As String = IO.File.ReadAllText(written(0))
         CheckEqual(31, log.Split(CChar(vbLf)).Count(Function(line) line.StartsWith(vbTab)), "a line for each row")

@@ -177,10 +177,10 @@ Public Class ServicesOptimizerTests
     Public Sub OldAutomaticSnapshotsAreDeletedAfterTheirDays()
         Settings.Time = 14
         Settings.AutoUpdate = False
-        Directory.CreateDirectory(AppDirectories.DocumentPath3)
-        Dim oldAuto As String = AppDirectories.DocumentPath3 & AppDirectories.AutoSnapshotName & "old.ssp"
-        Dim newAuto As String = AppDirectories.DocumentPath3 & AppDirectories.AutoSnapshotName & "new.ssp"
-        Dim oldOwn As String = AppDirectories.DocumentPath3 & "Mine.ssp"
+        Directory.CreateDirectory(AppDirectories.SnapshotsPath)
+        Dim oldAuto As String = AppDirectories.SnapshotsPath & AppDirectories.AutoSnapshotName & "old.ssp"
+        Dim newAuto As String = AppDirectories.SnapshotsPath & AppDirectories.AutoSnapshotName & "new.ssp"
+        Dim oldOwn As String = AppDirectories.SnapshotsPath & "Mine.ssp"
         For Each file As String In {oldAuto, newAuto, oldOwn}
             IO.File.WriteAllText(file, "1.2!x!" & Date.Now.ToString() & "!")
         Next

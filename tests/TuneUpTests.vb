@@ -43,9 +43,9 @@ Public Class TuneUpTests
                        If progress Is Nothing OrElse Not progress.Visible OrElse Not progress.OkButton.Enabled Then Return
                        If useReport Then
                            Check(progress.ServiceReportLink.Visible, "report link shown")
-                           Dim before As String() = If(Directory.Exists(AppDirectories.DocumentPath4), Directory.GetFiles(AppDirectories.DocumentPath4), New String() {})
+                           Dim before As String() = If(Directory.Exists(AppDirectories.BackupPath), Directory.GetFiles(AppDirectories.BackupPath), New String() {})
                            Invoke(progress.ServiceReportLink, "OnClick", EventArgs.Empty)
-                           Dim written As String = Directory.GetFiles(AppDirectories.DocumentPath4).Except(before).Single()
+                           Dim written As String = Directory.GetFiles(AppDirectories.BackupPath).Except(before).Single()
                            report = File.ReadAllText(written, System.Text.Encoding.Default)
                        Else
                            progress.OkButton.PerformClick()
@@ -167,7 +167,7 @@ Public Class TuneUpTests
         Settings.AutoSnapshots = True
         main.AutoButton.PerformClick()
         Dim view As FrmAuto = CType(main.MdiChildren.Single(), FrmAuto)
-        Dim before As Integer = If(Directory.Exists(AppDirectories.DocumentPath3), Directory.GetFiles(AppDirectories.DocumentPath3, AppDirectories.AutoSnapshotName & "*.ssp").Length, 0)
+        Dim before As Integer = If(Directory.Exists(AppDirectories.SnapshotsPath), Directory.GetFiles(AppDirectories.SnapshotsPath, AppDirectories.AutoSnapshotName & "*.ssp").Length, 0)
         Dim failed As Boolean
         Try
             view.OptimizeButton.PerformClick()
@@ -176,7 +176,7 @@ Public Class TuneUpTests
             failed = True
         End Try
         Check(failed, "hidden registry path read")
-        CheckEqual(before + 1, Directory.GetFiles(AppDirectories.DocumentPath3, AppDirectories.AutoSnapshotName & "*.ssp").Length, "automatic snapshot saved")
+        CheckEqual(before + 1, Directory.GetFiles(AppDirectories.SnapshotsPath, AppDirectories.AutoSnapshotName & "*.ssp").Length, "automatic snapshot saved")
         Check(Not view.AutoTuneWorker.IsBusy, "no change started")
     End Sub
 

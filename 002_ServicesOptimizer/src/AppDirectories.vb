@@ -7,21 +7,21 @@ Module AppDirectories
     Friend CurrentPath As String
 
     'Make the profile locations available
-    Friend ReadOnly DocumentPath1 As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\ServicesOptimizer\"
+    Friend ReadOnly AppDocumentsPath As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\ServicesOptimizer\"
     ''' <summary>
     ''' Built once when the module loads. Each path ends in a backslash so callers can append a file
     ''' name directly. Backup sits inside Snapshots.
     ''' </summary>
-    Friend ReadOnly DocumentPath2 As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\ServicesOptimizer\Profiles\Customized\"
-    Friend ReadOnly DocumentPath3 As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\ServicesOptimizer\Snapshots\"
-    Friend ReadOnly DocumentPath4 As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\ServicesOptimizer\Snapshots\Backup\"
-    Friend ReadOnly DocumentPath5 As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\ServicesOptimizer\Diagnostics\"
+    Friend ReadOnly CustomizedProfilesPath As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\ServicesOptimizer\Profiles\Customized\"
+    Friend ReadOnly SnapshotsPath As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\ServicesOptimizer\Snapshots\"
+    Friend ReadOnly BackupPath As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\ServicesOptimizer\Snapshots\Backup\"
+    Friend ReadOnly DiagnosticsPath As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\ServicesOptimizer\Diagnostics\"
 
     'The details of the last tune-up, for the report link of the progress dialog
     Friend ReportText As String
 
     ''' <summary>
-    ''' Automatic snapshots are profiles in DocumentPath3 whose name starts with this text.
+    ''' Automatic snapshots are profiles in SnapshotsPath whose name starts with this text.
     ''' </summary>
     Friend Const AutoSnapshotName As String = "AutoSnapshot "
 
@@ -52,7 +52,7 @@ Module AppDirectories
     ''' <summary>
     ''' The Start value of a service (2 Automatic, 3 Manual, 4 Disabled); 0 when it cannot be read.
     ''' </summary>
-    Friend Function GetProfileType(ByVal serviceName As String) As Byte
+    Friend Function GetStartValue(ByVal serviceName As String) As Byte
         Try
             Return CByte(My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\services\" & serviceName, "Start", 0))
         Catch ex As Exception
@@ -61,15 +61,15 @@ Module AppDirectories
     End Function
 
     Friend Function GetServiceStartType(ByVal serviceName As String) As ServiceStartMode
-        Return CType(GetProfileType(serviceName), ServiceStartMode)
+        Return CType(GetStartValue(serviceName), ServiceStartMode)
     End Function
 
     ''' <summary>
     ''' Checks the name and description of a new snapshot (kind 0) or profile (kind 1). The name
-    ''' becomes a file name in DocumentPath3; a snapshot may not replace an existing one.
+    ''' becomes a file name in SnapshotsPath; a snapshot may not replace an existing one.
     ''' </summary>
     Friend Function IsCorrect(ByVal name As TextBox, ByVal description As TextBox, ByVal kind As Integer) As Boolean
-        If Not IO.Directory.Exists(DocumentPath3) Then IO.Directory.CreateDirectory(DocumentPath3)
+        If Not IO.Directory.Exists(SnapshotsPath) Then IO.Directory.CreateDirectory(SnapshotsPath)
         If String.IsNullOrWhiteSpace(name.Text) Then
             MessageBox.Show("Please enter a name first.", My.Application.Info.Description, MessageBoxButtons.OK, MessageBoxIcon.Error)
             name.Focus()
@@ -80,7 +80,7 @@ Module AppDirectories
             name.Focus()
             Return False
         End If
-        If kind = 0 AndAlso IO.File.Exists(DocumentPath3 & name.Text & ".ssp") Then
+        If kind = 0 AndAlso IO.File.Exists(SnapshotsPath & name.Text & ".ssp") Then
             MessageBox.Show("A snapshot with this name already exists.", My.Application.Info.Description, MessageBoxButtons.OK, MessageBoxIcon.Error)
             name.Focus()
             Return False
@@ -94,31 +94,31 @@ Module AppDirectories
     End Function
 
     ''' <summary>
-    ''' Saves the current start type of every service as a profile in DocumentPath3, in the
+    ''' Saves the current start type of every service as a profile in SnapshotsPath, in the
     ''' layout that FrmProfiles lists: 1.2!description!date!, then each service name with its
     ''' digit (0 Disabled, 1 Manual, 2 Automatic) and "!".
     ''' </summary>
-    Friend Sub CsvCreator(ByVal fileName As String, ByVal description As String)
-        If Not IO.Directory.Exists(DocumentPath3) Then IO.Directory.CreateDirectory(DocumentPath3)
+    Friend Sub SaveSnapshot(ByVal fileName As String, ByVal description As String)
+        If Not IO.Directory.Exists(SnapshotsPath) Then IO.Directory.CreateDirectory(SnapshotsPath)
         Dim profile As New System.Text.StringBuilder("1.2!" & description & "!" & Now.ToString() & "!")
         For Each service As ServiceControllerEx.ServiceControllerEx In ServiceControllerEx.ServiceControllerEx.GetServices()
-            Dim startType As Byte = GetProfileType(service.ServiceName)
+            Dim startType As Byte = GetStartValue(service.ServiceName)
             If startType >= 2 AndAlso startType <= 4 Then profile.Append(service.ServiceName & (4 - startType).ToString() & "!")
         Next
-        IO.File.WriteAllText(DocumentPath3 & IO.Path.ChangeExtension(fileName, ".ssp"), profile.ToString(), System.Text.Encoding.Default)
+        IO.File.WriteAllText(SnapshotsPath & IO.Path.ChangeExtension(fileName, ".ssp"), profile.ToString(), System.Text.Encoding.Default)
     End Sub
 
     'The automatic snapshot, taken before services are changed
     Friend Sub TakeSnapshot()
-        CsvCreator(AutoSnapshotName & Now.ToString("yyyy-MM-dd HH-mm-ss") & ".ssp", "Automatic snapshot")
+        SaveSnapshot(AutoSnapshotName & Now.ToString("yyyy-MM-dd HH-mm-ss") & ".ssp", "Automatic snapshot")
     End Sub
 
     ''' <summary>
-    ''' Applies a profile in CsvCreator's layout: digit 0, 1 or 2 makes the service Disabled,
+    ''' Applies a profile in SaveSnapshot's layout: digit 0, 1 or 2 makes the service Disabled,
     ''' Manual or Automatic. Services that are not installed are skipped; when an installed one
     ''' can't be changed, the others are still applied and its error is thrown at the end.
     ''' </summary>
-    Friend Sub DB_SetProfile(ByVal file As String)
+    Friend Sub SetProfile(ByVal file As String)
         Dim entries() As String = IO.File.ReadAllText(file, System.Text.Encoding.Default).Split("!"c)
         Dim failure As Exception = Nothing
         For X As Integer = 3 To entries.Length - 1
@@ -128,7 +128,7 @@ Module AppDirectories
                     svcEx.ServiceName = entry.Substring(0, entry.Length - 1)
                     svcEx.StartupType = {"Disabled", "Manual", "Automatic"}(CInt(entry.Substring(entry.Length - 1)))
                 Catch ex As Exception
-                    If GetProfileType(svcEx.ServiceName) <> 0 Then failure = ex
+                    If GetStartValue(svcEx.ServiceName) <> 0 Then failure = ex
                 End Try
                 svcEx.Close()
             End If

@@ -45,7 +45,7 @@ Public Class FrmCProfile
 
     Private Sub createProfile(ByVal sender As Object, ByVal e As EventArgs) Handles BtnOK.Click
         If AppDirectories.IsCorrect(TxtProfileName, TxtProfileDescription, 1) Then
-            Dim path As String = AppDirectories.DocumentPath3 & TxtProfileName.Text & ResourceStrings.GetResourceString(-182626053)
+            Dim path As String = AppDirectories.SnapshotsPath & TxtProfileName.Text & ResourceStrings.GetResourceString(-182626053)
 
             ' Append is False, so a profile with the same name is overwritten. Encoding.Default is
             ' the system ANSI code page.

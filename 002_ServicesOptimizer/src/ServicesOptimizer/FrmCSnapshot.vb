@@ -134,7 +134,7 @@ Public Class FrmCSnapshot
             ' file. The name gets ".snp" appended, so "Default" becomes "Default.snp" (at most 50
             ' + 4 = 54 characters, given MaxLength 50). DialogResult is set after this call, so if
             ' it throws, the dialog stays open.
-            AppDirectories.CsvCreator((Me.TxtShotName.Text & ".snp"), Me.TxtShotDescription.Text)
+            AppDirectories.SaveSnapshot((Me.TxtShotName.Text & ".snp"), Me.TxtShotDescription.Text)
 
             ' // Set the "FrmCSnapshot" Window's DialogResult as "DialogResult.OK" when everything's valid and the User have clicked "OK"
 

@@ -104,14 +104,14 @@ Public Class FrmDiagnostics
     Private Sub BtnExport_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnExport.Click
 
         'creazione e richiamo file txt
-        If Not (Directory.Exists(AppDirectories.DocumentPath4)) Then
-            Directory.CreateDirectory(AppDirectories.DocumentPath4)
+        If Not (Directory.Exists(AppDirectories.BackupPath)) Then
+            Directory.CreateDirectory(AppDirectories.BackupPath)
         End If
 
         Dim Random As New Random()
         ' The file name is a random number from 0 to 9999. If the name is already taken, the
         ' earlier log is overwritten.
-        Dim TempFile As String = AppDirectories.DocumentPath4 & "\ServiceLog_" & Random.Next(0, 10000).ToString() & ".txt"
+        Dim TempFile As String = AppDirectories.BackupPath & "\ServiceLog_" & Random.Next(0, 10000).ToString() & ".txt"
 
         If File.Exists(TempFile) Then
             ' Clears read-only and similar attributes so that Delete does not fail on them.

@@ -410,8 +410,8 @@ Partial Public Class FrmMain
     ''' Deletes the automatic snapshots older than the days of My.Settings.Time.
     ''' </summary>
     Private Sub StartScheduledOptimization()
-        If System.IO.Directory.Exists(AppDirectories.DocumentPath3) Then
-            For Each snapshot As String In System.IO.Directory.GetFiles(AppDirectories.DocumentPath3, AppDirectories.AutoSnapshotName & "*.ssp")
+        If System.IO.Directory.Exists(AppDirectories.SnapshotsPath) Then
+            For Each snapshot As String In System.IO.Directory.GetFiles(AppDirectories.SnapshotsPath, AppDirectories.AutoSnapshotName & "*.ssp")
                 If System.IO.File.GetLastWriteTime(snapshot) < Date.Now.AddDays(-My.Settings.Time) Then
                     System.IO.File.Delete(snapshot)
                 End If

@@ -435,11 +435,11 @@ Public Class FrmManual
     ''' services are never changed.
     ''' </summary>
     Private Sub ComboProfiles(ByVal CboCntrl As ComboBox)
-        If AppDirectories.GetProfileType(CboCntrl.Tag.ToString()) = 2 Then
+        If AppDirectories.GetStartValue(CboCntrl.Tag.ToString()) = 2 Then
             CboCntrl.SelectedIndex = 0
-        ElseIf AppDirectories.GetProfileType(CboCntrl.Tag.ToString()) = 3 Then
+        ElseIf AppDirectories.GetStartValue(CboCntrl.Tag.ToString()) = 3 Then
             CboCntrl.SelectedIndex = 1
-        ElseIf AppDirectories.GetProfileType(CboCntrl.Tag.ToString()) = 4 Then
+        ElseIf AppDirectories.GetStartValue(CboCntrl.Tag.ToString()) = 4 Then
             CboCntrl.SelectedIndex = 2
         Else
             CboCntrl.Enabled = False

@@ -74,7 +74,7 @@ Partial Public Class FrmProfiles
         For X = 0 To ProfileList.SelectedItems.Count - 1
             ' MultiSelect is off, so this runs at most once. When the selection is cleared,
             ' ProFile keeps the last selected path.
-            ProFile = AppDirectories.DocumentPath3 & ProfileList.Items(ProfileList.SelectedItems(X).Index).Text.Trim(" "c) & ".ssp"
+            ProFile = AppDirectories.SnapshotsPath & ProfileList.Items(ProfileList.SelectedItems(X).Index).Text.Trim(" "c) & ".ssp"
         Next X
     End Sub
 
@@ -242,12 +242,12 @@ Partial Public Class FrmProfiles
         If ImportDialog.ShowDialog(Me) = DialogResult.OK Then
             ' SafeFileName is the bare file name, so an existing profile of that name is never
             ' overwritten even though Copy allows it.
-            If File.Exists(AppDirectories.DocumentPath3 & ImportDialog.SafeFileName) Then
+            If File.Exists(AppDirectories.SnapshotsPath & ImportDialog.SafeFileName) Then
                 MessageBox.Show("A profile with the same file name already exists. Action aborted.", My.Application.Info.Description, MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Exit Sub
             Else
                 Try
-                    IO.File.Copy(ImportDialog.FileName, AppDirectories.DocumentPath3 & ImportDialog.SafeFileName, True)
+                    IO.File.Copy(ImportDialog.FileName, AppDirectories.SnapshotsPath & ImportDialog.SafeFileName, True)
                 Catch ex As Exception
                     MessageBox.Show("Unable to import the profile.", My.Application.Info.Description, MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End Try
@@ -263,8 +263,8 @@ Partial Public Class FrmProfiles
     ''' is missing. Every action that changes files calls this so the list matches the disk.
     ''' </summary>
     Private Sub FrmProfiles_Resize()
-        If Not Directory.Exists(AppDirectories.DocumentPath3) Then Directory.CreateDirectory(AppDirectories.DocumentPath3)
-        Dim DirInfo As System.IO.DirectoryInfo = New System.IO.DirectoryInfo(AppDirectories.DocumentPath3)
+        If Not Directory.Exists(AppDirectories.SnapshotsPath) Then Directory.CreateDirectory(AppDirectories.SnapshotsPath)
+        Dim DirInfo As System.IO.DirectoryInfo = New System.IO.DirectoryInfo(AppDirectories.SnapshotsPath)
         ProfileList.BeginUpdate()
         ProfileList.Items.Clear()
         For Each fil As System.IO.FileInfo In DirInfo.GetFiles("*.ssp", SearchOption.TopDirectoryOnly)
@@ -369,7 +369,7 @@ Partial Public Class FrmProfiles
 
 #Region "Background worker"
     Private Sub ProfileWorker_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles ProfileWorker.DoWork
-        AppDirectories.DB_SetProfile(ProFile)
+        AppDirectories.SetProfile(ProFile)
     End Sub
 
     Private Sub ProfileWorker_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles ProfileWorker.RunWorkerCompleted

@@ -24,9 +24,9 @@ Public Class FrmProgress
     End Sub
 
     Private Sub AvseReportToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ServiceReportLink.LinkClicked
-        If System.IO.Directory.Exists(DocumentPath4) = False Then System.IO.Directory.CreateDirectory(DocumentPath4)
+        If System.IO.Directory.Exists(BackupPath) = False Then System.IO.Directory.CreateDirectory(BackupPath)
         ' Names run from Report_0.txt to Report_9999.txt, and a name already in use is replaced.
-        Dim Random As New Random, ReportFullName As String = DocumentPath4 & "\Report_" & Random.Next(0, 10000).ToString & ".txt"
+        Dim Random As New Random, ReportFullName As String = BackupPath & "\Report_" & Random.Next(0, 10000).ToString & ".txt"
         ' Attributes are cleared first because a read-only file cannot be deleted.
         If System.IO.File.Exists(ReportFullName) Then System.IO.File.SetAttributes(ReportFullName, IO.FileAttributes.Normal) : System.IO.File.Delete(ReportFullName)
         Dim SW As New StreamWriter(ReportFullName, False, System.Text.Encoding.Default)

@@ -233,11 +233,11 @@ Public Class FrmSrvcMngr
             End If
             ' This mapping (2 Automatic, 3 Manual, anything else Disabled) must stay the same as
             ' ReadServicesMngr. Otherwise the check marks and the Startup Type column disagree.
-            If AppDirectories.GetProfileType(SrvcName) = 2 Then
+            If AppDirectories.GetStartValue(SrvcName) = 2 Then
                 AutomaticMenuItem.Checked = True
                 ManualMenuItem.Checked = False
                 DisabledMenuItem.Checked = False
-            ElseIf AppDirectories.GetProfileType(SrvcName) = 3 Then
+            ElseIf AppDirectories.GetStartValue(SrvcName) = 3 Then
                 AutomaticMenuItem.Checked = False
                 ManualMenuItem.Checked = True
                 DisabledMenuItem.Checked = False
@@ -556,7 +556,7 @@ Public Class FrmSrvcMngr
     'Menu - Export
     '-------------------------------------------------------------------
     Private Sub ClickedCopy(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExportMenuItem.Click
-        If Not System.IO.Directory.Exists(AppDirectories.DocumentPath4) Then System.IO.Directory.CreateDirectory(AppDirectories.DocumentPath4)
+        If Not System.IO.Directory.Exists(AppDirectories.BackupPath) Then System.IO.Directory.CreateDirectory(AppDirectories.BackupPath)
         Dim SaveFile As String
         Dim rnd As Random = New Random
         Dim RndOutput As Integer
@@ -564,7 +564,7 @@ Public Class FrmSrvcMngr
         ' number is overwritten after its attributes are reset to Normal, which removes a
         ' read-only flag.
         RndOutput = rnd.Next(0, 10000)
-        SaveFile = AppDirectories.DocumentPath4 & ResourceStrings.GetResourceString(-182638757) & RndOutput.ToString & ResourceStrings.GetResourceString(-182627992)
+        SaveFile = AppDirectories.BackupPath & ResourceStrings.GetResourceString(-182638757) & RndOutput.ToString & ResourceStrings.GetResourceString(-182627992)
         If System.IO.File.Exists(SaveFile) Then
             System.IO.File.SetAttributes(SaveFile, System.IO.FileAttributes.Normal)
             System.IO.File.Delete(SaveFile)
@@ -830,7 +830,7 @@ Public Class FrmSrvcMngr
     Private Shared Function ReadServicesMngr(ByVal Srvc As String) As String
         ' ClickedItem checks the startup menu items with the same mapping, so the two must change
         ' together.
-        Select Case AppDirectories.GetProfileType(Srvc)
+        Select Case AppDirectories.GetStartValue(Srvc)
             Case 2
                 Return "Automatic"
             Case 3
