@@ -4,7 +4,7 @@ Imports ComponentFactory.Krypton.Toolkit
 
 Namespace ServicesOptimizer
 Public Class FrmCProfile
-    Private Sub defaultSettings(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Shown
+    Private Sub FrmCProfile_Shown(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Shown
         ' Fields are cleared on every Shown, so a reused instance never keeps the previous name or
         ' description.
         TxtProfileName.Text = String.Empty
@@ -18,7 +18,7 @@ Public Class FrmCProfile
     ''' <summary>
     ''' KeyPreview is on, so F1 reaches the form even while a text box has focus.
     ''' </summary>
-    Private Sub helpRequested(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub FrmCProfile_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.F1 Then
             Help.ShowHelp(Me, Application.StartupPath & ResourceStrings.GetResourceString(-182629506), HelpNavigator.Topic, ResourceStrings.GetResourceString(-182626081))
             ' Marking the key handled stops the focused control from processing F1 as well.
@@ -26,7 +26,7 @@ Public Class FrmCProfile
         End If
     End Sub
 
-    Private Sub helpRequestedButton(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.HelpButtonClicked
+    Private Sub FrmCProfile_HelpButtonClicked(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.HelpButtonClicked
         e.Cancel = True ' the help is shown here; no context-help pointer
         If IO.File.Exists(Application.StartupPath & ResourceStrings.GetResourceString(-182629506)) Then
             Help.ShowHelp(Me, Application.StartupPath & ResourceStrings.GetResourceString(-182629506), HelpNavigator.Topic, ResourceStrings.GetResourceString(-182626081))

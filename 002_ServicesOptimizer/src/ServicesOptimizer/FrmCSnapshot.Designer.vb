@@ -23,24 +23,15 @@ Partial Class FrmCSnapshot
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Dim ___PnlMain As System.Windows.Forms.Panel = New System.Windows.Forms.Panel
-        Dim ___LnkShotsMngr As ComponentFactory.Krypton.Toolkit.KryptonLinkLabel = New ComponentFactory.Krypton.Toolkit.KryptonLinkLabel
-        Dim ___TxtShotDescription As System.Windows.Forms.TextBox = New System.Windows.Forms.TextBox
-        Dim ___LblShotDescription As System.Windows.Forms.Label = New System.Windows.Forms.Label
-        Dim ___TxtShotName As System.Windows.Forms.TextBox = New System.Windows.Forms.TextBox
-        Dim ___LblShotName As System.Windows.Forms.Label = New System.Windows.Forms.Label
-        Dim ___BtnOK As System.Windows.Forms.Button = New System.Windows.Forms.Button
-        Dim ___BtnCancel As System.Windows.Forms.Button = New System.Windows.Forms.Button
-        Dim ___HdrMain As ComponentFactory.Krypton.Toolkit.KryptonHeader = New ComponentFactory.Krypton.Toolkit.KryptonHeader
-        Me.PnlMain = ___PnlMain
-        Me.LnkShotsMngr = ___LnkShotsMngr
-        Me.TxtShotDescription = ___TxtShotDescription
-        Me.LblShotDescription = ___LblShotDescription
-        Me.TxtShotName = ___TxtShotName
-        Me.LblShotName = ___LblShotName
-        Me.BtnOK = ___BtnOK
-        Me.BtnCancel = ___BtnCancel
-        Me.HdrMain = ___HdrMain
+        Me.PnlMain = New System.Windows.Forms.Panel
+        Me.LnkShotsMngr = New ComponentFactory.Krypton.Toolkit.KryptonLinkLabel
+        Me.TxtShotDescription = New System.Windows.Forms.TextBox
+        Me.LblShotDescription = New System.Windows.Forms.Label
+        Me.TxtShotName = New System.Windows.Forms.TextBox
+        Me.LblShotName = New System.Windows.Forms.Label
+        Me.BtnOK = New System.Windows.Forms.Button
+        Me.BtnCancel = New System.Windows.Forms.Button
+        Me.HdrMain = New ComponentFactory.Krypton.Toolkit.KryptonHeader
         Me.PnlMain.SuspendLayout()
         Me.SuspendLayout()
         '

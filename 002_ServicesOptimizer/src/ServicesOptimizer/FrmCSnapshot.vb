@@ -61,10 +61,10 @@ Public Class FrmCSnapshot
     ''' <summary>
     ''' The help button only appears because MinimizeBox and MaximizeBox are both False.
     ''' </summary>
-    Private Sub FrmCSnapshot_HelpRequested(ByVal sender As Object, _
-                                           ByVal hlpevent As System.ComponentModel.CancelEventArgs) _
+    Private Sub FrmCSnapshot_HelpButtonClicked(ByVal sender As Object, _
+                                           ByVal e As System.ComponentModel.CancelEventArgs) _
                                        Handles MyBase.HelpButtonClicked
-        hlpevent.Cancel = True ' the help is shown here; no context-help pointer
+        e.Cancel = True ' the help is shown here; no context-help pointer
 
         ' // Check if the Window's Help File Exists.
 
@@ -130,10 +130,10 @@ Public Class FrmCSnapshot
 
         If AppDirectories.IsCorrect(Me.TxtShotName, Me.TxtShotDescription, 0) Then
 
-            ' Written only after ArgvValidator accepts the input, so a rejected name creates no
-            ' file. The name gets ".snp" appended, so "Default" becomes "Default.snp" (at most 50
-            ' + 4 = 54 characters, given MaxLength 50). DialogResult is set after this call, so if
-            ' it throws, the dialog stays open.
+            ' Written only after IsCorrect accepts the input, so a rejected name creates no
+            ' file. SaveSnapshot gives the name the extension ".ssp", so "Default" becomes
+            ' "Default.ssp". DialogResult is set after this call, so if it throws, the dialog
+            ' stays open.
             AppDirectories.SaveSnapshot((Me.TxtShotName.Text & ".snp"), Me.TxtShotDescription.Text)
 
             ' // Set the "FrmCSnapshot" Window's DialogResult as "DialogResult.OK" when everything's valid and the User have clicked "OK"

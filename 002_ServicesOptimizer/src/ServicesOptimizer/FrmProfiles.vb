@@ -6,9 +6,9 @@ Partial Public Class FrmProfiles
 
 #Region "Declarations"
     Private ProFile As String
-    Private FW As Integer
-    Private WW As Integer
-    Private ClickedCol As ColumnHeader
+    Private NewWidth As Integer
+    Private OldWidth As Integer
+    Private LastSortedColumn As ColumnHeader
     ''' <summary>
     ''' One shared controller serves every preview entry.
     ''' </summary>
@@ -19,7 +19,7 @@ Partial Public Class FrmProfiles
 #Region "Form"
     Private Sub FrmProfiles_Shown(sender As Object, e As System.EventArgs) Handles Me.Shown
         ' The list is filled before the form is made opaque, so it first appears fully loaded.
-        FrmProfiles_Resize()
+        LoadProfiles()
         Opacity = 1
         ProfileList.Focus()
     End Sub
@@ -30,7 +30,7 @@ Partial Public Class FrmProfiles
             e.Handled = True
         ElseIf e.KeyCode = Keys.F5 Then
             ' F5 reloads the list from disk.
-            FrmProfiles_Resize()
+            LoadProfiles()
             e.Handled = True
         End If
     End Sub
@@ -48,17 +48,17 @@ Partial Public Class FrmProfiles
     ''' The width at the start of the drag is kept so ResizeEnd can work out the change.
     ''' </summary>
     Private Sub FrmProfiles_ResizeBegin(sender As Object, e As EventArgs) Handles Me.ResizeBegin
-        WW = Me.Size.Width
+        OldWidth = Me.Size.Width
     End Sub
 
     Private Sub FrmProfiles_ResizeEnd(sender As Object, e As EventArgs) Handles Me.ResizeEnd
-        FW = Me.Size.Width
-        If FW > WW Then
+        NewWidth = Me.Size.Width
+        If NewWidth > OldWidth Then
             ' The Description column takes the whole width change. For example, going from 700 to
-            ' 800 widens it by 100, and both branches equal Width + (FW - WW).
-            DescriptionColumn.Width = DescriptionColumn.Width + (FW - WW)
+            ' 800 widens it by 100, and both branches equal Width + (NewWidth - OldWidth).
+            DescriptionColumn.Width = DescriptionColumn.Width + (NewWidth - OldWidth)
         Else
-            DescriptionColumn.Width = DescriptionColumn.Width - (WW - FW)
+            DescriptionColumn.Width = DescriptionColumn.Width - (OldWidth - NewWidth)
         End If
     End Sub
 
@@ -83,14 +83,14 @@ Partial Public Class FrmProfiles
         Dim NewOrder As System.Windows.Forms.SortOrder
         ' The arrow suffix on the header text is the only record of the current sort column and
         ' direction.
-        If Me.ClickedCol Is Nothing Then
+        If Me.LastSortedColumn Is Nothing Then
             NewOrder = System.Windows.Forms.SortOrder.Ascending
         Else
             ' See if this is the same column.
-            If NewSort.Equals(Me.ClickedCol) Then
+            If NewSort.Equals(Me.LastSortedColumn) Then
                 ' Same column.
                 ' Reverse the current sort direction of this column.
-                If (Me.ClickedCol.Text.EndsWith(" ▲")) Then
+                If (Me.LastSortedColumn.Text.EndsWith(" ▲")) Then
                     NewOrder = System.Windows.Forms.SortOrder.Descending
                 Else
                     NewOrder = System.Windows.Forms.SortOrder.Ascending
@@ -100,14 +100,14 @@ Partial Public Class FrmProfiles
                 NewOrder = System.Windows.Forms.SortOrder.Ascending
             End If
             ' Remove the old sort indicator.
-            Me.ClickedCol.Text = Me.ClickedCol.Text.Remove(Me.ClickedCol.Text.Length - 2, 2)
+            Me.LastSortedColumn.Text = Me.LastSortedColumn.Text.Remove(Me.LastSortedColumn.Text.Length - 2, 2)
         End If
         ' Display the new sort order.
-        Me.ClickedCol = NewSort
+        Me.LastSortedColumn = NewSort
         If NewOrder = System.Windows.Forms.SortOrder.Ascending Then
-            Me.ClickedCol.Text &= " ▲"
+            Me.LastSortedColumn.Text &= " ▲"
         Else
-            Me.ClickedCol.Text &= " ▼"
+            Me.LastSortedColumn.Text &= " ▼"
         End If
         ' Create a comparer.
         Me.ProfileList.ListViewItemSorter = New ListViewItemComparer(e.Column, NewOrder)
@@ -120,7 +120,7 @@ Partial Public Class FrmProfiles
 #Region "Context menu"
     Private Sub NewItem_Click(sender As Object, e As EventArgs) Handles NewItem.Click, NewButton.Click
         If FrmCSnapshot.ShowDialog(Me) = DialogResult.OK Then
-            FrmProfiles_Resize()
+            LoadProfiles()
         End If
     End Sub
 
@@ -130,7 +130,7 @@ Partial Public Class FrmProfiles
         Try
             Dim SReader As New StreamReader(ProFile, System.Text.Encoding.Default)
             Dim ProfileText As String = SReader.ReadToEnd
-            ProfileInfo = ProfileText.Split(CChar("!"))
+            ProfileInfo = ProfileText.Split("!"c)
             SReader.Close()
             ' A first field below 1.2 is rejected. A non-numeric first field, or a missing file,
             ' throws and ends in the Catch.
@@ -139,7 +139,7 @@ Partial Public Class FrmProfiles
                 FrmProfilesView.ListServices.Items.Clear()
                 ' Service entries start at index 3, after the version, description and date.
                 For X = 3 To ProfileInfo.Length - 1
-                    LstPreview(ProfileInfo(X).Trim)
+                    AddPreviewItem(ProfileInfo(X).Trim)
                 Next X
                 FrmProfilesView.ListServices.EndUpdate()
                 FrmProfilesView.ShowDialog(Me)
@@ -165,7 +165,7 @@ Partial Public Class FrmProfiles
             Try
                 Dim SReader As New StreamReader(ProFile, System.Text.Encoding.Default)
                 Dim ProfileText As String = SReader.ReadToEnd
-                ProfileInfo = ProfileText.Split(CChar("!"))
+                ProfileInfo = ProfileText.Split("!"c)
                 SReader.Close()
                 If CDbl(ProfileInfo(0).Trim) >= 1.2 Then
                     FrmProgress.ProgressLabel.Text = "Ready to apply " & Path.GetFileNameWithoutExtension(ProFile) & "."
@@ -193,7 +193,7 @@ Partial Public Class FrmProfiles
                 IO.File.Delete(ProFile)
             Catch ex As Exception
             End Try
-            FrmProfiles_Resize()
+            LoadProfiles()
         End If
     End Sub
 
@@ -204,7 +204,7 @@ Partial Public Class FrmProfiles
             IO.File.SetAttributes(ProFile, FileAttributes.Normal)
             Diagnostics.Process.Start("notepad.exe", ProFile)
         Catch ex As Exception
-            FrmProfiles_Resize()
+            LoadProfiles()
         End Try
     End Sub
 
@@ -214,7 +214,7 @@ Partial Public Class FrmProfiles
             ' The trimmed text must have at least three fields. A missing date field throws inside
             ' the inner Try and is reported as an invalid date.
             Dim ProfileText As String = SReader.ReadToEnd.Trim
-            Dim ProfileInfo() As String = ProfileText.Split(CChar("!"))
+            Dim ProfileInfo() As String = ProfileText.Split("!"c)
             SReader.Close()
             If CDbl(ProfileInfo(0).Trim) >= 1.2 Then
                 Try
@@ -233,7 +233,7 @@ Partial Public Class FrmProfiles
             End If
         Catch exc As Exception
             MessageBox.Show("An error occured. Action aborted.", My.Application.Info.Description, MessageBoxButtons.OK, MessageBoxIcon.Error)
-            FrmProfiles_Resize()
+            LoadProfiles()
             Exit Sub
         End Try
     End Sub
@@ -251,7 +251,7 @@ Partial Public Class FrmProfiles
                 Catch ex As Exception
                     MessageBox.Show("Unable to import the profile.", My.Application.Info.Description, MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End Try
-                FrmProfiles_Resize()
+                LoadProfiles()
             End If
         Else
             Exit Sub
@@ -262,7 +262,7 @@ Partial Public Class FrmProfiles
     ''' Rebuilds the list from the *.ssp files in the profiles folder and creates the folder if it
     ''' is missing. Every action that changes files calls this so the list matches the disk.
     ''' </summary>
-    Private Sub FrmProfiles_Resize()
+    Private Sub LoadProfiles()
         If Not Directory.Exists(AppDirectories.SnapshotsPath) Then Directory.CreateDirectory(AppDirectories.SnapshotsPath)
         Dim DirInfo As System.IO.DirectoryInfo = New System.IO.DirectoryInfo(AppDirectories.SnapshotsPath)
         ProfileList.BeginUpdate()
@@ -273,7 +273,7 @@ Partial Public Class FrmProfiles
             Dim ProfileText As String = SReader.ReadToEnd
             ' Profile fields are separated by "!": 0 is the version, 1 the description, 2 the
             ' date, and 3 onward the service entries.
-            Dim ProfileInfo() As String = ProfileText.Split(CChar("!"))
+            Dim ProfileInfo() As String = ProfileText.Split("!"c)
             SReader.Close()
             ' Sub-items are added in the column order Version, Last modified, Description (fields
             ' 0, 2, 1). Each one is guarded on its own, so a file with fewer fields still appears
@@ -315,7 +315,7 @@ Partial Public Class FrmProfiles
         CountLabel.Text = "Profiles: " & ProfileList.Items.Count.ToString
     End Sub
 
-    Private Sub LstPreview(ByVal Service As String)
+    Private Sub AddPreviewItem(ByVal Service As String)
         ' Entries of one character or less are skipped, because nothing would be left for the name
         ' once the last character is removed. This also drops the empty piece after a trailing
         ' "!".
@@ -328,7 +328,7 @@ Partial Public Class FrmProfiles
                 SvcController.ServiceName = shortname
                 ' Reading a property makes the controller look up the service, so a service that
                 ' is not installed throws here and is listed as "Not installed."
-                Dim serviceCanStop As Boolean = SvcController.CanPauseAndContinue
+                Dim canPauseAndContinue As Boolean = SvcController.CanPauseAndContinue
             Catch ex As Exception
                 PrevItem.Text = shortname
                 PrevItem.SubItems.Add("Not installed.")

@@ -44,23 +44,23 @@ Public Class FrmProfilesView
 
 #Region "Column sort routine"
 
-    Private Sub ListView1_ColumnClick(sender As Object, e As System.Windows.Forms.ColumnClickEventArgs) Handles ListServices.ColumnClick
-        Dim clickedCol As ColumnHeader = Me.ListServices.Columns(e.Column), sortDirecty As System.Windows.Forms.SortOrder
+    Private Sub ListServices_ColumnClick(sender As Object, e As System.Windows.Forms.ColumnClickEventArgs) Handles ListServices.ColumnClick
+        Dim clickedCol As ColumnHeader = Me.ListServices.Columns(e.Column), sortDirection As System.Windows.Forms.SortOrder
 
         ' Only the last sorted column carries a suffix of a space and an arrow; those two
         ' characters are cut before the clicked column gets its own.
         If (me_LastSortedColumn Is Nothing) Then
-            sortDirecty = SortOrder.Ascending
+            sortDirection = SortOrder.Ascending
         Else
             If clickedCol.Equals(me_LastSortedColumn) Then
                 ' An up arrow means the column is ascending, so a second click reverses it, while
                 ' a new column always starts ascending.
                 If me_LastSortedColumn.Text.EndsWith(" " & ChrW(&H25B2)) Then
-                    sortDirecty = SortOrder.Descending
-                Else : sortDirecty = SortOrder.Ascending
+                    sortDirection = SortOrder.Descending
+                Else : sortDirection = SortOrder.Ascending
                 End If
             Else
-                sortDirecty = SortOrder.Ascending
+                sortDirection = SortOrder.Ascending
             End If
             ' Remove ▲▼ symbols.
             me_LastSortedColumn.Text = me_LastSortedColumn.Text.Remove(me_LastSortedColumn.Text.Length - 2, 2)
@@ -68,13 +68,13 @@ Public Class FrmProfilesView
 
         me_LastSortedColumn = clickedCol
 
-        If (sortDirecty = SortOrder.Ascending) Then
+        If (sortDirection = SortOrder.Ascending) Then
             me_LastSortedColumn.Text = me_LastSortedColumn.Text & " " & ChrW(&H25B2)
         Else
             me_LastSortedColumn.Text = me_LastSortedColumn.Text & " " & ChrW(&H25BC)
         End If
 
-        Me.ListServices.ListViewItemSorter = New ListViewItemComparer(e.Column, sortDirecty)
+        Me.ListServices.ListViewItemSorter = New ListViewItemComparer(e.Column, sortDirection)
         Me.ListServices.Sort()
 
     End Sub

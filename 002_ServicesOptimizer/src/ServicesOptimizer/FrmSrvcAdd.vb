@@ -73,7 +73,7 @@ Public Class FrmSrvcAdd
             ' and passed to the tool.
             Me.TxtSrvcName.Text = Me.TxtSrvcName.Text.Replace(" ", String.Empty).ToLower
 
-            If FrmSrvcAdd.Search_Service(Me.TxtSrvcName.Text) Then
+            If FrmSrvcAdd.Service_Exists(Me.TxtSrvcName.Text) Then
 
                 MessageBox.Show(Messages.Srvc_Name_Is_Invalid, My.Application.Info.Description, MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.TxtSrvcName.Focus()
@@ -181,7 +181,7 @@ Public Class FrmSrvcAdd
 
 #Region " Private Shared "
 
-    Private Shared Function Search_Service(ByVal SrvcName As String) As Boolean
+    Private Shared Function Service_Exists(ByVal SrvcName As String) As Boolean
 
         Try
 
@@ -193,18 +193,18 @@ Public Class FrmSrvcAdd
 
             If SrvcItem IsNot Nothing Then
 
-                Search_Service = True
+                Service_Exists = True
 
             Else
 
-                Search_Service = False
+                Service_Exists = False
 
             End If
 
         Catch Ex As Exception
 
             ' If the list cannot be searched, the name is treated as free.
-            Search_Service = False
+            Service_Exists = False
 
         End Try
 
@@ -227,13 +227,13 @@ Public Class FrmSrvcAdd
                 ' Removes quotes, then cuts the extension at its first space so trailing arguments
                 ' are dropped. For example, C:\Svc\run.exe -k net has extension ".exe -k net",
                 ' which gives C:\Svc\run.exe.
-                Dim FilePathWithoutApostrophes As String = FilePath.Replace("""", String.Empty)
-                Dim FileExtension              As String = IO.Path.GetExtension(FilePathWithoutApostrophes)
+                Dim FilePathWithoutQuotes As String = FilePath.Replace("""", String.Empty)
+                Dim FileExtension              As String = IO.Path.GetExtension(FilePathWithoutQuotes)
                 Dim FileExtensionArr()         As String = FileExtension.Split(" "c)
-                Dim NewFile                    As String = IO.Path.Combine(IO.Path.GetDirectoryName(FilePathWithoutApostrophes), IO.Path.GetFileNameWithoutExtension(FilePathWithoutApostrophes) & FileExtensionArr(0))
+                Dim NewFile                    As String = IO.Path.Combine(IO.Path.GetDirectoryName(FilePathWithoutQuotes), IO.Path.GetFileNameWithoutExtension(FilePathWithoutQuotes) & FileExtensionArr(0))
                 ' If the extension cut finds no file, the text before the first "/" is tried
                 ' instead, so a path such as C:\Svc\run.exe /svc is checked as C:\Svc\run.exe.
-                Dim FilePathArr()              As String = FilePathWithoutApostrophes.Split("/"c)
+                Dim FilePathArr()              As String = FilePathWithoutQuotes.Split("/"c)
 
                 If IO.File.Exists(NewFile) Then
 

@@ -18,7 +18,7 @@ Public Class FrmSrvcMngr
     Private SortByLast As ColumnHeader
     Private SrvcName As String
     Private SrvcDispName As String
-    Private SrvcPath As String
+    Private SearchUrl As String
     Private ListedSrvc As ServiceControllerEx.ServiceControllerEx()
     ''' <summary>
     ''' One ServiceControllerEx instance is shared by the UI handlers; each worker thread has its
@@ -54,7 +54,7 @@ Public Class FrmSrvcMngr
     '-------------------------------------------------------------------
     Private Sub LoadForm(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         ' QueryNet values 1 to 3 each pick a lookup site. Any other value hides the search
-        ' commands and leaves SrvcPath empty.
+        ' commands and leaves SearchUrl empty.
         If My.Settings.QueryNet = 1 OrElse My.Settings.QueryNet = 2 OrElse My.Settings.QueryNet = 3 Then
             SearchButton.Visible = True
             SearchMenuItem.Visible = True
@@ -63,13 +63,13 @@ Public Class FrmSrvcMngr
             SearchMenuItem.Visible = False
         End If
         If My.Settings.QueryNet = 1 Then
-            SrvcPath = "http://www.tasklist.it/search?query="
+            SearchUrl = "http://www.tasklist.it/search?query="
         ElseIf My.Settings.QueryNet = 2 Then
-            SrvcPath = "http://www.computerhope.com/jargon.htm#"
+            SearchUrl = "http://www.computerhope.com/jargon.htm#"
         ElseIf My.Settings.QueryNet = 3 Then
-            SrvcPath = "http://www.liutilities.com/products/wintaskspro/processlibrary/search.aspx?find="
+            SearchUrl = "http://www.liutilities.com/products/wintaskspro/processlibrary/search.aspx?find="
         Else
-            SrvcPath = String.Empty
+            SearchUrl = String.Empty
         End If
         ' The list stays hidden until LoadSrvc fills it and shows it again.
         ServicesList.Visible = False
@@ -120,11 +120,11 @@ Public Class FrmSrvcMngr
     '-------------------------------------------------------------------
     'Form - On Resize 
     '-------------------------------------------------------------------
-    Private Sub LoadSizeF(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ResizeBegin
+    Private Sub FrmSrvcMngr_ResizeBegin(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ResizeBegin
         OldWidth = Me.Size.Width
     End Sub
 
-    Private Sub SizeP(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ResizeEnd
+    Private Sub FrmSrvcMngr_ResizeEnd(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ResizeEnd
         NewWidth = Me.Size.Width
         ' A width change is split evenly between the first two columns. Example: widening from 710
         ' to 810 adds CInt(100 / 2) = 50 to each. CInt rounds halves to even, so a 101 difference
@@ -232,12 +232,12 @@ Public Class FrmSrvcMngr
                 PauseMenuItem.Enabled = False
             End If
             ' This mapping (2 Automatic, 3 Manual, anything else Disabled) must stay the same as
-            ' ReadServicesMngr. Otherwise the check marks and the Startup Type column disagree.
-            If AppDirectories.GetStartValue(SrvcName) = 2 Then
+            ' ReadStartupType. Otherwise the check marks and the Startup Type column disagree.
+            If AppDirectories.GetStartValue(SrvcName) = ServiceStartMode.Automatic Then
                 AutomaticMenuItem.Checked = True
                 ManualMenuItem.Checked = False
                 DisabledMenuItem.Checked = False
-            ElseIf AppDirectories.GetStartValue(SrvcName) = 3 Then
+            ElseIf AppDirectories.GetStartValue(SrvcName) = ServiceStartMode.Manual Then
                 AutomaticMenuItem.Checked = False
                 ManualMenuItem.Checked = True
                 DisabledMenuItem.Checked = False
@@ -256,7 +256,7 @@ Public Class FrmSrvcMngr
                     Ssb.AppendLine()
                     Ssb.AppendLine()
                 End If
-                ' This is the same registry value that ReadProperties uses to locate the
+                ' This is the same registry value that ReadCompany uses to locate the
                 ' executable.
                 If Not String.IsNullOrWhiteSpace(CStr(My.Computer.Registry.GetValue(ResourceStrings.GetResourceString(-182641449) _
                 & SrvcName, ResourceStrings.GetResourceString(-182641645), String.Empty))) Then
@@ -351,7 +351,7 @@ Public Class FrmSrvcMngr
     '-------------------------------------------------------------------
     'Menu - New
     '-------------------------------------------------------------------
-    Private Sub ClickedOptions(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+    Private Sub ClickedNew(ByVal sender As System.Object, ByVal e As System.EventArgs) _
     Handles NewMenuItem.Click, NewButton.Click
         ' The list is reloaded only when the new-service dialog returns OK.
         If My.Forms.FrmSrvcAdd.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
@@ -373,29 +373,29 @@ Public Class FrmSrvcMngr
         End If
         ' The worker reads LastSelect when it starts running. A selection change in the short gap
         ' before that redirects the action to the newly selected row.
-        Dim ThrdAutomatic As New System.Threading.Thread(AddressOf StartThrd)
-        ThrdAutomatic.Start()
+        Dim ThrdStart As New System.Threading.Thread(AddressOf StartThrd)
+        ThrdStart.Start()
     End Sub
     Private Sub StopSrvc(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StopMenuItem.Click _
     , StopButton.Click
         Me.ServicesList.Items(LastSelect).SubItems(2).Text = ResourceStrings.GetResourceString(-182638883)
-        Dim ThrdManual As New System.Threading.Thread(AddressOf StopThrd)
-        ThrdManual.Start()
+        Dim ThrdStop As New System.Threading.Thread(AddressOf StopThrd)
+        ThrdStop.Start()
     End Sub
     '-------------------------------------------------------------------
     'Menu - Pause
     '-------------------------------------------------------------------
-    Private Sub RmvSrvc(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PauseButton.Click _
+    Private Sub PauseSrvc(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PauseButton.Click _
     , PauseMenuItem.Click
         Me.ServicesList.Items(LastSelect).SubItems(2).Text = ResourceStrings.GetResourceString(-182638866)
-        Dim Thrdpause As New Thread(AddressOf PauseSrvc)
+        Dim Thrdpause As New Thread(AddressOf PauseThrd)
         Thrdpause.Start()
     End Sub
 
     Private Sub RstrtSrvc(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RestartMenuItem.Click
         Me.ServicesList.Items(LastSelect).SubItems(2).Text = ResourceStrings.GetResourceString(-182638658)
-        Dim Thrdpause As New Thread(AddressOf Restart)
-        Thrdpause.Start()
+        Dim ThrdRestart As New Thread(AddressOf RestartThrd)
+        ThrdRestart.Start()
     End Sub
     '-------------------------------------------------------------------
     'Menu - Automatic
@@ -410,7 +410,7 @@ Public Class FrmSrvcMngr
                 ' The startup type is read back after the change. The check marks and the row
                 ' update only when the read-back matches, so a change that did not take effect is
                 ' left unreported.
-                If ReadServicesMngr(SrvcName) = "Automatic" Then
+                If ReadStartupType(SrvcName) = "Automatic" Then
                     AutomaticMenuItem.Checked = True
                     ManualMenuItem.Checked = False
                     DisabledMenuItem.Checked = False
@@ -436,7 +436,7 @@ Public Class FrmSrvcMngr
                 Service.ServiceName = SrvcName
                 Service.StartupType = "Manual"
                 Service.Close()
-                If ReadServicesMngr(SrvcName) = "Manual" Then
+                If ReadStartupType(SrvcName) = "Manual" Then
                     AutomaticMenuItem.Checked = False
                     ManualMenuItem.Checked = True
                     DisabledMenuItem.Checked = False
@@ -462,7 +462,7 @@ Public Class FrmSrvcMngr
                 Service.ServiceName = SrvcName
                 Service.StartupType = "Disabled"
                 Service.Close()
-                If ReadServicesMngr(SrvcName) = "Disabled" Then
+                If ReadStartupType(SrvcName) = "Disabled" Then
                     AutomaticMenuItem.Checked = False
                     ManualMenuItem.Checked = False
                     DisabledMenuItem.Checked = True
@@ -482,7 +482,7 @@ Public Class FrmSrvcMngr
     '-------------------------------------------------------------------
     'Menu - Delete
     '-------------------------------------------------------------------
-    Private Sub ShowSrvcProperties(ByVal sender As Object, ByVal e As System.EventArgs) Handles DeleteMenuItem.Click, _
+    Private Sub DeleteSrvc(ByVal sender As Object, ByVal e As System.EventArgs) Handles DeleteMenuItem.Click, _
     DeleteButton.Click
         ' No is the default button, because deletion cannot be undone from this form.
         If MessageBox.Show(ResourceStrings.GetResourceString(-182638639), My.Application.Info.Description, MessageBoxButtons.YesNo, _
@@ -503,7 +503,7 @@ Public Class FrmSrvcMngr
             End Try
             Try
                 Dim StartInfo As New ProcessStartInfo()
-                Dim Suppress As New Process
+                Dim ScProcess As New Process
                 StartInfo.FileName = "sc.exe"
                 ' The name is quoted so that service names containing spaces reach sc.exe as one
                 ' argument.
@@ -511,17 +511,17 @@ Public Class FrmSrvcMngr
                 StartInfo.UseShellExecute = False
                 StartInfo.CreateNoWindow = True
                 StartInfo.RedirectStandardOutput = True
-                Suppress.StartInfo = StartInfo
-                Suppress.Start()
-                Suppress.WaitForExit()
+                ScProcess.StartInfo = StartInfo
+                ScProcess.Start()
+                ScProcess.WaitForExit()
                 ' Success is judged only by the word "error" appearing in sc.exe output, compared
                 ' case-insensitively. The exit code is not checked.
-                If Suppress.StandardOutput.ReadToEnd().ToLower().Contains("error") Then
+                If ScProcess.StandardOutput.ReadToEnd().ToLower().Contains("error") Then
                     MessageBox.Show(ResourceStrings.GetResourceString(-182638821), My.Application.Info.Description, MessageBoxButtons.OK, _
                                     MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, CType(0, MessageBoxOptions), _
                                     False)
                 End If
-                Suppress.Close()
+                ScProcess.Close()
                 ' The list is reloaded so the deleted service disappears. The selection falls back
                 ' to the first item if LastSelect no longer exists.
                 LoadSrvc()
@@ -536,12 +536,12 @@ Public Class FrmSrvcMngr
     '-------------------------------------------------------------------
     'Menu - Search
     '------------------------------------------------------------------- 
-    Private Sub ShowQueryMenu(ByVal sender As Object, ByVal e As System.EventArgs) Handles SearchMenuItem.Click, _
+    Private Sub SearchSrvc(ByVal sender As Object, ByVal e As System.EventArgs) Handles SearchMenuItem.Click, _
     SearchButton.Click
         Try
             ' SrvcDispName is Nothing until a row has been selected, so it falls back to empty
             ' before escaping. A Win32Exception, such as no handler for the address, is swallowed.
-            Process.Start(SrvcPath & ResourceStrings.GetResourceString(-182642551) & Uri.EscapeDataString(If(SrvcDispName, String.Empty)) & _
+            Process.Start(SearchUrl & ResourceStrings.GetResourceString(-182642551) & Uri.EscapeDataString(If(SrvcDispName, String.Empty)) & _
                           ResourceStrings.GetResourceString(-182638776))
         Catch win32 As System.ComponentModel.Win32Exception
         End Try
@@ -549,13 +549,13 @@ Public Class FrmSrvcMngr
     '-------------------------------------------------------------------
     'Menu - Backup
     '-------------------------------------------------------------------
-    Private Sub ClickedAbout(ByVal sender As Object, ByVal e As System.EventArgs) Handles BackupMenuItem.Click, BackupButton.Click
+    Private Sub ClickedBackup(ByVal sender As Object, ByVal e As System.EventArgs) Handles BackupMenuItem.Click, BackupButton.Click
         My.Forms.FrmCSnapshot.ShowDialog(Me)
     End Sub
     '-------------------------------------------------------------------
     'Menu - Export
     '-------------------------------------------------------------------
-    Private Sub ClickedCopy(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExportMenuItem.Click
+    Private Sub ClickedExport(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExportMenuItem.Click
         If Not System.IO.Directory.Exists(AppDirectories.BackupPath) Then System.IO.Directory.CreateDirectory(AppDirectories.BackupPath)
         Dim SaveFile As String
         Dim rnd As Random = New Random
@@ -697,7 +697,7 @@ Public Class FrmSrvcMngr
     '-------------------------------------------------------------------
     'Thrd - Pause Service
     '-------------------------------------------------------------------
-    Private Sub PauseSrvc()
+    Private Sub PauseThrd()
         Dim Service As New ServiceControllerEx.ServiceControllerEx()
         Dim i As Integer = LastSelect
         Try
@@ -728,7 +728,7 @@ Public Class FrmSrvcMngr
     '--------------------------------------------------
     'Restart Services
     '-------------------------------------------------
-    Private Sub Restart()
+    Private Sub RestartThrd()
         Dim Service As New ServiceControllerEx.ServiceControllerEx()
         Dim i As Integer = LastSelect
         Try
@@ -778,19 +778,19 @@ Public Class FrmSrvcMngr
         Dim i As Integer = 0
         Do Until i > ListedSrvc.Length - 1
             Dim GetName As String
-            Dim GetPath As String
+            Dim Company As String
             Dim GetStart As String
             GetName = ListedSrvc(i).ServiceName
-            GetPath = ReadProperties(GetName)
-            GetStart = ReadServicesMngr(GetName)
+            Company = ReadCompany(GetName)
+            GetStart = ReadStartupType(GetName)
             Dim Srvc(4) As String
             Srvc(0) = ListedSrvc(i).DisplayName
             Srvc(1) = GetName
             Srvc(2) = ListedSrvc(i).Status.ToString
             Srvc(3) = GetStart
-            ' The fifth column holds the company name returned by ReadProperties. LoadSrvc's
+            ' The fifth column holds the company name returned by ReadCompany. LoadSrvc's
             ' grouping below depends on it.
-            Srvc(4) = GetPath
+            Srvc(4) = Company
             Dim LvwSrvc As New ListViewItem(Srvc)
             If Me.HighlightButton.Checked = ButtonCheckState.Checked Then
                 If GetStart = "Automatic" Then
@@ -803,7 +803,7 @@ Public Class FrmSrvcMngr
             End If
             ' Rows whose company text equals this resource string go into group 0 (LvgRunning).
             ' Every other row goes into group 1 (LvgOther).
-            If GetPath = ResourceStrings.GetResourceString(-182634240) Then
+            If Company = ResourceStrings.GetResourceString(-182634240) Then
                 LvwSrvc.Group = ServicesList.Groups(0)
                 ServicesList.Items.Add(LvwSrvc)
             Else
@@ -827,13 +827,13 @@ Public Class FrmSrvcMngr
     '-------------------------------------------------------------------
     'Function - Get Startup Method
     '-------------------------------------------------------------------
-    Private Shared Function ReadServicesMngr(ByVal Srvc As String) As String
+    Private Shared Function ReadStartupType(ByVal Srvc As String) As String
         ' ClickedItem checks the startup menu items with the same mapping, so the two must change
         ' together.
         Select Case AppDirectories.GetStartValue(Srvc)
-            Case 2
+            Case ServiceStartMode.Automatic
                 Return "Automatic"
-            Case 3
+            Case ServiceStartMode.Manual
                 Return "Manual"
             Case Else
                 Return "Disabled"
@@ -842,15 +842,15 @@ Public Class FrmSrvcMngr
     '-------------------------------------------------------------------
     'Reader - Company Info
     '-------------------------------------------------------------------
-    Private Shared Function ReadProperties(ByVal Srvc As String) As String
+    Private Shared Function ReadCompany(ByVal Srvc As String) As String
         Dim Brand As String
         Try
             ' This uses the same registry key and value as the Notes line in ClickedItem, trimmed,
             ' then resolved by ReadAbsPath. Any failure, including a missing value or file, leaves
             ' the company empty.
-            Dim FileInfo As FileVersionInfo = FileVersionInfo.GetVersionInfo(ReadAbsPath(CStr(My.Computer. _
+            Dim VersionInfo As FileVersionInfo = FileVersionInfo.GetVersionInfo(ReadAbsPath(CStr(My.Computer. _
             Registry.GetValue(ResourceStrings.GetResourceString(-182641449) & Srvc, ResourceStrings.GetResourceString(-182641645), String.Empty)).Trim))
-            Brand = FileInfo.CompanyName
+            Brand = VersionInfo.CompanyName
         Catch ex As Exception
             Brand = String.Empty
         End Try
@@ -866,20 +866,20 @@ Public Class FrmSrvcMngr
             If System.IO.File.Exists(ImgPath) Then
                 Return ImgPath
             Else
-                Dim BckupPath As String = ImgPath.Replace("""", String.Empty)
+                Dim UnquotedPath As String = ImgPath.Replace("""", String.Empty)
                 ' Cutting the extension at the first space drops arguments after the file name.
                 ' Example: C:\Windows\system32\svchost.exe -k netsvcs gives extension ".exe -k
                 ' netsvcs", whose first part ".exe" is joined to directory and base name to form
                 ' C:\Windows\system32\svchost.exe.
-                Dim SplitParaFilePath() As String = System.IO.Path.GetExtension(BckupPath).Split(" "c)
-                Dim TinyPath As String = System.IO.Path.Combine(System.IO.Path.GetDirectoryName(BckupPath), System.IO. _
-                                         Path.GetFileNameWithoutExtension(BckupPath) & SplitParaFilePath(0))
-                If System.IO.File.Exists(TinyPath) Then
-                    Return TinyPath
+                Dim SplitParaFilePath() As String = System.IO.Path.GetExtension(UnquotedPath).Split(" "c)
+                Dim ExePath As String = System.IO.Path.Combine(System.IO.Path.GetDirectoryName(UnquotedPath), System.IO. _
+                                         Path.GetFileNameWithoutExtension(UnquotedPath) & SplitParaFilePath(0))
+                If System.IO.File.Exists(ExePath) Then
+                    Return ExePath
                 Else
                     ' This is the last try: keep the text before the first forward slash, for
                     ' paths followed by slash-style switches.
-                    Dim SplitParaFile() As String = BckupPath.Split("/"c)
+                    Dim SplitParaFile() As String = UnquotedPath.Split("/"c)
                     If System.IO.File.Exists(SplitParaFile(0).Trim) Then
                         Return SplitParaFile(0).Trim
                     Else
