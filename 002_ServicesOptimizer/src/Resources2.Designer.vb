@@ -36,7 +36,7 @@ Friend Module Resources2
     '''<summary>
     '''  The image of the progress dialogs while they work.
     '''</summary>
-    Friend Function GetBinImage() As Global.System.Drawing.Bitmap
+    Friend Function GetWorkingImage() As Global.System.Drawing.Bitmap
         Return CType(ResourceManager.GetObject("Working", resourceCulture), Global.System.Drawing.Bitmap)
     End Function
 End Module

@@ -34,7 +34,7 @@ Public Class FrmAbout
 		Opacity = 0
 	End Sub
 
-	Private Sub LbLink1_Click(sender As Object, e As EventArgs) Handles LnkWebsite.Click
+	Private Sub LnkWebsite_Click(sender As Object, e As EventArgs) Handles LnkWebsite.Click
         Try
             ' Only Win32Exception is swallowed here, as when no program opens the target; the
             ' other links ignore every exception.
@@ -43,14 +43,14 @@ Public Class FrmAbout
         End Try
     End Sub
 
-    Private Sub LbLink2_Click(sender As Object, e As EventArgs) Handles LnkSupport.Click
+    Private Sub LnkSupport_Click(sender As Object, e As EventArgs) Handles LnkSupport.Click
         Try
             Process.Start(ResourceStrings.GetResourceString(-182629376))
         Catch ex As Exception
         End Try
     End Sub
 
-    Private Sub LbLink3_Click(sender As Object, e As EventArgs) Handles LnkLicense.Click
+    Private Sub LnkLicense_Click(sender As Object, e As EventArgs) Handles LnkLicense.Click
         Try
             Process.Start(ResourceStrings.GetResourceString(-182629323))
         Catch ex As Exception

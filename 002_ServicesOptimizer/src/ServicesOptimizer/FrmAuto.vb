@@ -160,20 +160,20 @@ Public Class FrmAuto
     End Sub
 
     'Set Service Startup Type
-    Private Sub AutoTuneUpChanges(ByVal ServName As String, ByVal StartType As String)
-        Dim SvcStop As Boolean
+    Private Sub AutoTuneUpChanges(ByVal ServName As String, ByVal SettingName As String)
+        Dim CanPauseAndContinue As Boolean
         Try
             ' Any exception while binding to the service skips it entirely, with no change and no
             ' log line.
             CtrlSvc.ServiceName = ServName
-            SvcStop = CtrlSvc.CanPauseAndContinue
+            CanPauseAndContinue = CtrlSvc.CanPauseAndContinue
         Catch ex As Exception
             Exit Sub
         End Try
         ' A value of 1 means Automatic and start, 2 means Manual and stop, and any other value
         ' leaves the service untouched. A non-numeric value, or one outside 0 to 255, makes CByte
         ' throw here outside any Try, which ends DoWork early.
-        If CByte(My.Settings.Item(StartType)) = 1 Then
+        If CByte(My.Settings.Item(SettingName)) = 1 Then
             Try
                 CtrlSvc.StartupType = "Automatic"
                 ' The service is started only from Stopped or StopPending. Running and
@@ -190,7 +190,7 @@ Public Class FrmAuto
                 If EnableLog Then LogBuilder.AppendLine(ResourceStrings.GetResourceString(-182630674) + ServName + ResourceStrings.GetResourceString(-182630657) + CtrlSvc.DisplayName + ResourceStrings.GetResourceString(-182630897))
             Catch ex As Exception
             End Try
-        ElseIf CByte(My.Settings.Item(StartType)) = 2 Then
+        ElseIf CByte(My.Settings.Item(SettingName)) = 2 Then
             Try
                 CtrlSvc.StartupType = "Manual"
                 If CtrlSvc.Status = ServiceProcess.ServiceControllerStatus.Running _
@@ -208,17 +208,17 @@ Public Class FrmAuto
     End Sub
 
     'Set Service Startup Type Option 2
-    Private Sub AutoTuneUpChanges(ByVal ServName As String, ByVal StartMode As Boolean)
-        Dim SvcStop As Boolean
+    Private Sub AutoTuneUpChanges(ByVal ServName As String, ByVal Disable As Boolean)
+        Dim CanPauseAndContinue As Boolean
         Try
             CtrlSvc.ServiceName = ServName
-            SvcStop = CtrlSvc.CanPauseAndContinue
+            CanPauseAndContinue = CtrlSvc.CanPauseAndContinue
         Catch ex As Exception
             Exit Sub
         End Try
         ' Only Running and StartPending services are stopped. A service that is already stopping
         ' is not waited for.
-        If StartMode = False Then
+        If Disable = False Then
             Try
                 CtrlSvc.StartupType = "Manual"
                 If CtrlSvc.Status = ServiceProcess.ServiceControllerStatus.Running _

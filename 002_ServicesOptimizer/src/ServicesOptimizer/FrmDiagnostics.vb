@@ -8,8 +8,8 @@ Public Class FrmDiagnostics
     ''' One controller is reused for every row. Its name is reassigned each time and it is closed
     ''' after each use.
     ''' </summary>
-    Private Sourcing As New ServiceControllerEx.ServiceControllerEx()
-    Private BackColor1 As Color = Color.FromArgb(192, 255, 192)
+    Private ServiceController As New ServiceControllerEx.ServiceControllerEx()
+    Private OptimizedBackColor As Color = Color.FromArgb(192, 255, 192)
 
     Private Sub FrmDiagnostics_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
         BtnExport.Enabled = ButtonEnabled.False
@@ -88,7 +88,7 @@ Public Class FrmDiagnostics
         End If
     End Sub
 
-    Private Sub BtnProfile_BtnProfile_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnProfile.Click
+    Private Sub BtnProfile_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BtnProfile.Click
         ' When results already exist (export is enabled), a changed profile forces a fresh
         ' analysis so the directives match.
         If FrmUsrProfile.ShowDialog(Me) = DialogResult.OK Then
@@ -111,17 +111,17 @@ Public Class FrmDiagnostics
         Dim Random As New Random()
         ' The file name is a random number from 0 to 9999. If the name is already taken, the
         ' earlier log is overwritten.
-        Dim TempFile As String = AppDirectories.BackupPath & "\ServiceLog_" & Random.Next(0, 10000).ToString() & ".txt"
+        Dim LogFile As String = AppDirectories.BackupPath & "\ServiceLog_" & Random.Next(0, 10000).ToString() & ".txt"
 
-        If File.Exists(TempFile) Then
+        If File.Exists(LogFile) Then
             ' Clears read-only and similar attributes so that Delete does not fail on them.
-            File.SetAttributes(TempFile, FileAttributes.Normal)
-            File.Delete(TempFile)
+            File.SetAttributes(LogFile, FileAttributes.Normal)
+            File.Delete(LogFile)
         End If
 
         ' Encoding.Default is the system ANSI code page, not UTF-8.
-        Dim SReg As New StreamWriter(TempFile, False, Encoding.Default)
-        With SReg
+        Dim LogWriter As New StreamWriter(LogFile, False, Encoding.Default)
+        With LogWriter
             .WriteLine(ResourceStrings.GetResourceString(-182632199))
             .WriteLine(ResourceStrings.GetResourceString(-182632327))
             .WriteLine(ResourceStrings.GetResourceString(-182627980))
@@ -148,7 +148,7 @@ Public Class FrmDiagnostics
         Try
             ' Opens the log with the program associated with .txt. A failure here is ignored
             ' because the file has already been written.
-            Process.Start(TempFile)
+            Process.Start(LogFile)
         Catch ex As Exception
 
         End Try
@@ -188,9 +188,9 @@ Public Class FrmDiagnostics
         ' Any exception from setting the name or reading this property marks the row "Non Trovato"
         ' and skips it. The property value itself is never used.
         Try
-            Sourcing.ServiceName = ServiceName
-            Dim Answer As Boolean = Sourcing.CanPauseAndContinue
-            Sourcing.Close()
+            ServiceController.ServiceName = ServiceName
+            Dim CanPauseAndContinue As Boolean = ServiceController.CanPauseAndContinue
+            ServiceController.Close()
         Catch Ex As Exception
             LstServices.Items.Item(CInt(i)).SubItems.Item(1).Text = "Non Trovato"
             LstServices.Items.Item(CInt(i)).SubItems.Item(1).ForeColor = Color.Gray
@@ -198,15 +198,15 @@ Public Class FrmDiagnostics
             Exit Sub
         End Try
 
-        Dim ServiceStart As String = LstServices.Items.Item(CInt(i)).SubItems.Item(3).Text
+        Dim SettingName As String = LstServices.Items.Item(CInt(i)).SubItems.Item(3).Text
 
         ' A profile value of 1 requires the Automatic start type, and 2 accepts Manual or
         ' Disabled. Any other value leaves the status column and the check box as they were.
-        If CByte(My.Settings.Item(ServiceStart)) = 1 Then
+        If CByte(My.Settings.Item(SettingName)) = 1 Then
             If AppDirectories.GetServiceStartType(ServiceName) = ServiceStartMode.Automatic Then
                 LstServices.Items.Item(CInt(i)).SubItems.Item(1).Text = "Ottimizzato"
                 LstServices.Items.Item(CInt(i)).SubItems.Item(1).ForeColor = Color.ForestGreen
-                LstServices.Items.Item(CInt(i)).SubItems.Item(1).BackColor = BackColor1
+                LstServices.Items.Item(CInt(i)).SubItems.Item(1).BackColor = OptimizedBackColor
                 LstServices.Items.Item(CInt(i)).Checked = False
             Else
                 LstServices.Items.Item(CInt(i)).SubItems.Item(1).Text = "Ottimizzabile"
@@ -214,11 +214,11 @@ Public Class FrmDiagnostics
                 LstServices.Items.Item(CInt(i)).SubItems.Item(1).BackColor = Color.LemonChiffon
                 LstServices.Items.Item(CInt(i)).Checked = True
             End If
-        ElseIf CByte(My.Settings.Item(ServiceStart)) = 2 Then
+        ElseIf CByte(My.Settings.Item(SettingName)) = 2 Then
             If AppDirectories.GetServiceStartType(ServiceName) = ServiceStartMode.Manual OrElse AppDirectories.GetServiceStartType(ServiceName) = ServiceStartMode.Disabled Then
                 LstServices.Items.Item(CInt(i)).SubItems.Item(1).Text = "Ottimizzato"
                 LstServices.Items.Item(CInt(i)).SubItems.Item(1).ForeColor = Color.ForestGreen
-                LstServices.Items.Item(CInt(i)).SubItems.Item(1).BackColor = BackColor1
+                LstServices.Items.Item(CInt(i)).SubItems.Item(1).BackColor = OptimizedBackColor
                 LstServices.Items.Item(CInt(i)).Checked = False
             Else
                 LstServices.Items.Item(CInt(i)).SubItems.Item(1).Text = "Non Ottimizzato"
@@ -233,9 +233,9 @@ Public Class FrmDiagnostics
         Dim ServiceName As String = LstServices.Items.Item(CInt(i)).SubItems.Item(2).Text
 
         Try
-            Sourcing.ServiceName = ServiceName
-            Dim Answer As Boolean = Sourcing.CanPauseAndContinue
-            Sourcing.Close()
+            ServiceController.ServiceName = ServiceName
+            Dim CanPauseAndContinue As Boolean = ServiceController.CanPauseAndContinue
+            ServiceController.Close()
         Catch Ex As Exception
             LstServices.Items.Item(CInt(i)).SubItems.Item(1).Text = "Non Trovato"
             LstServices.Items.Item(CInt(i)).SubItems.Item(1).ForeColor = Color.Gray
@@ -250,7 +250,7 @@ Public Class FrmDiagnostics
             If AppDirectories.GetServiceStartType(ServiceName) = ServiceStartMode.Manual Then
                 LstServices.Items.Item(CInt(i)).SubItems.Item(1).Text = "Ottimizzato"
                 LstServices.Items.Item(CInt(i)).SubItems.Item(1).ForeColor = Color.ForestGreen
-                LstServices.Items.Item(CInt(i)).SubItems.Item(1).BackColor = BackColor1
+                LstServices.Items.Item(CInt(i)).SubItems.Item(1).BackColor = OptimizedBackColor
                 LstServices.Items.Item(CInt(i)).Checked = False
             Else
                 LstServices.Items.Item(CInt(i)).SubItems.Item(1).Text = "Ottimizzabile"
@@ -262,7 +262,7 @@ Public Class FrmDiagnostics
             If AppDirectories.GetServiceStartType(ServiceName) = ServiceStartMode.Disabled Then
                 LstServices.Items.Item(CInt(i)).SubItems.Item(1).Text = "Ottimizzato"
                 LstServices.Items.Item(CInt(i)).SubItems.Item(1).ForeColor = Color.ForestGreen
-                LstServices.Items.Item(CInt(i)).SubItems.Item(1).BackColor = BackColor1
+                LstServices.Items.Item(CInt(i)).SubItems.Item(1).BackColor = OptimizedBackColor
                 LstServices.Items.Item(CInt(i)).Checked = False
             Else
                 ' FixStartup compares the status against this same resource string, so both places
@@ -303,7 +303,7 @@ Public Class FrmDiagnostics
 
     Private Sub FixStatus(ByVal i As Byte)
         Dim ServiceName As String = LstServices.Items.Item(CInt(i)).SubItems.Item(2).Text
-        Sourcing.ServiceName = ServiceName
+        ServiceController.ServiceName = ServiceName
 
         ' These status texts are the only link between the check and the fix. "Ottimizzabile" sets
         ' Automatic and starts the service, and "Non Ottimizzato" sets Disabled and stops it. A
@@ -311,11 +311,11 @@ Public Class FrmDiagnostics
         If LstServices.Items.Item(CInt(i)).SubItems.Item(1).Text = "Ottimizzabile" Then
 
             Try
-                Sourcing.StartupType = "Automatic"
-                Sourcing.Start()
+                ServiceController.StartupType = "Automatic"
+                ServiceController.Start()
                 ' Waits at most two seconds. When the change, the start or the wait throws, the
                 ' row stays as it is unless the start type was changed.
-                Sourcing.WaitForStatus(ServiceControllerStatus.Running, TimeSpan.FromSeconds(2))
+                ServiceController.WaitForStatus(ServiceControllerStatus.Running, TimeSpan.FromSeconds(2))
             Catch ex As Exception
                 If AppDirectories.GetServiceStartType(ServiceName) <> ServiceStartMode.Automatic Then Exit Sub
             End Try
@@ -323,9 +323,9 @@ Public Class FrmDiagnostics
         ElseIf LstServices.Items.Item(CInt(i)).SubItems.Item(1).Text = "Non Ottimizzato" Then
 
             Try
-                Sourcing.StartupType = "Disabled"
-                Sourcing.Stop()
-                Sourcing.WaitForStatus(ServiceControllerStatus.Stopped, TimeSpan.FromSeconds(2))
+                ServiceController.StartupType = "Disabled"
+                ServiceController.Stop()
+                ServiceController.WaitForStatus(ServiceControllerStatus.Stopped, TimeSpan.FromSeconds(2))
             Catch ex As Exception
                 If AppDirectories.GetServiceStartType(ServiceName) <> ServiceStartMode.Disabled Then Exit Sub
             End Try
@@ -338,23 +338,23 @@ Public Class FrmDiagnostics
             LstServices.Items.Item(CInt(i)).BackColor = Color.White
             LstServices.Items.Item(CInt(i)).SubItems.Item(1).Text = "Ottimizzato"
             LstServices.Items.Item(CInt(i)).SubItems.Item(1).ForeColor = Color.ForestGreen
-            LstServices.Items.Item(CInt(i)).SubItems.Item(1).BackColor = BackColor1
+            LstServices.Items.Item(CInt(i)).SubItems.Item(1).BackColor = OptimizedBackColor
             LstServices.Items.Item(CInt(i)).Checked = False
         End Sub))
-        Sourcing.Close()
+        ServiceController.Close()
     End Sub
 
     Private Sub FixStartup(ByVal i As Byte)
         Dim ServiceName As String = LstServices.Items.Item(CInt(i)).SubItems.Item(2).Text
-        Sourcing.ServiceName = ServiceName
+        ServiceController.ServiceName = ServiceName
 
         If LstServices.Items.Item(CInt(i)).SubItems.Item(1).Text = "Ottimizzabile" Then
 
             ' These rows carry the "Manuale" directive: the service is set to Manual.
             Try
-                Sourcing.StartupType = "Manual"
-                Sourcing.Start()
-                Sourcing.WaitForStatus(ServiceControllerStatus.Running, TimeSpan.FromSeconds(2))
+                ServiceController.StartupType = "Manual"
+                ServiceController.Start()
+                ServiceController.WaitForStatus(ServiceControllerStatus.Running, TimeSpan.FromSeconds(2))
             Catch ex As Exception
                 If AppDirectories.GetServiceStartType(ServiceName) <> ServiceStartMode.Manual Then Exit Sub
             End Try
@@ -363,7 +363,7 @@ Public Class FrmDiagnostics
 
             ' For these rows only the start type changes. A running service is not stopped.
             Try
-                Sourcing.StartupType = "Disabled"
+                ServiceController.StartupType = "Disabled"
             Catch ex As Exception
                 Exit Sub
             End Try
@@ -374,10 +374,10 @@ Public Class FrmDiagnostics
             LstServices.Items.Item(CInt(i)).BackColor = Color.White
             LstServices.Items.Item(CInt(i)).SubItems.Item(1).Text = "Ottimizzato"
             LstServices.Items.Item(CInt(i)).SubItems.Item(1).ForeColor = Color.ForestGreen
-            LstServices.Items.Item(CInt(i)).SubItems.Item(1).BackColor = BackColor1
+            LstServices.Items.Item(CInt(i)).SubItems.Item(1).BackColor = OptimizedBackColor
             LstServices.Items.Item(CInt(i)).Checked = False
         End Sub))
-        Sourcing.Close()
+        ServiceController.Close()
     End Sub
 
     Private Sub LstServices_ItemChecked(ByVal sender As Object, ByVal e As ItemCheckedEventArgs) Handles LstServices.ItemChecked

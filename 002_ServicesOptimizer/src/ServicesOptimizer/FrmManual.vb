@@ -125,7 +125,7 @@ Public Class FrmManual
             End If
 
             My.Forms.FrmProgress.ProgressLabel.Text = "Оптимизация служб в процессе. Пожалуйста ждите !!!"
-            ' The worker must start before ShowDialog, because ShowDialog blocks until FrmOptimize
+            ' The worker must start before ShowDialog, because ShowDialog blocks until FrmProgress
             ' closes. RunWorkerCompleted updates that dialog while it is still open.
             Me.BWManTuneUp.RunWorkerAsync()
 
@@ -146,13 +146,13 @@ Public Class FrmManual
     ''' </summary>
     Protected Friend Shared Function CreateProfile(ByVal CboCntrl As ComboBox) As String
         If CboCntrl.SelectedIndex = 0 Then
-            Return CboCntrl.Tag.ToString() & Chr(124) & "2" & Chr(124) & "2"
+            Return CboCntrl.Tag.ToString() & "|"c & "2" & "|"c & "2"
         ElseIf CboCntrl.SelectedIndex = 1 Then
-            Return CboCntrl.Tag.ToString() & Chr(124) & "3" & Chr(124) & "3"
+            Return CboCntrl.Tag.ToString() & "|"c & "3" & "|"c & "3"
         ElseIf CboCntrl.SelectedIndex = 2 Then
-            Return CboCntrl.Tag.ToString() & Chr(124) & "4" & Chr(124) & "4"
+            Return CboCntrl.Tag.ToString() & "|"c & "4" & "|"c & "4"
         Else
-            Return CboCntrl.Tag.ToString() & Chr(124) & "1" & Chr(124) & "1"
+            Return CboCntrl.Tag.ToString() & "|"c & "1" & "|"c & "1"
         End If
     End Function
 
@@ -435,11 +435,11 @@ Public Class FrmManual
     ''' services are never changed.
     ''' </summary>
     Private Sub ComboProfiles(ByVal CboCntrl As ComboBox)
-        If AppDirectories.GetStartValue(CboCntrl.Tag.ToString()) = 2 Then
+        If AppDirectories.GetStartValue(CboCntrl.Tag.ToString()) = ServiceStartMode.Automatic Then
             CboCntrl.SelectedIndex = 0
-        ElseIf AppDirectories.GetStartValue(CboCntrl.Tag.ToString()) = 3 Then
+        ElseIf AppDirectories.GetStartValue(CboCntrl.Tag.ToString()) = ServiceStartMode.Manual Then
             CboCntrl.SelectedIndex = 1
-        ElseIf AppDirectories.GetStartValue(CboCntrl.Tag.ToString()) = 4 Then
+        ElseIf AppDirectories.GetStartValue(CboCntrl.Tag.ToString()) = ServiceStartMode.Disabled Then
             CboCntrl.SelectedIndex = 2
         Else
             CboCntrl.Enabled = False
@@ -549,7 +549,7 @@ Public Class FrmManual
                     Me.ServiceController.WaitForStatus(ServiceControllerStatus.Running, TimeSpan.FromSeconds(2))
                 End If
                 If Me.ExportDetails = True Then Me.ExportText.AppendLine("[HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\" & CboCntrl.Tag.ToString() & "]," & Me.ServiceController.DisplayName & "," & """automatic""")
-            Catch exs As Exception
+            Catch ex As Exception
             End Try
         ElseIf CboCntrl.SelectedIndex = 1 Then
             ' Manual changes only the startup type and leaves the service's run state as it is.
@@ -567,7 +567,7 @@ Public Class FrmManual
                     Me.ServiceController.WaitForStatus(ServiceControllerStatus.Stopped, TimeSpan.FromSeconds(2))
                 End If
                 If Me.ExportDetails = True Then Me.ExportText.AppendLine("[HKEY_LOCAL_MACHINE\SYSTEM\CurrentControlSet\Services\" & CboCntrl.Tag.ToString() & "]," & Me.ServiceController.DisplayName & "," & """disabled""")
-            Catch exss As Exception
+            Catch ex As Exception
             End Try
         End If
     End Sub

@@ -4,9 +4,9 @@ Imports System.Text.Encoding
 Namespace ServicesOptimizer
 Public Class FrmProgress
 
-    Private Sub Frm_Progress_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub FrmProgress_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Me.Text = "Service profile"
-        Me.IconPicture.Image = Resources2.GetBinImage()
+        Me.IconPicture.Image = Resources2.GetWorkingImage()
         Me.ProgressBar.Value = 0
         Me.ServiceReportLink.Visible = False
         Me.OkButton.Enabled = False
@@ -23,7 +23,7 @@ Public Class FrmProgress
         End If
     End Sub
 
-    Private Sub AvseReportToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ServiceReportLink.LinkClicked
+    Private Sub ServiceReportLink_LinkClicked(sender As System.Object, e As System.EventArgs) Handles ServiceReportLink.LinkClicked
         If System.IO.Directory.Exists(BackupPath) = False Then System.IO.Directory.CreateDirectory(BackupPath)
         ' Names run from Report_0.txt to Report_9999.txt, and a name already in use is replaced.
         Dim Random As New Random, ReportFullName As String = BackupPath & "\Report_" & Random.Next(0, 10000).ToString & ".txt"
@@ -38,7 +38,7 @@ Public Class FrmProgress
         DialogResult = System.Windows.Forms.DialogResult.OK
     End Sub
 
-    Private Sub TmrProgress_Tick(sender As System.Object, e As System.EventArgs) Handles ProgressTimer.Tick
+    Private Sub ProgressTimer_Tick(sender As System.Object, e As System.EventArgs) Handles ProgressTimer.Tick
         ' Steps of 3 every 800 ms stop at 90, after 30 ticks or about 24 seconds.
         If Me.ProgressBar.Value < 90 Then
             Me.ProgressBar.Value += 3

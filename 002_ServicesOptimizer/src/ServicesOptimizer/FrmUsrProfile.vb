@@ -8,9 +8,9 @@ Namespace ServicesOptimizer
 ''' <remarks></remarks>
 Public Class FrmUsrProfile
     'VarInit
-    Dim HdrHgt As Integer
+    Dim ExpandHeight As Integer
     ''' <summary>
-    ''' HdrHgt and MaxGrpClpHgt stay 0 until Shown measures the expanded group. The group handlers
+    ''' ExpandHeight and MaxGrpClpHgt stay 0 until Shown measures the expanded group. The group handlers
     ''' rely on both.
     ''' </summary>
     Dim MaxGrpClpHgt As Integer
@@ -143,24 +143,24 @@ Public Class FrmUsrProfile
         'Init Animation
         If BtnColHardware.Type = PaletteButtonSpecStyle.RibbonMinimize Then
             ' Exactly one group's button shows RibbonMinimize, and that group is the expanded one.
-            ' Its panel height is what expanding adds (HdrHgt), and the box height minus that
+            ' Its panel height is what expanding adds (ExpandHeight), and the box height minus that
             ' panel is the collapsed height. For example, a 150 high box with a 120 high panel
-            ' gives HdrHgt 120 and MaxGrpClpHgt 30.
-            HdrHgt = BoxHardware.Panel.Height
-            MaxGrpClpHgt = BoxHardware.Size.Height - HdrHgt
+            ' gives ExpandHeight 120 and MaxGrpClpHgt 30.
+            ExpandHeight = BoxHardware.Panel.Height
+            MaxGrpClpHgt = BoxHardware.Size.Height - ExpandHeight
         ElseIf BtnColSecurity.Type = PaletteButtonSpecStyle.RibbonMinimize Then
-            HdrHgt = BoxSecurity.Panel.Height
-            MaxGrpClpHgt = BoxSecurity.Size.Height - HdrHgt
+            ExpandHeight = BoxSecurity.Panel.Height
+            MaxGrpClpHgt = BoxSecurity.Size.Height - ExpandHeight
         ElseIf BtnColNetwork.Type = PaletteButtonSpecStyle.RibbonMinimize Then
-            HdrHgt = BoxNetwork.Panel.Height
-            MaxGrpClpHgt = BoxNetwork.Size.Height - HdrHgt
+            ExpandHeight = BoxNetwork.Panel.Height
+            MaxGrpClpHgt = BoxNetwork.Size.Height - ExpandHeight
         Else
             ' The Functions box holds a fourth row, so it stands 30 taller than the others when
-            ' expanded. Taking 30 off HdrHgt keeps the standard expansion right for the three-row
+            ' expanded. Taking 30 off ExpandHeight keeps the standard expansion right for the three-row
             ' groups. The collapsed height comes out as Size minus Panel height, the same as in
             ' the other branches, and the Functions handlers add the 30 back.
-            HdrHgt = BoxFunctions.Panel.Height - 30
-            MaxGrpClpHgt = BoxFunctions.Size.Height - 30 - HdrHgt
+            ExpandHeight = BoxFunctions.Panel.Height - 30
+            MaxGrpClpHgt = BoxFunctions.Size.Height - 30 - ExpandHeight
         End If
 
         'Animate Gui
@@ -176,7 +176,7 @@ Public Class FrmUsrProfile
     ''' <param name="Sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub HelpButtonOfForm(ByVal Sender As Object, ByVal e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub FrmUsrProfile_KeyDown(ByVal Sender As Object, ByVal e As KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.F1 Then
             ' KeyPreview is set on the form, so F1 arrives here whichever control has focus.
             ' Handled stops the key from going on to that control.
@@ -190,7 +190,7 @@ Public Class FrmUsrProfile
     ''' <param name="Sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub HelpButtonOfForm(ByVal Sender As Object, ByVal e As CancelEventArgs) Handles Me.HelpButtonClicked
+    Private Sub FrmUsrProfile_HelpButtonClicked(ByVal Sender As Object, ByVal e As CancelEventArgs) Handles Me.HelpButtonClicked
         e.Cancel = True ' the help is shown here; no context-help pointer
         ' The help button checks for the file and shows a message when it is missing. F1 calls
         ' ShowHelp without this check.
@@ -256,7 +256,7 @@ Public Class FrmUsrProfile
     ''' <param name="Sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub BtnSvSettngs_Click(ByVal Sender As Object, ByVal e As EventArgs) Handles BtnOK.Click
+    Private Sub BtnOK_Click(ByVal Sender As Object, ByVal e As EventArgs) Handles BtnOK.Click
         'Save Settings
         'Check Box Entrys
         'Hardware Group
@@ -396,19 +396,19 @@ Public Class FrmUsrProfile
         ' Security, so exactly one group stays open.
         If BtnColHardware.Type = PaletteButtonSpecStyle.RibbonMinimize Then
             BoxHardware.Size = New Size(BoxHardware.Size.Width, MaxGrpClpHgt)
-            BoxSecurity.Size = New Size(BoxSecurity.Size.Width, BoxSecurity.Size.Height + HdrHgt)
+            BoxSecurity.Size = New Size(BoxSecurity.Size.Width, BoxSecurity.Size.Height + ExpandHeight)
             BtnColHardware.Type = PaletteButtonSpecStyle.RibbonExpand
             BtnColSecurity.Type = PaletteButtonSpecStyle.RibbonMinimize
             BtnColNetwork.Type = PaletteButtonSpecStyle.RibbonExpand
             BtnColFunctions.Type = PaletteButtonSpecStyle.RibbonExpand
         Else
-            ' This group is collapsed here, so adding HdrHgt brings it from the collapsed height
+            ' This group is collapsed here, so adding ExpandHeight brings it from the collapsed height
             ' to full height. All other groups shrink to the collapsed height first, whatever
             ' their state.
             BoxSecurity.Size = New Size(BoxSecurity.Size.Width, MaxGrpClpHgt)
             BoxNetwork.Size = New Size(BoxNetwork.Size.Width, MaxGrpClpHgt)
             BoxFunctions.Size = New Size(BoxFunctions.Size.Width, MaxGrpClpHgt)
-            BoxHardware.Size = New Size(BoxHardware.Size.Width, BoxHardware.Size.Height + HdrHgt)
+            BoxHardware.Size = New Size(BoxHardware.Size.Width, BoxHardware.Size.Height + ExpandHeight)
             BtnColHardware.Type = PaletteButtonSpecStyle.RibbonMinimize
             BtnColSecurity.Type = PaletteButtonSpecStyle.RibbonExpand
             BtnColNetwork.Type = PaletteButtonSpecStyle.RibbonExpand
@@ -424,20 +424,20 @@ Public Class FrmUsrProfile
     Private Sub BoxSecurityCl_Click(sender As System.Object, e As System.EventArgs) Handles BoxSecurity.Click, BtnColSecurity.Click
         If BtnColSecurity.Type = PaletteButtonSpecStyle.RibbonMinimize Then
             BoxSecurity.Size = New Size(BoxSecurity.Size.Width, MaxGrpClpHgt)
-            ' Collapsing Security passes the expansion on to Network. Network grows by HdrHgt from
+            ' Collapsing Security passes the expansion on to Network. Network grows by ExpandHeight from
             ' its collapsed height.
-            BoxNetwork.Size = New Size(BoxNetwork.Size.Width, BoxNetwork.Size.Height + HdrHgt)
+            BoxNetwork.Size = New Size(BoxNetwork.Size.Width, BoxNetwork.Size.Height + ExpandHeight)
             BtnColHardware.Type = PaletteButtonSpecStyle.RibbonExpand
             BtnColSecurity.Type = PaletteButtonSpecStyle.RibbonExpand
             BtnColNetwork.Type = PaletteButtonSpecStyle.RibbonMinimize
             BtnColFunctions.Type = PaletteButtonSpecStyle.RibbonExpand
         Else
-            ' Expanding Security collapses the other three and adds HdrHgt to this group. This is
+            ' Expanding Security collapses the other three and adds ExpandHeight to this group. This is
             ' only correct while Security sits at the collapsed height.
             BoxHardware.Size = New Size(BoxHardware.Size.Width, MaxGrpClpHgt)
             BoxNetwork.Size = New Size(BoxNetwork.Size.Width, MaxGrpClpHgt)
             BoxFunctions.Size = New Size(BoxFunctions.Size.Width, MaxGrpClpHgt)
-            BoxSecurity.Size = New Size(BoxSecurity.Size.Width, BoxSecurity.Size.Height + HdrHgt)
+            BoxSecurity.Size = New Size(BoxSecurity.Size.Width, BoxSecurity.Size.Height + ExpandHeight)
             BtnColHardware.Type = PaletteButtonSpecStyle.RibbonExpand
             BtnColSecurity.Type = PaletteButtonSpecStyle.RibbonMinimize
             BtnColNetwork.Type = PaletteButtonSpecStyle.RibbonExpand
@@ -453,18 +453,18 @@ Public Class FrmUsrProfile
     Private Sub BoxNetworkCl_Click(sender As System.Object, e As System.EventArgs) Handles BoxNetwork.Click, BtnColNetwork.Click
         If BtnColNetwork.Type = PaletteButtonSpecStyle.RibbonMinimize Then
             BoxNetwork.Size = New Size(BoxNetwork.Size.Width, MaxGrpClpHgt)
-            ' Functions gets the extra 30 for its fourth row that Shown took off HdrHgt.
-            BoxFunctions.Size = New Size(BoxFunctions.Size.Width, BoxFunctions.Size.Height + HdrHgt + 30)
+            ' Functions gets the extra 30 for its fourth row that Shown took off ExpandHeight.
+            BoxFunctions.Size = New Size(BoxFunctions.Size.Width, BoxFunctions.Size.Height + ExpandHeight + 30)
             BtnColHardware.Type = PaletteButtonSpecStyle.RibbonExpand
             BtnColSecurity.Type = PaletteButtonSpecStyle.RibbonExpand
             BtnColNetwork.Type = PaletteButtonSpecStyle.RibbonExpand
             BtnColFunctions.Type = PaletteButtonSpecStyle.RibbonMinimize
         Else
-            ' Expanding Network collapses the other three and adds HdrHgt to this group.
+            ' Expanding Network collapses the other three and adds ExpandHeight to this group.
             BoxHardware.Size = New Size(BoxHardware.Size.Width, MaxGrpClpHgt)
             BoxSecurity.Size = New Size(BoxSecurity.Size.Width, MaxGrpClpHgt)
             BoxFunctions.Size = New Size(BoxFunctions.Size.Width, MaxGrpClpHgt)
-            BoxNetwork.Size = New Size(BoxNetwork.Size.Width, BoxNetwork.Size.Height + HdrHgt)
+            BoxNetwork.Size = New Size(BoxNetwork.Size.Width, BoxNetwork.Size.Height + ExpandHeight)
             BtnColHardware.Type = PaletteButtonSpecStyle.RibbonExpand
             BtnColSecurity.Type = PaletteButtonSpecStyle.RibbonExpand
             BtnColNetwork.Type = PaletteButtonSpecStyle.RibbonMinimize
@@ -480,7 +480,7 @@ Public Class FrmUsrProfile
     Private Sub BoxFunctionsCl_Click(sender As System.Object, e As System.EventArgs) Handles BoxFunctions.Click, BtnColFunctions.Click
         If BtnColFunctions.Type = PaletteButtonSpecStyle.RibbonMinimize Then
             BoxFunctions.Size = New Size(BoxFunctions.Size.Width, MaxGrpClpHgt)
-            BoxHardware.Size = New Size(BoxHardware.Size.Width, BoxHardware.Size.Height + HdrHgt)
+            BoxHardware.Size = New Size(BoxHardware.Size.Width, BoxHardware.Size.Height + ExpandHeight)
             ' Collapsing Functions wraps the expansion round to Hardware, the first group.
             BtnColHardware.Type = PaletteButtonSpecStyle.RibbonMinimize
             BtnColSecurity.Type = PaletteButtonSpecStyle.RibbonExpand
@@ -490,8 +490,8 @@ Public Class FrmUsrProfile
             BoxHardware.Size = New Size(BoxHardware.Size.Width, MaxGrpClpHgt)
             BoxSecurity.Size = New Size(BoxSecurity.Size.Width, MaxGrpClpHgt)
             BoxNetwork.Size = New Size(BoxNetwork.Size.Width, MaxGrpClpHgt)
-            ' Functions is the only group that expands by HdrHgt plus 30, to fit its fourth row.
-            BoxFunctions.Size = New Size(BoxFunctions.Size.Width, BoxFunctions.Size.Height + HdrHgt + 30)
+            ' Functions is the only group that expands by ExpandHeight plus 30, to fit its fourth row.
+            BoxFunctions.Size = New Size(BoxFunctions.Size.Width, BoxFunctions.Size.Height + ExpandHeight + 30)
             BtnColHardware.Type = PaletteButtonSpecStyle.RibbonExpand
             BtnColSecurity.Type = PaletteButtonSpecStyle.RibbonExpand
             BtnColNetwork.Type = PaletteButtonSpecStyle.RibbonExpand
