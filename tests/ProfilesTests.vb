@@ -1,5 +1,5 @@
 ' 002 ServicesOptimizer, the profiles: the profiles manager (FrmProfiles, opened by the main window's
-' SixthButton) with its preview (FrmProfilesView) and its New (FrmCSnapshot), FrmManual's
+' ProfilesButton) with its preview (FrmProfilesView) and its New (FrmCSnapshot), FrmManual's
 ' save-as-profile dialog (FrmCProfile) and the profile file that the main window applies (ApplyProfile). The manager's profiles are *.ssp files in
 ' AppDirectories.SnapshotsPath: "1.2!description!date!" and then a service name with a digit
 ' (0 Disabled, 1 Manual, 2 Automatic) and "!" for each service. FrmCProfile's extension, first line

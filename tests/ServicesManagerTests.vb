@@ -88,7 +88,7 @@ Public Class ServicesManagerTests
         OnDialog = Sub(f)
             If TypeOf f Is FrmSrvcMngr AndAlso f.Visible AndAlso Not CType(f, FrmSrvcMngr).WaitTimer.Enabled Then manager = CType(f, FrmSrvcMngr) : f.Close()
         End Sub
-        Invoke(main, "OnToolsClick", main, EventArgs.Empty)
+        Invoke(main, "OnServicesManagerClick", main, EventArgs.Empty)
         Check(manager IsNot Nothing, "services manager shown from the menu")
         Dim count As Integer = Registry.LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Services").SubKeyCount
         CheckEqual(count, manager.ServicesList.Items.Count, "every service listed")

@@ -49,11 +49,11 @@ Public Class ServicesOptimizerTests
         Settings.ColSettings = True
         Settings.ColTips = True
         Dim main As FrmMain = StartMain(My.MyProject.Application, My.MyProject.Forms.FrmMain)
-        CheckEqual(PaletteButtonSpecStyle.RibbonMinimize, main.HeaderButton.Type, "status group expanded")
-        CheckEqual(PaletteButtonSpecStyle.RibbonExpand, main.SecondHeaderButton.Type, "settings group collapsed")
-        CheckEqual(PaletteButtonSpecStyle.RibbonExpand, main.FifthHeaderButton.Type, "tips group collapsed")
-        Check(main.ThirdHeaderGroup.Top < main.SecondHeaderGroup.Top + 175, "tips group moved up under the collapsed settings group")
-        Check(main.ThirdHeaderGroup.Height < 100, "tips group shrunk")
+        CheckEqual(PaletteButtonSpecStyle.RibbonMinimize, main.StatusCollapseButton.Type, "status group expanded")
+        CheckEqual(PaletteButtonSpecStyle.RibbonExpand, main.SettingsCollapseButton.Type, "settings group collapsed")
+        CheckEqual(PaletteButtonSpecStyle.RibbonExpand, main.TipsCollapseButton.Type, "tips group collapsed")
+        Check(main.TipsGroup.Top < main.SettingsGroup.Top + 175, "tips group moved up under the collapsed settings group")
+        Check(main.TipsGroup.Height < 100, "tips group shrunk")
     End Sub
 
     Public Sub CollapsingAGroupMovesTheOthersAndIsRemembered()
@@ -61,17 +61,17 @@ Public Class ServicesOptimizerTests
         Settings.ColSettings = False
         Settings.ColTips = False
         Dim main As FrmMain = StartMain(My.MyProject.Application, My.MyProject.Forms.FrmMain)
-        Dim height As Integer = main.HeaderGroup.Height, settingsTop As Integer = main.SecondHeaderGroup.Top, tipsTop As Integer = main.ThirdHeaderGroup.Top
-        main.HeaderButton.PerformClick()
+        Dim height As Integer = main.StatusGroup.Height, settingsTop As Integer = main.SettingsGroup.Top, tipsTop As Integer = main.TipsGroup.Top
+        main.StatusCollapseButton.PerformClick()
         Check(Settings.ColStatus, "collapse saved")
-        Dim shrink As Integer = height - main.HeaderGroup.Height
+        Dim shrink As Integer = height - main.StatusGroup.Height
         Check(shrink > 0, "status group shrunk")
-        CheckEqual(settingsTop - shrink, main.SecondHeaderGroup.Top, "settings group moved up")
-        CheckEqual(tipsTop - shrink, main.ThirdHeaderGroup.Top, "tips group moved up")
-        main.HeaderButton.PerformClick()
+        CheckEqual(settingsTop - shrink, main.SettingsGroup.Top, "settings group moved up")
+        CheckEqual(tipsTop - shrink, main.TipsGroup.Top, "tips group moved up")
+        main.StatusCollapseButton.PerformClick()
         Check(Not Settings.ColStatus, "expand saved")
-        CheckEqual(height, main.HeaderGroup.Height, "status group height back")
-        CheckEqual(tipsTop, main.ThirdHeaderGroup.Top, "tips group back")
+        CheckEqual(height, main.StatusGroup.Height, "status group height back")
+        CheckEqual(tipsTop, main.TipsGroup.Top, "tips group back")
     End Sub
 
     Public Sub TipsRotateWithTheTimerAndTheArrows()
@@ -79,11 +79,11 @@ Public Class ServicesOptimizerTests
         Dim first As Integer = main.TipIndex
         Dim firstText As String = main.WrapLabel.Text
         Check(first >= 0 AndAlso first < 8 AndAlso firstText <> String.Empty, "a tip is shown at start")
-        main.FourthHeaderButton.PerformClick()
+        main.NextTipButton.PerformClick()
         CheckEqual((first + 1) Mod 8, main.TipIndex, "next tip")
         Check(main.WrapLabel.Text <> firstText, "next tip's text")
-        main.ThirdHeaderButton.PerformClick()
-        main.ThirdHeaderButton.PerformClick()
+        main.PreviousTipButton.PerformClick()
+        main.PreviousTipButton.PerformClick()
         CheckEqual((first + 7) Mod 8, main.TipIndex, "previous tip, wrapping round")
         main.RefreshTimer.Interval = 50
         Check(WaitFor(Function() main.TipIndex = first), "the timer shows the next tip")
@@ -108,14 +108,14 @@ Public Class ServicesOptimizerTests
         Dim before As Size = view.Size
         main.Size = New Size(main.Width + 40, main.Height + 30)
         CheckEqual(New Size(before.Width + 40, before.Height + 30), view.Size, "view resized with the window")
-        main.FifthButton.PerformClick()
+        main.HomeButton.PerformClick()
         Check(main.ContentPanel.Visible, "main panel shown")
         Check(WaitFor(Function() main.MdiChildren.Length = 0), "view closed")
     End Sub
 
     Public Sub HelpWithoutTheHelpFileSaysSo()
         Dim main As FrmMain = StartMain(My.MyProject.Application, My.MyProject.Forms.FrmMain)
-        main.ButtonSpec.PerformClick()
+        main.HelpSpec.PerformClick()
         Invoke(main, "HandleHelpKey", main, New KeyEventArgs(Keys.F1))
         CheckEqual("-182629216,-182629216", String.Join(",", Support.Messages), "help file missing, from the header and from F1")
     End Sub
@@ -124,7 +124,7 @@ Public Class ServicesOptimizerTests
         SetUsageProfile(1)
         Settings.AutoUpdate = True
         Dim main As FrmMain = StartMain(My.MyProject.Application, My.MyProject.Forms.FrmMain)
-        CheckEqual("On", main.EighthLabel.Text, "automatic updates shown on")
+        CheckEqual("On", main.AutoUpdateStatusLabel.Text, "automatic updates shown on")
         OnDialog = Sub(f)
                        If TypeOf f Is FrmOptions AndAlso f.Visible Then
                            CType(f, FrmOptions).ChkAutoUpdate.Checked = False
@@ -133,13 +133,13 @@ Public Class ServicesOptimizerTests
                    End Sub
         main.OptionsButton.PerformClick()
         Check(Not Settings.AutoUpdate, "automatic updates saved off")
-        CheckEqual("Off", main.EighthLabel.Text, "status refreshed")
+        CheckEqual("Off", main.AutoUpdateStatusLabel.Text, "status refreshed")
     End Sub
 
     Public Sub UsageProfileIsAskedBeforeAutoAndOptionsWhileUnset()
         SetUsageProfile(0)
         Dim main As FrmMain = StartMain(My.MyProject.Application, My.MyProject.Forms.FrmMain)
-        CheckEqual("Not configured", main.FourteenthLabel.Text, "status of the usage profile")
+        CheckEqual("Not configured", main.UsageProfileStatusLabel.Text, "status of the usage profile")
         Dim seen As List(Of String) = CloseDialogs()
         main.AutoButton.PerformClick()
         main.OptionsButton.PerformClick()
@@ -151,11 +151,11 @@ Public Class ServicesOptimizerTests
         Dim main As FrmMain = StartMain(My.MyProject.Application, My.MyProject.Forms.FrmMain)
         Dim seen As List(Of String) = CloseDialogs()
         main.AboutButton.PerformClick()
-        main.SeventhButton.PerformClick()
-        main.SixthButton.PerformClick()
-        main.FourthButton.PerformClick()
+        main.ProfileDemoButton.PerformClick()
+        main.ProfilesButton.PerformClick()
+        main.UsageProfileButton.PerformClick()
         main.LicenseSpec.PerformClick()
-        For Each handler As String In {"OnToolsClick", "OnReportClick", "OnCreditsClick", "OnReadmeClick", "OnOpenFolderClick"}
+        For Each handler As String In {"OnServicesManagerClick", "OnDiagnosticsClick", "OnCreditsClick", "OnReadmeClick", "OnOpenFolderClick"}
             Invoke(main, handler, main, EventArgs.Empty)
         Next
         CheckEqual("FrmAbout,FrmProfileDemo,FrmProfiles,FrmUsrProfile,FrmUpgrade,FrmSrvcMngr,FrmDiagnostics,FrmAbout", String.Join(",", seen), "dialogs in order")

@@ -209,7 +209,7 @@ Public Class TuneUpTests
         AddService("-182648577", 2, True)    ' CboDefrag: default manual
         Dim main As FrmMain = StartMain()
         Dim finish As Func(Of String) = CompleteProgress(False)
-        main.FirstButton.PerformClick()
+        main.QuickButton.PerformClick()
         finish()
         CheckEqual("2 Running", StartAndStatus("-182644876"), "automatic and started")
         CheckEqual("3 Running", StartAndStatus("-182648577"), "manual")

@@ -24,7 +24,7 @@ Friend NotInheritable Class Services_Keys
     Friend Const Create As String = "create "
     Friend Const Binpath As String = " binpath= "
     Friend Const DisplayName As String = " displayname= "
-    Friend Const Start_Propertry As String = " start= "
+    Friend Const Start_Property As String = " start= "
     Friend Const Start_Auto As String = "auto"
     Friend Const Start_Manual As String = "demand"
     Friend Const Start_Disabled As String = "disabled"

@@ -66,7 +66,7 @@ Public Class FrmAuto
     Private Sub CloseButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CloseButton.Click
         ' Closing goes through the main form's menu item, so the main form handles closing this
         ' view.
-        My.Forms.FrmMain.FifthButton.PerformClick()
+        My.Forms.FrmMain.HomeButton.PerformClick()
     End Sub
 
     Private Sub ProfileLink_LinkClicked(ByVal sender As Object, ByVal e As EventArgs) Handles ProfileLink.LinkClicked

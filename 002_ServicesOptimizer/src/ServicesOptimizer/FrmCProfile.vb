@@ -39,7 +39,7 @@ Public Class FrmCProfile
         ' The dialog is hidden before the main form's button is triggered, then closed with
         ' Cancel, so no profile is written on this path.
         Opacity = 0
-        FrmMain.SixthButton.PerformClick()
+        FrmMain.ProfilesButton.PerformClick()
         DialogResult = DialogResult.Cancel
     End Sub
 

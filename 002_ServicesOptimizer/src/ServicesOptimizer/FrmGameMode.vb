@@ -21,7 +21,7 @@ Public Class FrmGameMode
     End Sub
 
     Private Sub CloseButton_Click(sender As Object, e As EventArgs) Handles CloseButton.Click
-        My.Forms.FrmMain.FifthButton.PerformClick()
+        My.Forms.FrmMain.HomeButton.PerformClick()
     End Sub
 End Class
 End Namespace

@@ -29,32 +29,32 @@ Partial Class FrmMain
         Me.WebsiteSpec = New ComponentFactory.Krypton.Toolkit.ButtonSpecAny()
         Me.SupportSpec = New ComponentFactory.Krypton.Toolkit.ButtonSpecAny()
         Me.LicenseSpec = New ComponentFactory.Krypton.Toolkit.ButtonSpecAny()
-        Me.ButtonSpec = New ComponentFactory.Krypton.Toolkit.ButtonSpecAny()
+        Me.HelpSpec = New ComponentFactory.Krypton.Toolkit.ButtonSpecAny()
         Me.MdiController = New SelneTo.Components.MdiClientController()
         Me.Manager = New ComponentFactory.Krypton.Toolkit.KryptonManager(Me.components)
         Me.ProgressWorker = New System.ComponentModel.BackgroundWorker()
         Me.MainContextMenu = New ComponentFactory.Krypton.Toolkit.KryptonContextMenu()
         Me.ContextMenuItems = New ComponentFactory.Krypton.Toolkit.KryptonContextMenuItems()
-        Me.SixthMenuItem = New ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem()
+        Me.ServicesManagerMenuItem = New ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem()
         Me.FirstSeparator = New ComponentFactory.Krypton.Toolkit.KryptonContextMenuSeparator()
-        Me.ThirdMenuItem = New ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem()
-        Me.FourthMenuItem = New ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem()
+        Me.DiagnosticsMenuItem = New ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem()
+        Me.OpenFolderMenuItem = New ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem()
         Me.SecondSeparator = New ComponentFactory.Krypton.Toolkit.KryptonContextMenuSeparator()
-        Me.FirstMenuItem = New ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem()
-        Me.FifthMenuItem = New ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem()
-        Me.SecondMenuItem = New ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem()
+        Me.ReadmeMenuItem = New ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem()
+        Me.ForumMenuItem = New ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem()
+        Me.CreditsMenuItem = New ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem()
         Me.RefreshTimer = New System.Windows.Forms.Timer(Me.components)
         Me.SecondWorker = New System.ComponentModel.BackgroundWorker()
         Me.ThirdWorker = New System.ComponentModel.BackgroundWorker()
         Me.SecondGroup = New ComponentFactory.Krypton.Toolkit.KryptonGroup()
-        Me.SixthButton = New ComponentFactory.Krypton.Toolkit.KryptonButton()
-        Me.SeventhButton = New ComponentFactory.Krypton.Toolkit.KryptonButton()
+        Me.ProfilesButton = New ComponentFactory.Krypton.Toolkit.KryptonButton()
+        Me.ProfileDemoButton = New ComponentFactory.Krypton.Toolkit.KryptonButton()
         Me.AboutButton = New ComponentFactory.Krypton.Toolkit.KryptonButton()
         Me.GameModeButton = New ComponentFactory.Krypton.Toolkit.KryptonButton()
         Me.ManualButton = New ComponentFactory.Krypton.Toolkit.KryptonButton()
         Me.AutoButton = New ComponentFactory.Krypton.Toolkit.KryptonButton()
         Me.OptionsButton = New ComponentFactory.Krypton.Toolkit.KryptonButton()
-        Me.FifthButton = New ComponentFactory.Krypton.Toolkit.KryptonButton()
+        Me.HomeButton = New ComponentFactory.Krypton.Toolkit.KryptonButton()
         Me.ContentPanel = New System.Windows.Forms.Panel()
         Me.Group = New ComponentFactory.Krypton.Toolkit.KryptonGroup()
         Me.HeaderPanel = New System.Windows.Forms.Panel()
@@ -62,32 +62,32 @@ Partial Class FrmMain
         Me.FirstLabel = New System.Windows.Forms.Label()
         Me.SecondLabel = New System.Windows.Forms.Label()
         Me.ThirdLabel = New System.Windows.Forms.Label()
-        Me.HeaderGroup = New ComponentFactory.Krypton.Toolkit.KryptonHeaderGroup()
-        Me.HeaderButton = New ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup()
+        Me.StatusGroup = New ComponentFactory.Krypton.Toolkit.KryptonHeaderGroup()
+        Me.StatusCollapseButton = New ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup()
         Me.FirstTracker = New Tracker.Tracker()
         Me.SecondTracker = New Tracker.Tracker()
         Me.FourthLabel = New System.Windows.Forms.Label()
         Me.FifthLabel = New System.Windows.Forms.Label()
         Me.SixthLabel = New System.Windows.Forms.Label()
         Me.ThirdTracker = New Tracker.Tracker()
-        Me.SecondHeaderGroup = New ComponentFactory.Krypton.Toolkit.KryptonHeaderGroup()
-        Me.SecondHeaderButton = New ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup()
-        Me.SeventhLabel = New System.Windows.Forms.Label()
-        Me.EighthLabel = New System.Windows.Forms.Label()
+        Me.SettingsGroup = New ComponentFactory.Krypton.Toolkit.KryptonHeaderGroup()
+        Me.SettingsCollapseButton = New ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup()
+        Me.ExportDetailsStatusLabel = New System.Windows.Forms.Label()
+        Me.AutoUpdateStatusLabel = New System.Windows.Forms.Label()
         Me.NinthLabel = New System.Windows.Forms.Label()
         Me.TenthLabel = New System.Windows.Forms.Label()
         Me.EleventhLabel = New System.Windows.Forms.Label()
         Me.TwelfthLabel = New System.Windows.Forms.Label()
-        Me.ThirteenthLabel = New System.Windows.Forms.Label()
-        Me.FourteenthLabel = New System.Windows.Forms.Label()
-        Me.FirstButton = New ComponentFactory.Krypton.Toolkit.KryptonButton()
+        Me.AutoSnapshotsStatusLabel = New System.Windows.Forms.Label()
+        Me.UsageProfileStatusLabel = New System.Windows.Forms.Label()
+        Me.QuickButton = New ComponentFactory.Krypton.Toolkit.KryptonButton()
         Me.SecondButton = New ComponentFactory.Krypton.Toolkit.KryptonButton()
         Me.ThirdButton = New ComponentFactory.Krypton.Toolkit.KryptonButton()
-        Me.FourthButton = New ComponentFactory.Krypton.Toolkit.KryptonButton()
-        Me.ThirdHeaderGroup = New ComponentFactory.Krypton.Toolkit.KryptonHeaderGroup()
-        Me.ThirdHeaderButton = New ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup()
-        Me.FourthHeaderButton = New ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup()
-        Me.FifthHeaderButton = New ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup()
+        Me.UsageProfileButton = New ComponentFactory.Krypton.Toolkit.KryptonButton()
+        Me.TipsGroup = New ComponentFactory.Krypton.Toolkit.KryptonHeaderGroup()
+        Me.PreviousTipButton = New ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup()
+        Me.NextTipButton = New ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup()
+        Me.TipsCollapseButton = New ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup()
         Me.Picture = New System.Windows.Forms.PictureBox()
         Me.WrapLabel = New ComponentFactory.Krypton.Toolkit.KryptonWrapLabel()
         Me.ThirdSeparator = New ComponentFactory.Krypton.Toolkit.KryptonContextMenuSeparator()
@@ -102,24 +102,24 @@ Partial Class FrmMain
         Me.Group.Panel.SuspendLayout()
         Me.Group.SuspendLayout()
         Me.HeaderPanel.SuspendLayout()
-        CType(Me.HeaderGroup, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.HeaderGroup.Panel, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.HeaderGroup.Panel.SuspendLayout()
-        Me.HeaderGroup.SuspendLayout()
-        CType(Me.SecondHeaderGroup, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.SecondHeaderGroup.Panel, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.SecondHeaderGroup.Panel.SuspendLayout()
-        Me.SecondHeaderGroup.SuspendLayout()
-        CType(Me.ThirdHeaderGroup, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.ThirdHeaderGroup.Panel, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.ThirdHeaderGroup.Panel.SuspendLayout()
-        Me.ThirdHeaderGroup.SuspendLayout()
+        CType(Me.StatusGroup, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.StatusGroup.Panel, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.StatusGroup.Panel.SuspendLayout()
+        Me.StatusGroup.SuspendLayout()
+        CType(Me.SettingsGroup, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.SettingsGroup.Panel, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SettingsGroup.Panel.SuspendLayout()
+        Me.SettingsGroup.SuspendLayout()
+        CType(Me.TipsGroup, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TipsGroup.Panel, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.TipsGroup.Panel.SuspendLayout()
+        Me.TipsGroup.SuspendLayout()
         CType(Me.Picture, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'Header
         '
-        Me.Header.ButtonSpecs.AddRange(New ComponentFactory.Krypton.Toolkit.ButtonSpecAny() {Me.WebsiteSpec, Me.SupportSpec, Me.LicenseSpec, Me.ButtonSpec})
+        Me.Header.ButtonSpecs.AddRange(New ComponentFactory.Krypton.Toolkit.ButtonSpecAny() {Me.WebsiteSpec, Me.SupportSpec, Me.LicenseSpec, Me.HelpSpec})
         Me.Header.Dock = System.Windows.Forms.DockStyle.Top
         Me.Header.Location = New System.Drawing.Point(0, 0)
         Me.Header.Name = ResourceStrings.GetResourceString(-182628527)
@@ -156,12 +156,12 @@ Partial Class FrmMain
         Me.LicenseSpec.Text = ResourceStrings.GetResourceString(-182623690)
         Me.LicenseSpec.UniqueName = String.Empty
         '
-        'ButtonSpec
+        'HelpSpec
         '
-        Me.ButtonSpec.Image = CType(resources.GetObject(ResourceStrings.GetResourceString(-182623673)), System.Drawing.Image)
-        Me.ButtonSpec.Style = ComponentFactory.Krypton.Toolkit.PaletteButtonStyle.Gallery
-        Me.ButtonSpec.Text = ResourceStrings.GetResourceString(-182623653)
-        Me.ButtonSpec.UniqueName = String.Empty
+        Me.HelpSpec.Image = CType(resources.GetObject(ResourceStrings.GetResourceString(-182623673)), System.Drawing.Image)
+        Me.HelpSpec.Style = ComponentFactory.Krypton.Toolkit.PaletteButtonStyle.Gallery
+        Me.HelpSpec.Text = ResourceStrings.GetResourceString(-182623653)
+        Me.HelpSpec.UniqueName = String.Empty
         '
         'MdiController
         '
@@ -186,31 +186,31 @@ Partial Class FrmMain
         '
         'ContextMenuItems
         '
-        Me.ContextMenuItems.Items.AddRange(New ComponentFactory.Krypton.Toolkit.KryptonContextMenuItemBase() {Me.SixthMenuItem, Me.FirstSeparator, Me.ThirdMenuItem, Me.FourthMenuItem, Me.SecondSeparator, Me.FirstMenuItem, Me.FifthMenuItem, Me.SecondMenuItem})
+        Me.ContextMenuItems.Items.AddRange(New ComponentFactory.Krypton.Toolkit.KryptonContextMenuItemBase() {Me.ServicesManagerMenuItem, Me.FirstSeparator, Me.DiagnosticsMenuItem, Me.OpenFolderMenuItem, Me.SecondSeparator, Me.ReadmeMenuItem, Me.ForumMenuItem, Me.CreditsMenuItem})
         '
-        'SixthMenuItem
+        'ServicesManagerMenuItem
         '
-        Me.SixthMenuItem.Text = ResourceStrings.GetResourceString(-182623641)
+        Me.ServicesManagerMenuItem.Text = ResourceStrings.GetResourceString(-182623641)
         '
-        'ThirdMenuItem
+        'DiagnosticsMenuItem
         '
-        Me.ThirdMenuItem.Text = ResourceStrings.GetResourceString(-182623624)
+        Me.DiagnosticsMenuItem.Text = ResourceStrings.GetResourceString(-182623624)
         '
-        'FourthMenuItem
+        'OpenFolderMenuItem
         '
-        Me.FourthMenuItem.Text = ResourceStrings.GetResourceString(-182623346)
+        Me.OpenFolderMenuItem.Text = ResourceStrings.GetResourceString(-182623346)
         '
-        'FirstMenuItem
+        'ReadmeMenuItem
         '
-        Me.FirstMenuItem.Text = ResourceStrings.GetResourceString(-182623324)
+        Me.ReadmeMenuItem.Text = ResourceStrings.GetResourceString(-182623324)
         '
-        'FifthMenuItem
+        'ForumMenuItem
         '
-        Me.FifthMenuItem.Text = ResourceStrings.GetResourceString(-182623300)
+        Me.ForumMenuItem.Text = ResourceStrings.GetResourceString(-182623300)
         '
-        'SecondMenuItem
+        'CreditsMenuItem
         '
-        Me.SecondMenuItem.Text = ResourceStrings.GetResourceString(-182623276)
+        Me.CreditsMenuItem.Text = ResourceStrings.GetResourceString(-182623276)
         '
         'RefreshTimer
         '
@@ -230,95 +230,95 @@ Partial Class FrmMain
         '
         'SecondGroup.Panel
         '
-        Me.SecondGroup.Panel.Controls.Add(Me.SixthButton)
-        Me.SecondGroup.Panel.Controls.Add(Me.SeventhButton)
+        Me.SecondGroup.Panel.Controls.Add(Me.ProfilesButton)
+        Me.SecondGroup.Panel.Controls.Add(Me.ProfileDemoButton)
         Me.SecondGroup.Panel.Controls.Add(Me.AboutButton)
         Me.SecondGroup.Panel.Controls.Add(Me.GameModeButton)
         Me.SecondGroup.Panel.Controls.Add(Me.ManualButton)
         Me.SecondGroup.Panel.Controls.Add(Me.AutoButton)
         Me.SecondGroup.Panel.Controls.Add(Me.OptionsButton)
-        Me.SecondGroup.Panel.Controls.Add(Me.FifthButton)
+        Me.SecondGroup.Panel.Controls.Add(Me.HomeButton)
         Me.SecondGroup.Size = New System.Drawing.Size(275, 588)
         Me.SecondGroup.StateNormal.Back.Image = CType(resources.GetObject(ResourceStrings.GetResourceString(-182623250)), System.Drawing.Image)
         Me.SecondGroup.StateNormal.Back.ImageStyle = ComponentFactory.Krypton.Toolkit.PaletteImageStyle.CenterMiddle
         Me.SecondGroup.StateNormal.Border.DrawBorders = ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Right
         Me.SecondGroup.TabIndex = 1
         '
-        'SixthButton
+        'ProfilesButton
         '
-        Me.SixthButton.Location = New System.Drawing.Point(15, 518)
-        Me.SixthButton.Name = ResourceStrings.GetResourceString(-182628870)
-        Me.SixthButton.OverrideFocus.Back.ColorStyle = ComponentFactory.Krypton.Toolkit.PaletteColorStyle.GlassSimpleFull
-        Me.SixthButton.OverrideFocus.Border.Color1 = System.Drawing.Color.DimGray
-        Me.SixthButton.OverrideFocus.Border.Color2 = System.Drawing.Color.DimGray
-        Me.SixthButton.OverrideFocus.Border.Rounding = 3
-        Me.SixthButton.OverrideFocus.Content.DrawFocus = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
-        Me.SixthButton.PaletteMode = ComponentFactory.Krypton.Toolkit.PaletteMode.Office2010Black
-        Me.SixthButton.Size = New System.Drawing.Size(245, 58)
-        Me.SixthButton.StateNormal.Back.ColorStyle = ComponentFactory.Krypton.Toolkit.PaletteColorStyle.GlassSimpleFull
-        Me.SixthButton.StateNormal.Border.Color1 = System.Drawing.Color.DimGray
-        Me.SixthButton.StateNormal.Border.Color2 = System.Drawing.Color.DimGray
-        Me.SixthButton.StateNormal.Border.ColorStyle = ComponentFactory.Krypton.Toolkit.PaletteColorStyle.GlassBottom
-        Me.SixthButton.StateNormal.Content.Image.ImageH = ComponentFactory.Krypton.Toolkit.PaletteRelativeAlign.Near
-        Me.SixthButton.StateNormal.Content.Padding = New System.Windows.Forms.Padding(10, -1, -1, -1)
-        Me.SixthButton.StateNormal.Content.ShortText.Font = New System.Drawing.Font(ResourceStrings.GetResourceString(-182629740), 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SixthButton.StateNormal.Content.ShortText.TextH = ComponentFactory.Krypton.Toolkit.PaletteRelativeAlign.Near
-        Me.SixthButton.StatePressed.Back.ColorStyle = ComponentFactory.Krypton.Toolkit.PaletteColorStyle.GlassSimpleFull
-        Me.SixthButton.StatePressed.Border.Color1 = System.Drawing.Color.DimGray
-        Me.SixthButton.StatePressed.Border.Color2 = System.Drawing.Color.DimGray
-        Me.SixthButton.StatePressed.Content.Image.ImageH = ComponentFactory.Krypton.Toolkit.PaletteRelativeAlign.Near
-        Me.SixthButton.StatePressed.Content.Padding = New System.Windows.Forms.Padding(10, -1, -1, -1)
-        Me.SixthButton.StatePressed.Content.ShortText.Font = New System.Drawing.Font(ResourceStrings.GetResourceString(-182629740), 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SixthButton.StatePressed.Content.ShortText.TextH = ComponentFactory.Krypton.Toolkit.PaletteRelativeAlign.Near
-        Me.SixthButton.StateTracking.Back.ColorStyle = ComponentFactory.Krypton.Toolkit.PaletteColorStyle.GlassSimpleFull
-        Me.SixthButton.StateTracking.Border.Color1 = System.Drawing.Color.DimGray
-        Me.SixthButton.StateTracking.Border.Color2 = System.Drawing.Color.DimGray
-        Me.SixthButton.StateTracking.Content.Image.Effect = ComponentFactory.Krypton.Toolkit.PaletteImageEffect.Light
-        Me.SixthButton.StateTracking.Content.Image.ImageH = ComponentFactory.Krypton.Toolkit.PaletteRelativeAlign.Near
-        Me.SixthButton.StateTracking.Content.Padding = New System.Windows.Forms.Padding(10, -1, -1, -1)
-        Me.SixthButton.StateTracking.Content.ShortText.Font = New System.Drawing.Font(ResourceStrings.GetResourceString(-182629740), 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SixthButton.StateTracking.Content.ShortText.TextH = ComponentFactory.Krypton.Toolkit.PaletteRelativeAlign.Near
-        Me.SixthButton.TabIndex = 8
-        Me.SixthButton.Values.Image = CType(resources.GetObject(ResourceStrings.GetResourceString(-182629106)), System.Drawing.Image)
-        Me.SixthButton.Values.Text = ResourceStrings.GetResourceString(-182623467)
+        Me.ProfilesButton.Location = New System.Drawing.Point(15, 518)
+        Me.ProfilesButton.Name = ResourceStrings.GetResourceString(-182628870)
+        Me.ProfilesButton.OverrideFocus.Back.ColorStyle = ComponentFactory.Krypton.Toolkit.PaletteColorStyle.GlassSimpleFull
+        Me.ProfilesButton.OverrideFocus.Border.Color1 = System.Drawing.Color.DimGray
+        Me.ProfilesButton.OverrideFocus.Border.Color2 = System.Drawing.Color.DimGray
+        Me.ProfilesButton.OverrideFocus.Border.Rounding = 3
+        Me.ProfilesButton.OverrideFocus.Content.DrawFocus = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
+        Me.ProfilesButton.PaletteMode = ComponentFactory.Krypton.Toolkit.PaletteMode.Office2010Black
+        Me.ProfilesButton.Size = New System.Drawing.Size(245, 58)
+        Me.ProfilesButton.StateNormal.Back.ColorStyle = ComponentFactory.Krypton.Toolkit.PaletteColorStyle.GlassSimpleFull
+        Me.ProfilesButton.StateNormal.Border.Color1 = System.Drawing.Color.DimGray
+        Me.ProfilesButton.StateNormal.Border.Color2 = System.Drawing.Color.DimGray
+        Me.ProfilesButton.StateNormal.Border.ColorStyle = ComponentFactory.Krypton.Toolkit.PaletteColorStyle.GlassBottom
+        Me.ProfilesButton.StateNormal.Content.Image.ImageH = ComponentFactory.Krypton.Toolkit.PaletteRelativeAlign.Near
+        Me.ProfilesButton.StateNormal.Content.Padding = New System.Windows.Forms.Padding(10, -1, -1, -1)
+        Me.ProfilesButton.StateNormal.Content.ShortText.Font = New System.Drawing.Font(ResourceStrings.GetResourceString(-182629740), 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ProfilesButton.StateNormal.Content.ShortText.TextH = ComponentFactory.Krypton.Toolkit.PaletteRelativeAlign.Near
+        Me.ProfilesButton.StatePressed.Back.ColorStyle = ComponentFactory.Krypton.Toolkit.PaletteColorStyle.GlassSimpleFull
+        Me.ProfilesButton.StatePressed.Border.Color1 = System.Drawing.Color.DimGray
+        Me.ProfilesButton.StatePressed.Border.Color2 = System.Drawing.Color.DimGray
+        Me.ProfilesButton.StatePressed.Content.Image.ImageH = ComponentFactory.Krypton.Toolkit.PaletteRelativeAlign.Near
+        Me.ProfilesButton.StatePressed.Content.Padding = New System.Windows.Forms.Padding(10, -1, -1, -1)
+        Me.ProfilesButton.StatePressed.Content.ShortText.Font = New System.Drawing.Font(ResourceStrings.GetResourceString(-182629740), 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ProfilesButton.StatePressed.Content.ShortText.TextH = ComponentFactory.Krypton.Toolkit.PaletteRelativeAlign.Near
+        Me.ProfilesButton.StateTracking.Back.ColorStyle = ComponentFactory.Krypton.Toolkit.PaletteColorStyle.GlassSimpleFull
+        Me.ProfilesButton.StateTracking.Border.Color1 = System.Drawing.Color.DimGray
+        Me.ProfilesButton.StateTracking.Border.Color2 = System.Drawing.Color.DimGray
+        Me.ProfilesButton.StateTracking.Content.Image.Effect = ComponentFactory.Krypton.Toolkit.PaletteImageEffect.Light
+        Me.ProfilesButton.StateTracking.Content.Image.ImageH = ComponentFactory.Krypton.Toolkit.PaletteRelativeAlign.Near
+        Me.ProfilesButton.StateTracking.Content.Padding = New System.Windows.Forms.Padding(10, -1, -1, -1)
+        Me.ProfilesButton.StateTracking.Content.ShortText.Font = New System.Drawing.Font(ResourceStrings.GetResourceString(-182629740), 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ProfilesButton.StateTracking.Content.ShortText.TextH = ComponentFactory.Krypton.Toolkit.PaletteRelativeAlign.Near
+        Me.ProfilesButton.TabIndex = 8
+        Me.ProfilesButton.Values.Image = CType(resources.GetObject(ResourceStrings.GetResourceString(-182629106)), System.Drawing.Image)
+        Me.ProfilesButton.Values.Text = ResourceStrings.GetResourceString(-182623467)
         '
-        'SeventhButton
+        'ProfileDemoButton
         '
-        Me.SeventhButton.Location = New System.Drawing.Point(15, 446)
-        Me.SeventhButton.Name = ResourceStrings.GetResourceString(-182623444)
-        Me.SeventhButton.OverrideFocus.Back.ColorStyle = ComponentFactory.Krypton.Toolkit.PaletteColorStyle.GlassSimpleFull
-        Me.SeventhButton.OverrideFocus.Border.Color1 = System.Drawing.Color.DimGray
-        Me.SeventhButton.OverrideFocus.Border.Color2 = System.Drawing.Color.DimGray
-        Me.SeventhButton.OverrideFocus.Border.Rounding = 3
-        Me.SeventhButton.OverrideFocus.Content.DrawFocus = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
-        Me.SeventhButton.PaletteMode = ComponentFactory.Krypton.Toolkit.PaletteMode.Office2010Black
-        Me.SeventhButton.Size = New System.Drawing.Size(245, 58)
-        Me.SeventhButton.StateNormal.Back.ColorStyle = ComponentFactory.Krypton.Toolkit.PaletteColorStyle.GlassSimpleFull
-        Me.SeventhButton.StateNormal.Border.Color1 = System.Drawing.Color.DimGray
-        Me.SeventhButton.StateNormal.Border.Color2 = System.Drawing.Color.DimGray
-        Me.SeventhButton.StateNormal.Border.ColorStyle = ComponentFactory.Krypton.Toolkit.PaletteColorStyle.GlassBottom
-        Me.SeventhButton.StateNormal.Content.Image.ImageH = ComponentFactory.Krypton.Toolkit.PaletteRelativeAlign.Near
-        Me.SeventhButton.StateNormal.Content.Padding = New System.Windows.Forms.Padding(10, -1, -1, -1)
-        Me.SeventhButton.StateNormal.Content.ShortText.Font = New System.Drawing.Font(ResourceStrings.GetResourceString(-182629740), 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SeventhButton.StateNormal.Content.ShortText.TextH = ComponentFactory.Krypton.Toolkit.PaletteRelativeAlign.Near
-        Me.SeventhButton.StatePressed.Back.ColorStyle = ComponentFactory.Krypton.Toolkit.PaletteColorStyle.GlassSimpleFull
-        Me.SeventhButton.StatePressed.Border.Color1 = System.Drawing.Color.DimGray
-        Me.SeventhButton.StatePressed.Border.Color2 = System.Drawing.Color.DimGray
-        Me.SeventhButton.StatePressed.Content.Image.ImageH = ComponentFactory.Krypton.Toolkit.PaletteRelativeAlign.Near
-        Me.SeventhButton.StatePressed.Content.Padding = New System.Windows.Forms.Padding(10, -1, -1, -1)
-        Me.SeventhButton.StatePressed.Content.ShortText.Font = New System.Drawing.Font(ResourceStrings.GetResourceString(-182629740), 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SeventhButton.StatePressed.Content.ShortText.TextH = ComponentFactory.Krypton.Toolkit.PaletteRelativeAlign.Near
-        Me.SeventhButton.StateTracking.Back.ColorStyle = ComponentFactory.Krypton.Toolkit.PaletteColorStyle.GlassSimpleFull
-        Me.SeventhButton.StateTracking.Border.Color1 = System.Drawing.Color.DimGray
-        Me.SeventhButton.StateTracking.Border.Color2 = System.Drawing.Color.DimGray
-        Me.SeventhButton.StateTracking.Content.Image.Effect = ComponentFactory.Krypton.Toolkit.PaletteImageEffect.Light
-        Me.SeventhButton.StateTracking.Content.Image.ImageH = ComponentFactory.Krypton.Toolkit.PaletteRelativeAlign.Near
-        Me.SeventhButton.StateTracking.Content.Padding = New System.Windows.Forms.Padding(10, -1, -1, -1)
-        Me.SeventhButton.StateTracking.Content.ShortText.Font = New System.Drawing.Font(ResourceStrings.GetResourceString(-182629740), 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SeventhButton.StateTracking.Content.ShortText.TextH = ComponentFactory.Krypton.Toolkit.PaletteRelativeAlign.Near
-        Me.SeventhButton.TabIndex = 7
-        Me.SeventhButton.Values.Image = CType(resources.GetObject(ResourceStrings.GetResourceString(-182623425)), System.Drawing.Image)
-        Me.SeventhButton.Values.Text = ResourceStrings.GetResourceString(-182623395)
+        Me.ProfileDemoButton.Location = New System.Drawing.Point(15, 446)
+        Me.ProfileDemoButton.Name = ResourceStrings.GetResourceString(-182623444)
+        Me.ProfileDemoButton.OverrideFocus.Back.ColorStyle = ComponentFactory.Krypton.Toolkit.PaletteColorStyle.GlassSimpleFull
+        Me.ProfileDemoButton.OverrideFocus.Border.Color1 = System.Drawing.Color.DimGray
+        Me.ProfileDemoButton.OverrideFocus.Border.Color2 = System.Drawing.Color.DimGray
+        Me.ProfileDemoButton.OverrideFocus.Border.Rounding = 3
+        Me.ProfileDemoButton.OverrideFocus.Content.DrawFocus = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
+        Me.ProfileDemoButton.PaletteMode = ComponentFactory.Krypton.Toolkit.PaletteMode.Office2010Black
+        Me.ProfileDemoButton.Size = New System.Drawing.Size(245, 58)
+        Me.ProfileDemoButton.StateNormal.Back.ColorStyle = ComponentFactory.Krypton.Toolkit.PaletteColorStyle.GlassSimpleFull
+        Me.ProfileDemoButton.StateNormal.Border.Color1 = System.Drawing.Color.DimGray
+        Me.ProfileDemoButton.StateNormal.Border.Color2 = System.Drawing.Color.DimGray
+        Me.ProfileDemoButton.StateNormal.Border.ColorStyle = ComponentFactory.Krypton.Toolkit.PaletteColorStyle.GlassBottom
+        Me.ProfileDemoButton.StateNormal.Content.Image.ImageH = ComponentFactory.Krypton.Toolkit.PaletteRelativeAlign.Near
+        Me.ProfileDemoButton.StateNormal.Content.Padding = New System.Windows.Forms.Padding(10, -1, -1, -1)
+        Me.ProfileDemoButton.StateNormal.Content.ShortText.Font = New System.Drawing.Font(ResourceStrings.GetResourceString(-182629740), 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ProfileDemoButton.StateNormal.Content.ShortText.TextH = ComponentFactory.Krypton.Toolkit.PaletteRelativeAlign.Near
+        Me.ProfileDemoButton.StatePressed.Back.ColorStyle = ComponentFactory.Krypton.Toolkit.PaletteColorStyle.GlassSimpleFull
+        Me.ProfileDemoButton.StatePressed.Border.Color1 = System.Drawing.Color.DimGray
+        Me.ProfileDemoButton.StatePressed.Border.Color2 = System.Drawing.Color.DimGray
+        Me.ProfileDemoButton.StatePressed.Content.Image.ImageH = ComponentFactory.Krypton.Toolkit.PaletteRelativeAlign.Near
+        Me.ProfileDemoButton.StatePressed.Content.Padding = New System.Windows.Forms.Padding(10, -1, -1, -1)
+        Me.ProfileDemoButton.StatePressed.Content.ShortText.Font = New System.Drawing.Font(ResourceStrings.GetResourceString(-182629740), 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ProfileDemoButton.StatePressed.Content.ShortText.TextH = ComponentFactory.Krypton.Toolkit.PaletteRelativeAlign.Near
+        Me.ProfileDemoButton.StateTracking.Back.ColorStyle = ComponentFactory.Krypton.Toolkit.PaletteColorStyle.GlassSimpleFull
+        Me.ProfileDemoButton.StateTracking.Border.Color1 = System.Drawing.Color.DimGray
+        Me.ProfileDemoButton.StateTracking.Border.Color2 = System.Drawing.Color.DimGray
+        Me.ProfileDemoButton.StateTracking.Content.Image.Effect = ComponentFactory.Krypton.Toolkit.PaletteImageEffect.Light
+        Me.ProfileDemoButton.StateTracking.Content.Image.ImageH = ComponentFactory.Krypton.Toolkit.PaletteRelativeAlign.Near
+        Me.ProfileDemoButton.StateTracking.Content.Padding = New System.Windows.Forms.Padding(10, -1, -1, -1)
+        Me.ProfileDemoButton.StateTracking.Content.ShortText.Font = New System.Drawing.Font(ResourceStrings.GetResourceString(-182629740), 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ProfileDemoButton.StateTracking.Content.ShortText.TextH = ComponentFactory.Krypton.Toolkit.PaletteRelativeAlign.Near
+        Me.ProfileDemoButton.TabIndex = 7
+        Me.ProfileDemoButton.Values.Image = CType(resources.GetObject(ResourceStrings.GetResourceString(-182623425)), System.Drawing.Image)
+        Me.ProfileDemoButton.Values.Text = ResourceStrings.GetResourceString(-182623395)
         '
         'AboutButton
         '
@@ -513,50 +513,50 @@ Partial Class FrmMain
         Me.OptionsButton.Values.Image = CType(resources.GetObject(ResourceStrings.GetResourceString(-182622782)), System.Drawing.Image)
         Me.OptionsButton.Values.Text = ResourceStrings.GetResourceString(-182622748)
         '
-        'FifthButton
+        'HomeButton
         '
-        Me.FifthButton.Location = New System.Drawing.Point(15, 14)
-        Me.FifthButton.Name = ResourceStrings.GetResourceString(-182622974)
-        Me.FifthButton.OverrideFocus.Back.ColorStyle = ComponentFactory.Krypton.Toolkit.PaletteColorStyle.GlassSimpleFull
-        Me.FifthButton.OverrideFocus.Border.Color1 = System.Drawing.Color.DimGray
-        Me.FifthButton.OverrideFocus.Border.Color2 = System.Drawing.Color.DimGray
-        Me.FifthButton.OverrideFocus.Content.DrawFocus = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
-        Me.FifthButton.PaletteMode = ComponentFactory.Krypton.Toolkit.PaletteMode.Office2010Black
-        Me.FifthButton.Size = New System.Drawing.Size(245, 58)
-        Me.FifthButton.StateNormal.Back.ColorStyle = ComponentFactory.Krypton.Toolkit.PaletteColorStyle.GlassSimpleFull
-        Me.FifthButton.StateNormal.Border.Color1 = System.Drawing.Color.DimGray
-        Me.FifthButton.StateNormal.Border.Color2 = System.Drawing.Color.DimGray
-        Me.FifthButton.StateNormal.Border.ColorStyle = ComponentFactory.Krypton.Toolkit.PaletteColorStyle.GlassBottom
-        Me.FifthButton.StateNormal.Content.Image.ImageH = ComponentFactory.Krypton.Toolkit.PaletteRelativeAlign.Near
-        Me.FifthButton.StateNormal.Content.Padding = New System.Windows.Forms.Padding(10, -1, -1, -1)
-        Me.FifthButton.StateNormal.Content.ShortText.Font = New System.Drawing.Font(ResourceStrings.GetResourceString(-182629740), 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.FifthButton.StateNormal.Content.ShortText.TextH = ComponentFactory.Krypton.Toolkit.PaletteRelativeAlign.Near
-        Me.FifthButton.StatePressed.Back.ColorStyle = ComponentFactory.Krypton.Toolkit.PaletteColorStyle.GlassSimpleFull
-        Me.FifthButton.StatePressed.Border.Color1 = System.Drawing.Color.DimGray
-        Me.FifthButton.StatePressed.Border.Color2 = System.Drawing.Color.DimGray
-        Me.FifthButton.StatePressed.Content.Image.ImageH = ComponentFactory.Krypton.Toolkit.PaletteRelativeAlign.Near
-        Me.FifthButton.StatePressed.Content.Padding = New System.Windows.Forms.Padding(10, -1, -1, -1)
-        Me.FifthButton.StatePressed.Content.ShortText.Font = New System.Drawing.Font(ResourceStrings.GetResourceString(-182629740), 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.FifthButton.StatePressed.Content.ShortText.TextH = ComponentFactory.Krypton.Toolkit.PaletteRelativeAlign.Near
-        Me.FifthButton.StateTracking.Back.ColorStyle = ComponentFactory.Krypton.Toolkit.PaletteColorStyle.GlassSimpleFull
-        Me.FifthButton.StateTracking.Border.Color1 = System.Drawing.Color.DimGray
-        Me.FifthButton.StateTracking.Border.Color2 = System.Drawing.Color.DimGray
-        Me.FifthButton.StateTracking.Content.Image.Effect = ComponentFactory.Krypton.Toolkit.PaletteImageEffect.Light
-        Me.FifthButton.StateTracking.Content.Image.ImageH = ComponentFactory.Krypton.Toolkit.PaletteRelativeAlign.Near
-        Me.FifthButton.StateTracking.Content.Padding = New System.Windows.Forms.Padding(10, -1, -1, -1)
-        Me.FifthButton.StateTracking.Content.ShortText.Font = New System.Drawing.Font(ResourceStrings.GetResourceString(-182629740), 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.FifthButton.StateTracking.Content.ShortText.TextH = ComponentFactory.Krypton.Toolkit.PaletteRelativeAlign.Near
-        Me.FifthButton.TabIndex = 1
-        Me.FifthButton.Values.Image = CType(resources.GetObject(ResourceStrings.GetResourceString(-182622960)), System.Drawing.Image)
-        Me.FifthButton.Values.Text = ResourceStrings.GetResourceString(-182622931)
+        Me.HomeButton.Location = New System.Drawing.Point(15, 14)
+        Me.HomeButton.Name = ResourceStrings.GetResourceString(-182622974)
+        Me.HomeButton.OverrideFocus.Back.ColorStyle = ComponentFactory.Krypton.Toolkit.PaletteColorStyle.GlassSimpleFull
+        Me.HomeButton.OverrideFocus.Border.Color1 = System.Drawing.Color.DimGray
+        Me.HomeButton.OverrideFocus.Border.Color2 = System.Drawing.Color.DimGray
+        Me.HomeButton.OverrideFocus.Content.DrawFocus = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
+        Me.HomeButton.PaletteMode = ComponentFactory.Krypton.Toolkit.PaletteMode.Office2010Black
+        Me.HomeButton.Size = New System.Drawing.Size(245, 58)
+        Me.HomeButton.StateNormal.Back.ColorStyle = ComponentFactory.Krypton.Toolkit.PaletteColorStyle.GlassSimpleFull
+        Me.HomeButton.StateNormal.Border.Color1 = System.Drawing.Color.DimGray
+        Me.HomeButton.StateNormal.Border.Color2 = System.Drawing.Color.DimGray
+        Me.HomeButton.StateNormal.Border.ColorStyle = ComponentFactory.Krypton.Toolkit.PaletteColorStyle.GlassBottom
+        Me.HomeButton.StateNormal.Content.Image.ImageH = ComponentFactory.Krypton.Toolkit.PaletteRelativeAlign.Near
+        Me.HomeButton.StateNormal.Content.Padding = New System.Windows.Forms.Padding(10, -1, -1, -1)
+        Me.HomeButton.StateNormal.Content.ShortText.Font = New System.Drawing.Font(ResourceStrings.GetResourceString(-182629740), 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.HomeButton.StateNormal.Content.ShortText.TextH = ComponentFactory.Krypton.Toolkit.PaletteRelativeAlign.Near
+        Me.HomeButton.StatePressed.Back.ColorStyle = ComponentFactory.Krypton.Toolkit.PaletteColorStyle.GlassSimpleFull
+        Me.HomeButton.StatePressed.Border.Color1 = System.Drawing.Color.DimGray
+        Me.HomeButton.StatePressed.Border.Color2 = System.Drawing.Color.DimGray
+        Me.HomeButton.StatePressed.Content.Image.ImageH = ComponentFactory.Krypton.Toolkit.PaletteRelativeAlign.Near
+        Me.HomeButton.StatePressed.Content.Padding = New System.Windows.Forms.Padding(10, -1, -1, -1)
+        Me.HomeButton.StatePressed.Content.ShortText.Font = New System.Drawing.Font(ResourceStrings.GetResourceString(-182629740), 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.HomeButton.StatePressed.Content.ShortText.TextH = ComponentFactory.Krypton.Toolkit.PaletteRelativeAlign.Near
+        Me.HomeButton.StateTracking.Back.ColorStyle = ComponentFactory.Krypton.Toolkit.PaletteColorStyle.GlassSimpleFull
+        Me.HomeButton.StateTracking.Border.Color1 = System.Drawing.Color.DimGray
+        Me.HomeButton.StateTracking.Border.Color2 = System.Drawing.Color.DimGray
+        Me.HomeButton.StateTracking.Content.Image.Effect = ComponentFactory.Krypton.Toolkit.PaletteImageEffect.Light
+        Me.HomeButton.StateTracking.Content.Image.ImageH = ComponentFactory.Krypton.Toolkit.PaletteRelativeAlign.Near
+        Me.HomeButton.StateTracking.Content.Padding = New System.Windows.Forms.Padding(10, -1, -1, -1)
+        Me.HomeButton.StateTracking.Content.ShortText.Font = New System.Drawing.Font(ResourceStrings.GetResourceString(-182629740), 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.HomeButton.StateTracking.Content.ShortText.TextH = ComponentFactory.Krypton.Toolkit.PaletteRelativeAlign.Near
+        Me.HomeButton.TabIndex = 1
+        Me.HomeButton.Values.Image = CType(resources.GetObject(ResourceStrings.GetResourceString(-182622960)), System.Drawing.Image)
+        Me.HomeButton.Values.Text = ResourceStrings.GetResourceString(-182622931)
         '
         'ContentPanel
         '
         Me.ContentPanel.BackColor = System.Drawing.Color.White
         Me.ContentPanel.Controls.Add(Me.Group)
-        Me.ContentPanel.Controls.Add(Me.HeaderGroup)
-        Me.ContentPanel.Controls.Add(Me.SecondHeaderGroup)
-        Me.ContentPanel.Controls.Add(Me.ThirdHeaderGroup)
+        Me.ContentPanel.Controls.Add(Me.StatusGroup)
+        Me.ContentPanel.Controls.Add(Me.SettingsGroup)
+        Me.ContentPanel.Controls.Add(Me.TipsGroup)
         Me.ContentPanel.Dock = System.Windows.Forms.DockStyle.Fill
         Me.ContentPanel.Location = New System.Drawing.Point(275, 56)
         Me.ContentPanel.Name = ResourceStrings.GetResourceString(-182622910)
@@ -651,41 +651,41 @@ Partial Class FrmMain
         Me.ThirdLabel.Size = New System.Drawing.Size(0, 17)
         Me.ThirdLabel.TabIndex = 0
         '
-        'HeaderGroup
+        'StatusGroup
         '
-        Me.HeaderGroup.AllowButtonSpecToolTips = True
-        Me.HeaderGroup.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.StatusGroup.AllowButtonSpecToolTips = True
+        Me.StatusGroup.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.HeaderGroup.ButtonSpecs.AddRange(New ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup() {Me.HeaderButton})
-        Me.HeaderGroup.GroupBackStyle = ComponentFactory.Krypton.Toolkit.PaletteBackStyle.PanelAlternate
-        Me.HeaderGroup.HeaderStylePrimary = ComponentFactory.Krypton.Toolkit.HeaderStyle.Secondary
-        Me.HeaderGroup.HeaderVisibleSecondary = False
-        Me.HeaderGroup.Location = New System.Drawing.Point(12, 112)
-        Me.HeaderGroup.Name = ResourceStrings.GetResourceString(-182622471)
-        Me.HeaderGroup.PaletteMode = ComponentFactory.Krypton.Toolkit.PaletteMode.Office2010Blue
+        Me.StatusGroup.ButtonSpecs.AddRange(New ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup() {Me.StatusCollapseButton})
+        Me.StatusGroup.GroupBackStyle = ComponentFactory.Krypton.Toolkit.PaletteBackStyle.PanelAlternate
+        Me.StatusGroup.HeaderStylePrimary = ComponentFactory.Krypton.Toolkit.HeaderStyle.Secondary
+        Me.StatusGroup.HeaderVisibleSecondary = False
+        Me.StatusGroup.Location = New System.Drawing.Point(12, 112)
+        Me.StatusGroup.Name = ResourceStrings.GetResourceString(-182622471)
+        Me.StatusGroup.PaletteMode = ComponentFactory.Krypton.Toolkit.PaletteMode.Office2010Blue
         '
-        'HeaderGroup.Panel
+        'StatusGroup.Panel
         '
-        Me.HeaderGroup.Panel.Controls.Add(Me.FirstTracker)
-        Me.HeaderGroup.Panel.Controls.Add(Me.SecondTracker)
-        Me.HeaderGroup.Panel.Controls.Add(Me.FourthLabel)
-        Me.HeaderGroup.Panel.Controls.Add(Me.FifthLabel)
-        Me.HeaderGroup.Panel.Controls.Add(Me.SixthLabel)
-        Me.HeaderGroup.Panel.Controls.Add(Me.ThirdTracker)
-        Me.HeaderGroup.Size = New System.Drawing.Size(635, 170)
-        Me.HeaderGroup.StateNormal.Border.Rounding = 2
-        Me.HeaderGroup.StateNormal.HeaderPrimary.Back.ColorStyle = ComponentFactory.Krypton.Toolkit.PaletteColorStyle.OneNote
-        Me.HeaderGroup.StateNormal.HeaderPrimary.Border.Rounding = 2
-        Me.HeaderGroup.StateNormal.HeaderPrimary.Content.ShortText.Font = New System.Drawing.Font(ResourceStrings.GetResourceString(-182629740), 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HeaderGroup.TabIndex = 0
-        Me.HeaderGroup.ValuesPrimary.Heading = ResourceStrings.GetResourceString(-182622711)
-        Me.HeaderGroup.ValuesPrimary.Image = Nothing
+        Me.StatusGroup.Panel.Controls.Add(Me.FirstTracker)
+        Me.StatusGroup.Panel.Controls.Add(Me.SecondTracker)
+        Me.StatusGroup.Panel.Controls.Add(Me.FourthLabel)
+        Me.StatusGroup.Panel.Controls.Add(Me.FifthLabel)
+        Me.StatusGroup.Panel.Controls.Add(Me.SixthLabel)
+        Me.StatusGroup.Panel.Controls.Add(Me.ThirdTracker)
+        Me.StatusGroup.Size = New System.Drawing.Size(635, 170)
+        Me.StatusGroup.StateNormal.Border.Rounding = 2
+        Me.StatusGroup.StateNormal.HeaderPrimary.Back.ColorStyle = ComponentFactory.Krypton.Toolkit.PaletteColorStyle.OneNote
+        Me.StatusGroup.StateNormal.HeaderPrimary.Border.Rounding = 2
+        Me.StatusGroup.StateNormal.HeaderPrimary.Content.ShortText.Font = New System.Drawing.Font(ResourceStrings.GetResourceString(-182629740), 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.StatusGroup.TabIndex = 0
+        Me.StatusGroup.ValuesPrimary.Heading = ResourceStrings.GetResourceString(-182622711)
+        Me.StatusGroup.ValuesPrimary.Image = Nothing
         '
-        'HeaderButton
+        'StatusCollapseButton
         '
-        Me.HeaderButton.Style = ComponentFactory.Krypton.Toolkit.PaletteButtonStyle.Form
-        Me.HeaderButton.Type = ComponentFactory.Krypton.Toolkit.PaletteButtonSpecStyle.RibbonMinimize
-        Me.HeaderButton.UniqueName = String.Empty
+        Me.StatusCollapseButton.Style = ComponentFactory.Krypton.Toolkit.PaletteButtonStyle.Form
+        Me.StatusCollapseButton.Type = ComponentFactory.Krypton.Toolkit.PaletteButtonSpecStyle.RibbonMinimize
+        Me.StatusCollapseButton.UniqueName = String.Empty
         '
         'FirstTracker
         '
@@ -744,69 +744,69 @@ Partial Class FrmMain
         Me.ThirdTracker.TabIndex = 0
         Me.ThirdTracker.TabStop = False
         '
-        'SecondHeaderGroup
+        'SettingsGroup
         '
-        Me.SecondHeaderGroup.AllowButtonSpecToolTips = True
-        Me.SecondHeaderGroup.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.SettingsGroup.AllowButtonSpecToolTips = True
+        Me.SettingsGroup.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.SecondHeaderGroup.ButtonSpecs.AddRange(New ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup() {Me.SecondHeaderButton})
-        Me.SecondHeaderGroup.GroupBackStyle = ComponentFactory.Krypton.Toolkit.PaletteBackStyle.PanelAlternate
-        Me.SecondHeaderGroup.HeaderStylePrimary = ComponentFactory.Krypton.Toolkit.HeaderStyle.Secondary
-        Me.SecondHeaderGroup.HeaderVisibleSecondary = False
-        Me.SecondHeaderGroup.Location = New System.Drawing.Point(12, 289)
-        Me.SecondHeaderGroup.Name = ResourceStrings.GetResourceString(-182622277)
-        Me.SecondHeaderGroup.PaletteMode = ComponentFactory.Krypton.Toolkit.PaletteMode.Office2010Blue
+        Me.SettingsGroup.ButtonSpecs.AddRange(New ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup() {Me.SettingsCollapseButton})
+        Me.SettingsGroup.GroupBackStyle = ComponentFactory.Krypton.Toolkit.PaletteBackStyle.PanelAlternate
+        Me.SettingsGroup.HeaderStylePrimary = ComponentFactory.Krypton.Toolkit.HeaderStyle.Secondary
+        Me.SettingsGroup.HeaderVisibleSecondary = False
+        Me.SettingsGroup.Location = New System.Drawing.Point(12, 289)
+        Me.SettingsGroup.Name = ResourceStrings.GetResourceString(-182622277)
+        Me.SettingsGroup.PaletteMode = ComponentFactory.Krypton.Toolkit.PaletteMode.Office2010Blue
         '
-        'SecondHeaderGroup.Panel
+        'SettingsGroup.Panel
         '
-        Me.SecondHeaderGroup.Panel.Controls.Add(Me.SeventhLabel)
-        Me.SecondHeaderGroup.Panel.Controls.Add(Me.EighthLabel)
-        Me.SecondHeaderGroup.Panel.Controls.Add(Me.NinthLabel)
-        Me.SecondHeaderGroup.Panel.Controls.Add(Me.TenthLabel)
-        Me.SecondHeaderGroup.Panel.Controls.Add(Me.EleventhLabel)
-        Me.SecondHeaderGroup.Panel.Controls.Add(Me.TwelfthLabel)
-        Me.SecondHeaderGroup.Panel.Controls.Add(Me.ThirteenthLabel)
-        Me.SecondHeaderGroup.Panel.Controls.Add(Me.FourteenthLabel)
-        Me.SecondHeaderGroup.Panel.Controls.Add(Me.FirstButton)
-        Me.SecondHeaderGroup.Panel.Controls.Add(Me.SecondButton)
-        Me.SecondHeaderGroup.Panel.Controls.Add(Me.ThirdButton)
-        Me.SecondHeaderGroup.Panel.Controls.Add(Me.FourthButton)
-        Me.SecondHeaderGroup.Size = New System.Drawing.Size(635, 175)
-        Me.SecondHeaderGroup.StateNormal.Border.Rounding = 2
-        Me.SecondHeaderGroup.StateNormal.HeaderPrimary.Back.ColorStyle = ComponentFactory.Krypton.Toolkit.PaletteColorStyle.OneNote
-        Me.SecondHeaderGroup.StateNormal.HeaderPrimary.Border.Rounding = 2
-        Me.SecondHeaderGroup.StateNormal.HeaderPrimary.Content.ShortText.Font = New System.Drawing.Font(ResourceStrings.GetResourceString(-182629740), 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SecondHeaderGroup.TabIndex = 0
-        Me.SecondHeaderGroup.ValuesPrimary.Heading = ResourceStrings.GetResourceString(-182622259)
-        Me.SecondHeaderGroup.ValuesPrimary.Image = Nothing
+        Me.SettingsGroup.Panel.Controls.Add(Me.ExportDetailsStatusLabel)
+        Me.SettingsGroup.Panel.Controls.Add(Me.AutoUpdateStatusLabel)
+        Me.SettingsGroup.Panel.Controls.Add(Me.NinthLabel)
+        Me.SettingsGroup.Panel.Controls.Add(Me.TenthLabel)
+        Me.SettingsGroup.Panel.Controls.Add(Me.EleventhLabel)
+        Me.SettingsGroup.Panel.Controls.Add(Me.TwelfthLabel)
+        Me.SettingsGroup.Panel.Controls.Add(Me.AutoSnapshotsStatusLabel)
+        Me.SettingsGroup.Panel.Controls.Add(Me.UsageProfileStatusLabel)
+        Me.SettingsGroup.Panel.Controls.Add(Me.QuickButton)
+        Me.SettingsGroup.Panel.Controls.Add(Me.SecondButton)
+        Me.SettingsGroup.Panel.Controls.Add(Me.ThirdButton)
+        Me.SettingsGroup.Panel.Controls.Add(Me.UsageProfileButton)
+        Me.SettingsGroup.Size = New System.Drawing.Size(635, 175)
+        Me.SettingsGroup.StateNormal.Border.Rounding = 2
+        Me.SettingsGroup.StateNormal.HeaderPrimary.Back.ColorStyle = ComponentFactory.Krypton.Toolkit.PaletteColorStyle.OneNote
+        Me.SettingsGroup.StateNormal.HeaderPrimary.Border.Rounding = 2
+        Me.SettingsGroup.StateNormal.HeaderPrimary.Content.ShortText.Font = New System.Drawing.Font(ResourceStrings.GetResourceString(-182629740), 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.SettingsGroup.TabIndex = 0
+        Me.SettingsGroup.ValuesPrimary.Heading = ResourceStrings.GetResourceString(-182622259)
+        Me.SettingsGroup.ValuesPrimary.Image = Nothing
         '
-        'SecondHeaderButton
+        'SettingsCollapseButton
         '
-        Me.SecondHeaderButton.Style = ComponentFactory.Krypton.Toolkit.PaletteButtonStyle.Form
-        Me.SecondHeaderButton.Type = ComponentFactory.Krypton.Toolkit.PaletteButtonSpecStyle.RibbonMinimize
-        Me.SecondHeaderButton.UniqueName = String.Empty
+        Me.SettingsCollapseButton.Style = ComponentFactory.Krypton.Toolkit.PaletteButtonStyle.Form
+        Me.SettingsCollapseButton.Type = ComponentFactory.Krypton.Toolkit.PaletteButtonSpecStyle.RibbonMinimize
+        Me.SettingsCollapseButton.UniqueName = String.Empty
         '
-        'SeventhLabel
+        'ExportDetailsStatusLabel
         '
-        Me.SeventhLabel.BackColor = System.Drawing.Color.Transparent
-        Me.SeventhLabel.Font = New System.Drawing.Font(ResourceStrings.GetResourceString(-182622235), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SeventhLabel.ForeColor = System.Drawing.Color.RoyalBlue
-        Me.SeventhLabel.Location = New System.Drawing.Point(477, 115)
-        Me.SeventhLabel.Name = ResourceStrings.GetResourceString(-182622224)
-        Me.SeventhLabel.Size = New System.Drawing.Size(120, 18)
-        Me.SeventhLabel.TabIndex = 0
-        Me.SeventhLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.ExportDetailsStatusLabel.BackColor = System.Drawing.Color.Transparent
+        Me.ExportDetailsStatusLabel.Font = New System.Drawing.Font(ResourceStrings.GetResourceString(-182622235), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ExportDetailsStatusLabel.ForeColor = System.Drawing.Color.RoyalBlue
+        Me.ExportDetailsStatusLabel.Location = New System.Drawing.Point(477, 115)
+        Me.ExportDetailsStatusLabel.Name = ResourceStrings.GetResourceString(-182622224)
+        Me.ExportDetailsStatusLabel.Size = New System.Drawing.Size(120, 18)
+        Me.ExportDetailsStatusLabel.TabIndex = 0
+        Me.ExportDetailsStatusLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'EighthLabel
+        'AutoUpdateStatusLabel
         '
-        Me.EighthLabel.BackColor = System.Drawing.Color.Transparent
-        Me.EighthLabel.Font = New System.Drawing.Font(ResourceStrings.GetResourceString(-182622235), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.EighthLabel.ForeColor = System.Drawing.Color.RoyalBlue
-        Me.EighthLabel.Location = New System.Drawing.Point(329, 115)
-        Me.EighthLabel.Name = ResourceStrings.GetResourceString(-182622451)
-        Me.EighthLabel.Size = New System.Drawing.Size(120, 18)
-        Me.EighthLabel.TabIndex = 0
-        Me.EighthLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.AutoUpdateStatusLabel.BackColor = System.Drawing.Color.Transparent
+        Me.AutoUpdateStatusLabel.Font = New System.Drawing.Font(ResourceStrings.GetResourceString(-182622235), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.AutoUpdateStatusLabel.ForeColor = System.Drawing.Color.RoyalBlue
+        Me.AutoUpdateStatusLabel.Location = New System.Drawing.Point(329, 115)
+        Me.AutoUpdateStatusLabel.Name = ResourceStrings.GetResourceString(-182622451)
+        Me.AutoUpdateStatusLabel.Size = New System.Drawing.Size(120, 18)
+        Me.AutoUpdateStatusLabel.TabIndex = 0
+        Me.AutoUpdateStatusLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'NinthLabel
         '
@@ -852,56 +852,56 @@ Partial Class FrmMain
         Me.TwelfthLabel.TabIndex = 0
         Me.TwelfthLabel.Text = ResourceStrings.GetResourceString(-182628319)
         '
-        'ThirteenthLabel
+        'AutoSnapshotsStatusLabel
         '
-        Me.ThirteenthLabel.BackColor = System.Drawing.Color.Transparent
-        Me.ThirteenthLabel.Font = New System.Drawing.Font(ResourceStrings.GetResourceString(-182622235), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ThirteenthLabel.ForeColor = System.Drawing.Color.RoyalBlue
-        Me.ThirteenthLabel.Location = New System.Drawing.Point(180, 115)
-        Me.ThirteenthLabel.Name = ResourceStrings.GetResourceString(-182617936)
-        Me.ThirteenthLabel.Size = New System.Drawing.Size(120, 18)
-        Me.ThirteenthLabel.TabIndex = 0
-        Me.ThirteenthLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.AutoSnapshotsStatusLabel.BackColor = System.Drawing.Color.Transparent
+        Me.AutoSnapshotsStatusLabel.Font = New System.Drawing.Font(ResourceStrings.GetResourceString(-182622235), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.AutoSnapshotsStatusLabel.ForeColor = System.Drawing.Color.RoyalBlue
+        Me.AutoSnapshotsStatusLabel.Location = New System.Drawing.Point(180, 115)
+        Me.AutoSnapshotsStatusLabel.Name = ResourceStrings.GetResourceString(-182617936)
+        Me.AutoSnapshotsStatusLabel.Size = New System.Drawing.Size(120, 18)
+        Me.AutoSnapshotsStatusLabel.TabIndex = 0
+        Me.AutoSnapshotsStatusLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'FourteenthLabel
+        'UsageProfileStatusLabel
         '
-        Me.FourteenthLabel.BackColor = System.Drawing.Color.Transparent
-        Me.FourteenthLabel.Font = New System.Drawing.Font(ResourceStrings.GetResourceString(-182622235), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.FourteenthLabel.ForeColor = System.Drawing.Color.RoyalBlue
-        Me.FourteenthLabel.Location = New System.Drawing.Point(35, 115)
-        Me.FourteenthLabel.Name = ResourceStrings.GetResourceString(-182617909)
-        Me.FourteenthLabel.Size = New System.Drawing.Size(120, 18)
-        Me.FourteenthLabel.TabIndex = 0
-        Me.FourteenthLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.UsageProfileStatusLabel.BackColor = System.Drawing.Color.Transparent
+        Me.UsageProfileStatusLabel.Font = New System.Drawing.Font(ResourceStrings.GetResourceString(-182622235), 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.UsageProfileStatusLabel.ForeColor = System.Drawing.Color.RoyalBlue
+        Me.UsageProfileStatusLabel.Location = New System.Drawing.Point(35, 115)
+        Me.UsageProfileStatusLabel.Name = ResourceStrings.GetResourceString(-182617909)
+        Me.UsageProfileStatusLabel.Size = New System.Drawing.Size(120, 18)
+        Me.UsageProfileStatusLabel.TabIndex = 0
+        Me.UsageProfileStatusLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
-        'FirstButton
+        'QuickButton
         '
-        Me.FirstButton.Location = New System.Drawing.Point(501, 15)
-        Me.FirstButton.Name = ResourceStrings.GetResourceString(-182617881)
-        Me.FirstButton.OverrideDefault.Back.Draw = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
-        Me.FirstButton.OverrideDefault.Border.Draw = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
-        Me.FirstButton.OverrideDefault.Content.DrawFocus = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
-        Me.FirstButton.OverrideFocus.Back.Draw = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
-        Me.FirstButton.OverrideFocus.Border.Draw = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
-        Me.FirstButton.OverrideFocus.Content.DrawFocus = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
-        Me.FirstButton.PaletteMode = ComponentFactory.Krypton.Toolkit.PaletteMode.Office2010Blue
-        Me.FirstButton.Size = New System.Drawing.Size(70, 70)
-        Me.FirstButton.StateDisabled.Back.Draw = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
-        Me.FirstButton.StateDisabled.Border.Draw = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
-        Me.FirstButton.StateDisabled.Content.DrawFocus = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
-        Me.FirstButton.StateNormal.Back.Draw = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
-        Me.FirstButton.StateNormal.Border.Draw = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
-        Me.FirstButton.StateNormal.Content.DrawFocus = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
-        Me.FirstButton.StatePressed.Back.Draw = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
-        Me.FirstButton.StatePressed.Border.Draw = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
-        Me.FirstButton.StatePressed.Content.DrawFocus = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
-        Me.FirstButton.StateTracking.Back.Draw = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
-        Me.FirstButton.StateTracking.Border.Draw = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
-        Me.FirstButton.StateTracking.Content.DrawFocus = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
-        Me.FirstButton.StateTracking.Content.Image.Effect = ComponentFactory.Krypton.Toolkit.PaletteImageEffect.Light
-        Me.FirstButton.TabIndex = 0
-        Me.FirstButton.TabStop = False
-        Me.FirstButton.Values.Text = String.Empty
+        Me.QuickButton.Location = New System.Drawing.Point(501, 15)
+        Me.QuickButton.Name = ResourceStrings.GetResourceString(-182617881)
+        Me.QuickButton.OverrideDefault.Back.Draw = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
+        Me.QuickButton.OverrideDefault.Border.Draw = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
+        Me.QuickButton.OverrideDefault.Content.DrawFocus = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
+        Me.QuickButton.OverrideFocus.Back.Draw = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
+        Me.QuickButton.OverrideFocus.Border.Draw = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
+        Me.QuickButton.OverrideFocus.Content.DrawFocus = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
+        Me.QuickButton.PaletteMode = ComponentFactory.Krypton.Toolkit.PaletteMode.Office2010Blue
+        Me.QuickButton.Size = New System.Drawing.Size(70, 70)
+        Me.QuickButton.StateDisabled.Back.Draw = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
+        Me.QuickButton.StateDisabled.Border.Draw = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
+        Me.QuickButton.StateDisabled.Content.DrawFocus = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
+        Me.QuickButton.StateNormal.Back.Draw = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
+        Me.QuickButton.StateNormal.Border.Draw = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
+        Me.QuickButton.StateNormal.Content.DrawFocus = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
+        Me.QuickButton.StatePressed.Back.Draw = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
+        Me.QuickButton.StatePressed.Border.Draw = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
+        Me.QuickButton.StatePressed.Content.DrawFocus = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
+        Me.QuickButton.StateTracking.Back.Draw = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
+        Me.QuickButton.StateTracking.Border.Draw = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
+        Me.QuickButton.StateTracking.Content.DrawFocus = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
+        Me.QuickButton.StateTracking.Content.Image.Effect = ComponentFactory.Krypton.Toolkit.PaletteImageEffect.Light
+        Me.QuickButton.TabIndex = 0
+        Me.QuickButton.TabStop = False
+        Me.QuickButton.Values.Text = String.Empty
         '
         'SecondButton
         '
@@ -961,81 +961,81 @@ Partial Class FrmMain
         Me.ThirdButton.TabStop = False
         Me.ThirdButton.Values.Text = String.Empty
         '
-        'FourthButton
+        'UsageProfileButton
         '
-        Me.FourthButton.Location = New System.Drawing.Point(57, 15)
-        Me.FourthButton.Name = ResourceStrings.GetResourceString(-182618082)
-        Me.FourthButton.OverrideDefault.Back.Draw = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
-        Me.FourthButton.OverrideDefault.Border.Draw = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
-        Me.FourthButton.OverrideDefault.Content.DrawFocus = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
-        Me.FourthButton.OverrideFocus.Back.Draw = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
-        Me.FourthButton.OverrideFocus.Border.Draw = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
-        Me.FourthButton.OverrideFocus.Content.DrawFocus = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
-        Me.FourthButton.PaletteMode = ComponentFactory.Krypton.Toolkit.PaletteMode.Office2010Blue
-        Me.FourthButton.Size = New System.Drawing.Size(70, 70)
-        Me.FourthButton.StateDisabled.Back.Draw = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
-        Me.FourthButton.StateDisabled.Border.Draw = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
-        Me.FourthButton.StateDisabled.Content.DrawFocus = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
-        Me.FourthButton.StateNormal.Back.Draw = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
-        Me.FourthButton.StateNormal.Border.Draw = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
-        Me.FourthButton.StateNormal.Content.DrawFocus = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
-        Me.FourthButton.StatePressed.Back.Draw = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
-        Me.FourthButton.StatePressed.Border.Draw = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
-        Me.FourthButton.StatePressed.Content.DrawFocus = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
-        Me.FourthButton.StateTracking.Back.Draw = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
-        Me.FourthButton.StateTracking.Border.Draw = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
-        Me.FourthButton.StateTracking.Content.DrawFocus = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
-        Me.FourthButton.StateTracking.Content.Image.Effect = ComponentFactory.Krypton.Toolkit.PaletteImageEffect.Light
-        Me.FourthButton.TabIndex = 0
-        Me.FourthButton.TabStop = False
-        Me.FourthButton.Values.Text = String.Empty
+        Me.UsageProfileButton.Location = New System.Drawing.Point(57, 15)
+        Me.UsageProfileButton.Name = ResourceStrings.GetResourceString(-182618082)
+        Me.UsageProfileButton.OverrideDefault.Back.Draw = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
+        Me.UsageProfileButton.OverrideDefault.Border.Draw = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
+        Me.UsageProfileButton.OverrideDefault.Content.DrawFocus = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
+        Me.UsageProfileButton.OverrideFocus.Back.Draw = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
+        Me.UsageProfileButton.OverrideFocus.Border.Draw = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
+        Me.UsageProfileButton.OverrideFocus.Content.DrawFocus = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
+        Me.UsageProfileButton.PaletteMode = ComponentFactory.Krypton.Toolkit.PaletteMode.Office2010Blue
+        Me.UsageProfileButton.Size = New System.Drawing.Size(70, 70)
+        Me.UsageProfileButton.StateDisabled.Back.Draw = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
+        Me.UsageProfileButton.StateDisabled.Border.Draw = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
+        Me.UsageProfileButton.StateDisabled.Content.DrawFocus = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
+        Me.UsageProfileButton.StateNormal.Back.Draw = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
+        Me.UsageProfileButton.StateNormal.Border.Draw = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
+        Me.UsageProfileButton.StateNormal.Content.DrawFocus = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
+        Me.UsageProfileButton.StatePressed.Back.Draw = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
+        Me.UsageProfileButton.StatePressed.Border.Draw = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
+        Me.UsageProfileButton.StatePressed.Content.DrawFocus = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
+        Me.UsageProfileButton.StateTracking.Back.Draw = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
+        Me.UsageProfileButton.StateTracking.Border.Draw = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
+        Me.UsageProfileButton.StateTracking.Content.DrawFocus = ComponentFactory.Krypton.Toolkit.InheritBool.[False]
+        Me.UsageProfileButton.StateTracking.Content.Image.Effect = ComponentFactory.Krypton.Toolkit.PaletteImageEffect.Light
+        Me.UsageProfileButton.TabIndex = 0
+        Me.UsageProfileButton.TabStop = False
+        Me.UsageProfileButton.Values.Text = String.Empty
         '
-        'ThirdHeaderGroup
+        'TipsGroup
         '
-        Me.ThirdHeaderGroup.AllowButtonSpecToolTips = True
-        Me.ThirdHeaderGroup.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.TipsGroup.AllowButtonSpecToolTips = True
+        Me.TipsGroup.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.ThirdHeaderGroup.AutoCollapseArrow = False
-        Me.ThirdHeaderGroup.ButtonSpecs.AddRange(New ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup() {Me.ThirdHeaderButton, Me.FourthHeaderButton, Me.FifthHeaderButton})
-        Me.ThirdHeaderGroup.GroupBackStyle = ComponentFactory.Krypton.Toolkit.PaletteBackStyle.PanelAlternate
-        Me.ThirdHeaderGroup.HeaderStylePrimary = ComponentFactory.Krypton.Toolkit.HeaderStyle.Secondary
-        Me.ThirdHeaderGroup.HeaderVisibleSecondary = False
-        Me.ThirdHeaderGroup.Location = New System.Drawing.Point(12, 472)
-        Me.ThirdHeaderGroup.Name = ResourceStrings.GetResourceString(-182618059)
-        Me.ThirdHeaderGroup.PaletteMode = ComponentFactory.Krypton.Toolkit.PaletteMode.Office2010Blue
+        Me.TipsGroup.AutoCollapseArrow = False
+        Me.TipsGroup.ButtonSpecs.AddRange(New ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup() {Me.PreviousTipButton, Me.NextTipButton, Me.TipsCollapseButton})
+        Me.TipsGroup.GroupBackStyle = ComponentFactory.Krypton.Toolkit.PaletteBackStyle.PanelAlternate
+        Me.TipsGroup.HeaderStylePrimary = ComponentFactory.Krypton.Toolkit.HeaderStyle.Secondary
+        Me.TipsGroup.HeaderVisibleSecondary = False
+        Me.TipsGroup.Location = New System.Drawing.Point(12, 472)
+        Me.TipsGroup.Name = ResourceStrings.GetResourceString(-182618059)
+        Me.TipsGroup.PaletteMode = ComponentFactory.Krypton.Toolkit.PaletteMode.Office2010Blue
         '
-        'ThirdHeaderGroup.Panel
+        'TipsGroup.Panel
         '
-        Me.ThirdHeaderGroup.Panel.Controls.Add(Me.Picture)
-        Me.ThirdHeaderGroup.Panel.Controls.Add(Me.WrapLabel)
-        Me.ThirdHeaderGroup.Size = New System.Drawing.Size(635, 100)
-        Me.ThirdHeaderGroup.StateNormal.Border.Rounding = 2
-        Me.ThirdHeaderGroup.StateNormal.HeaderPrimary.Back.ColorStyle = ComponentFactory.Krypton.Toolkit.PaletteColorStyle.OneNote
-        Me.ThirdHeaderGroup.StateNormal.HeaderPrimary.Border.Rounding = 2
-        Me.ThirdHeaderGroup.StateNormal.HeaderPrimary.Content.ShortText.Font = New System.Drawing.Font(ResourceStrings.GetResourceString(-182629740), 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ThirdHeaderGroup.TabIndex = 0
-        Me.ThirdHeaderGroup.ValuesPrimary.Heading = ResourceStrings.GetResourceString(-182618045)
-        Me.ThirdHeaderGroup.ValuesPrimary.Image = Nothing
+        Me.TipsGroup.Panel.Controls.Add(Me.Picture)
+        Me.TipsGroup.Panel.Controls.Add(Me.WrapLabel)
+        Me.TipsGroup.Size = New System.Drawing.Size(635, 100)
+        Me.TipsGroup.StateNormal.Border.Rounding = 2
+        Me.TipsGroup.StateNormal.HeaderPrimary.Back.ColorStyle = ComponentFactory.Krypton.Toolkit.PaletteColorStyle.OneNote
+        Me.TipsGroup.StateNormal.HeaderPrimary.Border.Rounding = 2
+        Me.TipsGroup.StateNormal.HeaderPrimary.Content.ShortText.Font = New System.Drawing.Font(ResourceStrings.GetResourceString(-182629740), 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TipsGroup.TabIndex = 0
+        Me.TipsGroup.ValuesPrimary.Heading = ResourceStrings.GetResourceString(-182618045)
+        Me.TipsGroup.ValuesPrimary.Image = Nothing
         '
-        'ThirdHeaderButton
+        'PreviousTipButton
         '
-        Me.ThirdHeaderButton.Style = ComponentFactory.Krypton.Toolkit.PaletteButtonStyle.Form
-        Me.ThirdHeaderButton.ToolTipBody = ResourceStrings.GetResourceString(-182618025)
-        Me.ThirdHeaderButton.Type = ComponentFactory.Krypton.Toolkit.PaletteButtonSpecStyle.ArrowLeft
-        Me.ThirdHeaderButton.UniqueName = String.Empty
+        Me.PreviousTipButton.Style = ComponentFactory.Krypton.Toolkit.PaletteButtonStyle.Form
+        Me.PreviousTipButton.ToolTipBody = ResourceStrings.GetResourceString(-182618025)
+        Me.PreviousTipButton.Type = ComponentFactory.Krypton.Toolkit.PaletteButtonSpecStyle.ArrowLeft
+        Me.PreviousTipButton.UniqueName = String.Empty
         '
-        'FourthHeaderButton
+        'NextTipButton
         '
-        Me.FourthHeaderButton.Style = ComponentFactory.Krypton.Toolkit.PaletteButtonStyle.Form
-        Me.FourthHeaderButton.ToolTipBody = ResourceStrings.GetResourceString(-182618008)
-        Me.FourthHeaderButton.Type = ComponentFactory.Krypton.Toolkit.PaletteButtonSpecStyle.ArrowRight
-        Me.FourthHeaderButton.UniqueName = String.Empty
+        Me.NextTipButton.Style = ComponentFactory.Krypton.Toolkit.PaletteButtonStyle.Form
+        Me.NextTipButton.ToolTipBody = ResourceStrings.GetResourceString(-182618008)
+        Me.NextTipButton.Type = ComponentFactory.Krypton.Toolkit.PaletteButtonSpecStyle.ArrowRight
+        Me.NextTipButton.UniqueName = String.Empty
         '
-        'FifthHeaderButton
+        'TipsCollapseButton
         '
-        Me.FifthHeaderButton.Style = ComponentFactory.Krypton.Toolkit.PaletteButtonStyle.Form
-        Me.FifthHeaderButton.Type = ComponentFactory.Krypton.Toolkit.PaletteButtonSpecStyle.RibbonMinimize
-        Me.FifthHeaderButton.UniqueName = String.Empty
+        Me.TipsCollapseButton.Style = ComponentFactory.Krypton.Toolkit.PaletteButtonStyle.Form
+        Me.TipsCollapseButton.Type = ComponentFactory.Krypton.Toolkit.PaletteButtonSpecStyle.RibbonMinimize
+        Me.TipsCollapseButton.UniqueName = String.Empty
         '
         'Picture
         '
@@ -1099,19 +1099,19 @@ Partial Class FrmMain
         CType(Me.Group, System.ComponentModel.ISupportInitialize).EndInit()
         Me.Group.ResumeLayout(False)
         Me.HeaderPanel.ResumeLayout(False)
-        CType(Me.HeaderGroup.Panel, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.HeaderGroup.Panel.ResumeLayout(False)
-        CType(Me.HeaderGroup, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.HeaderGroup.ResumeLayout(False)
-        CType(Me.SecondHeaderGroup.Panel, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.SecondHeaderGroup.Panel.ResumeLayout(False)
-        Me.SecondHeaderGroup.Panel.PerformLayout()
-        CType(Me.SecondHeaderGroup, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.SecondHeaderGroup.ResumeLayout(False)
-        CType(Me.ThirdHeaderGroup.Panel, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.ThirdHeaderGroup.Panel.ResumeLayout(False)
-        CType(Me.ThirdHeaderGroup, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.ThirdHeaderGroup.ResumeLayout(False)
+        CType(Me.StatusGroup.Panel, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.StatusGroup.Panel.ResumeLayout(False)
+        CType(Me.StatusGroup, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.StatusGroup.ResumeLayout(False)
+        CType(Me.SettingsGroup.Panel, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.SettingsGroup.Panel.ResumeLayout(False)
+        Me.SettingsGroup.Panel.PerformLayout()
+        CType(Me.SettingsGroup, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.SettingsGroup.ResumeLayout(False)
+        CType(Me.TipsGroup.Panel, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TipsGroup.Panel.ResumeLayout(False)
+        CType(Me.TipsGroup, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TipsGroup.ResumeLayout(False)
         CType(Me.Picture, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
@@ -1122,55 +1122,55 @@ Partial Class FrmMain
     Friend WithEvents MdiController As SelneTo.Components.MdiClientController
     Friend WithEvents Manager As ComponentFactory.Krypton.Toolkit.KryptonManager
     Friend WithEvents ProgressWorker As System.ComponentModel.BackgroundWorker
-    Friend WithEvents ButtonSpec As ComponentFactory.Krypton.Toolkit.ButtonSpecAny
+    Friend WithEvents HelpSpec As ComponentFactory.Krypton.Toolkit.ButtonSpecAny
     Friend WithEvents RefreshTimer As System.Windows.Forms.Timer
     Friend WithEvents MainContextMenu As ComponentFactory.Krypton.Toolkit.KryptonContextMenu
     Friend WithEvents ContextMenuItems As ComponentFactory.Krypton.Toolkit.KryptonContextMenuItems
-    Friend WithEvents FirstMenuItem As ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem
-    Friend WithEvents SecondMenuItem As ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem
-    Friend WithEvents ThirdMenuItem As ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem
-    Friend WithEvents FourthMenuItem As ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem
-    Friend WithEvents FifthMenuItem As ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem
+    Friend WithEvents ReadmeMenuItem As ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem
+    Friend WithEvents CreditsMenuItem As ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem
+    Friend WithEvents DiagnosticsMenuItem As ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem
+    Friend WithEvents OpenFolderMenuItem As ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem
+    Friend WithEvents ForumMenuItem As ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem
     Friend WithEvents SecondWorker As System.ComponentModel.BackgroundWorker
     Friend WithEvents ThirdWorker As System.ComponentModel.BackgroundWorker
-    Friend WithEvents SixthMenuItem As ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem
+    Friend WithEvents ServicesManagerMenuItem As ComponentFactory.Krypton.Toolkit.KryptonContextMenuItem
     Friend WithEvents ContentPanel As System.Windows.Forms.Panel
     Friend WithEvents Group As ComponentFactory.Krypton.Toolkit.KryptonGroup
     Friend WithEvents DropButton As ComponentFactory.Krypton.Toolkit.KryptonDropButton
     Friend WithEvents FirstLabel As System.Windows.Forms.Label
     Friend WithEvents SecondLabel As System.Windows.Forms.Label
     Friend WithEvents ThirdLabel As System.Windows.Forms.Label
-    Friend WithEvents HeaderGroup As ComponentFactory.Krypton.Toolkit.KryptonHeaderGroup
-    Friend WithEvents HeaderButton As ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup
+    Friend WithEvents StatusGroup As ComponentFactory.Krypton.Toolkit.KryptonHeaderGroup
+    Friend WithEvents StatusCollapseButton As ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup
     Friend WithEvents FirstTracker As Tracker.Tracker
     Friend WithEvents SecondTracker As Tracker.Tracker
     Friend WithEvents FourthLabel As System.Windows.Forms.Label
     Friend WithEvents FifthLabel As System.Windows.Forms.Label
     Friend WithEvents SixthLabel As System.Windows.Forms.Label
     Friend WithEvents ThirdTracker As Tracker.Tracker
-    Friend WithEvents SecondHeaderGroup As ComponentFactory.Krypton.Toolkit.KryptonHeaderGroup
-    Friend WithEvents SecondHeaderButton As ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup
-    Friend WithEvents SeventhLabel As System.Windows.Forms.Label
-    Friend WithEvents EighthLabel As System.Windows.Forms.Label
+    Friend WithEvents SettingsGroup As ComponentFactory.Krypton.Toolkit.KryptonHeaderGroup
+    Friend WithEvents SettingsCollapseButton As ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup
+    Friend WithEvents ExportDetailsStatusLabel As System.Windows.Forms.Label
+    Friend WithEvents AutoUpdateStatusLabel As System.Windows.Forms.Label
     Friend WithEvents NinthLabel As System.Windows.Forms.Label
     Friend WithEvents TenthLabel As System.Windows.Forms.Label
     Friend WithEvents EleventhLabel As System.Windows.Forms.Label
     Friend WithEvents TwelfthLabel As System.Windows.Forms.Label
-    Friend WithEvents ThirteenthLabel As System.Windows.Forms.Label
-    Friend WithEvents FourteenthLabel As System.Windows.Forms.Label
-    Friend WithEvents FirstButton As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents AutoSnapshotsStatusLabel As System.Windows.Forms.Label
+    Friend WithEvents UsageProfileStatusLabel As System.Windows.Forms.Label
+    Friend WithEvents QuickButton As ComponentFactory.Krypton.Toolkit.KryptonButton
     Friend WithEvents SecondButton As ComponentFactory.Krypton.Toolkit.KryptonButton
     Friend WithEvents ThirdButton As ComponentFactory.Krypton.Toolkit.KryptonButton
-    Friend WithEvents FourthButton As ComponentFactory.Krypton.Toolkit.KryptonButton
-    Friend WithEvents ThirdHeaderGroup As ComponentFactory.Krypton.Toolkit.KryptonHeaderGroup
-    Friend WithEvents ThirdHeaderButton As ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup
-    Friend WithEvents FourthHeaderButton As ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup
-    Friend WithEvents FifthHeaderButton As ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup
+    Friend WithEvents UsageProfileButton As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents TipsGroup As ComponentFactory.Krypton.Toolkit.KryptonHeaderGroup
+    Friend WithEvents PreviousTipButton As ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup
+    Friend WithEvents NextTipButton As ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup
+    Friend WithEvents TipsCollapseButton As ComponentFactory.Krypton.Toolkit.ButtonSpecHeaderGroup
     Friend WithEvents Picture As System.Windows.Forms.PictureBox
     Friend WithEvents WrapLabel As ComponentFactory.Krypton.Toolkit.KryptonWrapLabel
     Friend WithEvents SecondGroup As ComponentFactory.Krypton.Toolkit.KryptonGroup
-    Friend WithEvents FifthButton As ComponentFactory.Krypton.Toolkit.KryptonButton
-    Friend WithEvents SixthButton As ComponentFactory.Krypton.Toolkit.KryptonButton
-    Friend WithEvents SeventhButton As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents HomeButton As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents ProfilesButton As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents ProfileDemoButton As ComponentFactory.Krypton.Toolkit.KryptonButton
 End Class
 End Namespace

@@ -49,7 +49,7 @@ Partial Public Class FrmMain
                 Me.Size = New Size(0, 0)
                 My.Forms.FrmProgress.ShowInTaskbar = True
                 My.Forms.FrmProgress.StartPosition = FormStartPosition.CenterScreen
-                FirstButton.PerformClick()
+                QuickButton.PerformClick()
                 Close()
                 Return
             ElseIf My.Application.CommandLineArgs(0).ToLower() = ResourceStrings.GetResourceString(-182630163) Then
@@ -94,30 +94,29 @@ Partial Public Class FrmMain
         HeightOffset = Me.Height - ContentPanel.Height
         ' Each height must be read while its group is still expanded, before the saved collapsed
         ' state is replayed by the click below.
-        StatusHeight = HeaderGroup.Panel.Height + 2
+        StatusHeight = StatusGroup.Panel.Height + 2
         If My.Settings.ColStatus Then
-            HeaderButton.PerformClick()
+            StatusCollapseButton.PerformClick()
         End If
-        SettingsHeight = SecondHeaderGroup.Panel.Height + 2
+        SettingsHeight = SettingsGroup.Panel.Height + 2
         If My.Settings.ColSettings Then
-            SecondHeaderButton.PerformClick()
+            SettingsCollapseButton.PerformClick()
         End If
-        TipsHeight = ThirdHeaderGroup.Panel.Height + 2
+        TipsHeight = TipsGroup.Panel.Height + 2
         If My.Settings.ColTips Then
-            FifthHeaderButton.PerformClick()
+            TipsCollapseButton.PerformClick()
         End If
         ' The 90-pixel margin must match the one in ResizeMdiChildren.
-        WrapLabel.Width = ThirdHeaderGroup.Size.Width - 90
-        Dim rnd As New Random()
+        WrapLabel.Width = TipsGroup.Size.Width - 90
         ' The upper bound is exclusive, so the starting tip index is 0 to 7.
-        TipIndex = rnd.Next(0, 8)
+        TipIndex = New Random().Next(0, Tips.Length)
         RefreshTimer.Interval = My.Settings.TipsInterval
         ShowTip()
     End Sub
 
     Private Sub HandleHelpKey(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.F1 Then
-            ButtonSpec.PerformClick()
+            HelpSpec.PerformClick()
             ' Marking the key handled stops F1 from being processed further after the click.
             e.Handled = True
         End If
@@ -127,7 +126,7 @@ Partial Public Class FrmMain
         For Each child As Form In MdiChildren
             child.Size = New Size(Size.Width - WidthOffset, Size.Height - HeightOffset)
         Next
-        WrapLabel.Width = ThirdHeaderGroup.Size.Width - 90
+        WrapLabel.Width = TipsGroup.Size.Width - 90
     End Sub
 
     Private Sub ConfirmClose(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
@@ -161,7 +160,7 @@ Partial Public Class FrmMain
             FadeTimer.Enabled = False
             ProgressWorker.RunWorkerAsync()
             If My.Settings.Time <> 0 Then
-                StartScheduledOptimization()
+                DeleteOldAutoSnapshots()
             End If
             If My.Settings.AutoUpdate Then
                 ' A thread can be started only once; this branch runs once per session, so that
@@ -179,7 +178,7 @@ Partial Public Class FrmMain
     ''' Returning to the main panel closes every child, so the panel and a child form are never
     ''' shown together.
     ''' </summary>
-    Private Sub ShowMainPanel(sender As Object, e As EventArgs) Handles FifthButton.Click
+    Private Sub ShowMainPanel(sender As Object, e As EventArgs) Handles HomeButton.Click
         If Not ContentPanel.Visible Then
             UpdateStatus()
             ContentPanel.Visible = True
@@ -191,9 +190,9 @@ Partial Public Class FrmMain
 
     Private Sub OnOptionsClick(sender As Object, e As EventArgs) Handles OptionsButton.Click
         If Not ContentPanel.Visible Then
-            FifthButton.PerformClick()
+            HomeButton.PerformClick()
         End If
-        ' AndAlso shows the settings dialog only when directories are unconfigured; cancelling it
+        ' AndAlso shows the usage profile dialog only while the usage profile is unset; cancelling it
         ' aborts the options dialog.
         If Not AppDirectories.IsConfigured() AndAlso My.Forms.FrmUsrProfile.ShowDialog(Me) <> DialogResult.OK Then
             Return
@@ -258,21 +257,21 @@ Partial Public Class FrmMain
 
     Private Sub OnAboutClick(sender As Object, e As EventArgs) Handles AboutButton.Click
         If Not ContentPanel.Visible Then
-            FifthButton.PerformClick()
+            HomeButton.PerformClick()
         End If
         My.Forms.FrmAbout.ShowDialog(Me)
         UpdateStatus()
     End Sub
 
-    Private Sub OnInfoClick(sender As Object, e As EventArgs) Handles SeventhButton.Click
+    Private Sub OnProfileDemoClick(sender As Object, e As EventArgs) Handles ProfileDemoButton.Click
         If Not ContentPanel.Visible Then
-            FifthButton.PerformClick()
+            HomeButton.PerformClick()
         End If
         My.Forms.FrmProfileDemo.ShowDialog(Me)
         UpdateStatus()
     End Sub
 
-    Private Sub OnReadmeClick(sender As Object, e As EventArgs) Handles FirstMenuItem.Click
+    Private Sub OnReadmeClick(sender As Object, e As EventArgs) Handles ReadmeMenuItem.Click
         Try
             Process.Start(Application.StartupPath & ResourceStrings.GetResourceString(-182631519))
         Catch ex As Exception
@@ -300,7 +299,7 @@ Partial Public Class FrmMain
         My.Forms.FrmUpgrade.ShowDialog(Me)
     End Sub
 
-    Private Sub OnHelpClick(sender As Object, e As EventArgs) Handles ButtonSpec.Click
+    Private Sub OnHelpClick(sender As Object, e As EventArgs) Handles HelpSpec.Click
         ' Only the first child is examined: its title picks the topic, and the loop returns after
         ' it even if no title matched. The default topic opens only when there are no children.
         If System.IO.File.Exists(Application.StartupPath & ResourceStrings.GetResourceString(-182629506)) Then
@@ -320,19 +319,19 @@ Partial Public Class FrmMain
         End If
     End Sub
 
-    Private Sub OnSettingsClick(sender As Object, e As EventArgs) Handles FourthButton.Click
+    Private Sub OnUsageProfileClick(sender As Object, e As EventArgs) Handles UsageProfileButton.Click
         My.Forms.FrmUsrProfile.ShowDialog(Me)
     End Sub
 
-    Private Sub OnToolsClick(sender As Object, e As EventArgs) Handles SixthMenuItem.Click
+    Private Sub OnServicesManagerClick(sender As Object, e As EventArgs) Handles ServicesManagerMenuItem.Click
         My.Forms.FrmSrvcMngr.ShowDialog(Me)
     End Sub
 
-    Private Sub OnReportClick(sender As Object, e As EventArgs) Handles ThirdMenuItem.Click
+    Private Sub OnDiagnosticsClick(sender As Object, e As EventArgs) Handles DiagnosticsMenuItem.Click
         My.Forms.FrmDiagnostics.ShowDialog(Me)
     End Sub
 
-    Private Sub OnOpenFolderClick(sender As Object, e As EventArgs) Handles FourthMenuItem.Click
+    Private Sub OnOpenFolderClick(sender As Object, e As EventArgs) Handles OpenFolderMenuItem.Click
         Try
             Process.Start(Application.StartupPath & ResourceStrings.GetResourceString(-182617142))
         Catch ex As Exception
@@ -340,7 +339,7 @@ Partial Public Class FrmMain
         End Try
     End Sub
 
-    Private Sub OnForumClick(sender As Object, e As EventArgs) Handles FifthMenuItem.Click
+    Private Sub OnForumClick(sender As Object, e As EventArgs) Handles ForumMenuItem.Click
         Try
             Process.Start(ResourceStrings.GetResourceString(-182629376))
         Catch ex As Exception
@@ -348,25 +347,25 @@ Partial Public Class FrmMain
         End Try
     End Sub
 
-    Private Sub OnCreditsClick(sender As Object, e As EventArgs) Handles SecondMenuItem.Click
+    Private Sub OnCreditsClick(sender As Object, e As EventArgs) Handles CreditsMenuItem.Click
         My.Forms.FrmAbout.ShowDialog(Me)
     End Sub
 
-    Private Sub OnToggleColumns(sender As Object, e As EventArgs) Handles HeaderButton.Click
+    Private Sub OnToggleStatus(sender As Object, e As EventArgs) Handles StatusCollapseButton.Click
         ' RibbonMinimize marks the group as expanded. Collapsing shrinks it by StatusHeight and
         ' lifts the two groups below by the same amount; expanding reverses this.
-        If HeaderButton.Type = PaletteButtonSpecStyle.RibbonMinimize Then
-            HeaderGroup.Size = New Size(HeaderGroup.Size.Width, HeaderGroup.Size.Height - StatusHeight)
-            SecondHeaderGroup.Location = New Point(SecondHeaderGroup.Location.X, SecondHeaderGroup.Location.Y - StatusHeight)
-            ThirdHeaderGroup.Location = New Point(ThirdHeaderGroup.Location.X, ThirdHeaderGroup.Location.Y - StatusHeight)
-            HeaderButton.Type = PaletteButtonSpecStyle.RibbonExpand
+        If StatusCollapseButton.Type = PaletteButtonSpecStyle.RibbonMinimize Then
+            StatusGroup.Size = New Size(StatusGroup.Size.Width, StatusGroup.Size.Height - StatusHeight)
+            SettingsGroup.Location = New Point(SettingsGroup.Location.X, SettingsGroup.Location.Y - StatusHeight)
+            TipsGroup.Location = New Point(TipsGroup.Location.X, TipsGroup.Location.Y - StatusHeight)
+            StatusCollapseButton.Type = PaletteButtonSpecStyle.RibbonExpand
             ' Saved so InitializeLayout can replay the collapse on the next start.
             My.Settings.ColStatus = True
         Else
-            ThirdHeaderGroup.Location = New Point(ThirdHeaderGroup.Location.X, ThirdHeaderGroup.Location.Y + StatusHeight)
-            SecondHeaderGroup.Location = New Point(SecondHeaderGroup.Location.X, SecondHeaderGroup.Location.Y + StatusHeight)
-            HeaderGroup.Size = New Size(HeaderGroup.Size.Width, HeaderGroup.Size.Height + StatusHeight)
-            HeaderButton.Type = PaletteButtonSpecStyle.RibbonMinimize
+            TipsGroup.Location = New Point(TipsGroup.Location.X, TipsGroup.Location.Y + StatusHeight)
+            SettingsGroup.Location = New Point(SettingsGroup.Location.X, SettingsGroup.Location.Y + StatusHeight)
+            StatusGroup.Size = New Size(StatusGroup.Size.Width, StatusGroup.Size.Height + StatusHeight)
+            StatusCollapseButton.Type = PaletteButtonSpecStyle.RibbonMinimize
             My.Settings.ColStatus = False
         End If
     End Sub
@@ -409,7 +408,7 @@ Partial Public Class FrmMain
     ''' <summary>
     ''' Deletes the automatic snapshots older than the days of My.Settings.Time.
     ''' </summary>
-    Private Sub StartScheduledOptimization()
+    Private Sub DeleteOldAutoSnapshots()
         If System.IO.Directory.Exists(AppDirectories.SnapshotsPath) Then
             For Each snapshot As String In System.IO.Directory.GetFiles(AppDirectories.SnapshotsPath, AppDirectories.AutoSnapshotName & "*.ssp")
                 If System.IO.File.GetLastWriteTime(snapshot) < Date.Now.AddDays(-My.Settings.Time) Then
@@ -424,59 +423,59 @@ Partial Public Class FrmMain
     ''' automatic updates and export of details.
     ''' </summary>
     Friend Sub UpdateStatus()
-        FourteenthLabel.Text = If(AppDirectories.IsConfigured(), "Configured", "Not configured")
-        ThirteenthLabel.Text = If(My.Settings.AutoSnapshots, "On", "Off")
-        EighthLabel.Text = If(My.Settings.AutoUpdate, "On", "Off")
-        SeventhLabel.Text = If(My.Settings.ExportDetails, "On", "Off")
+        UsageProfileStatusLabel.Text = If(AppDirectories.IsConfigured(), "Configured", "Not configured")
+        AutoSnapshotsStatusLabel.Text = If(My.Settings.AutoSnapshots, "On", "Off")
+        AutoUpdateStatusLabel.Text = If(My.Settings.AutoUpdate, "On", "Off")
+        ExportDetailsStatusLabel.Text = If(My.Settings.ExportDetails, "On", "Off")
     End Sub
 
     Private Sub ShowTip()
         WrapLabel.Text = Tips(TipIndex)
     End Sub
 
-    Private Sub OnNextTip(sender As Object, e As EventArgs) Handles RefreshTimer.Tick, FourthHeaderButton.Click
+    Private Sub OnNextTip(sender As Object, e As EventArgs) Handles RefreshTimer.Tick, NextTipButton.Click
         TipIndex = (TipIndex + 1) Mod Tips.Length
         ShowTip()
     End Sub
 
-    Private Sub OnPreviousTip(sender As Object, e As EventArgs) Handles ThirdHeaderButton.Click
+    Private Sub OnPreviousTip(sender As Object, e As EventArgs) Handles PreviousTipButton.Click
         TipIndex = (TipIndex + Tips.Length - 1) Mod Tips.Length
         ShowTip()
     End Sub
 
     ''' <summary>
-    ''' Collapses or expands the Settings group as OnToggleColumns does the status group; only the
+    ''' Collapses or expands the Settings group as OnToggleStatus does the status group; only the
     ''' Tips group lies below it.
     ''' </summary>
-    Private Sub OnToggleSettings(sender As Object, e As EventArgs) Handles SecondHeaderButton.Click
-        If SecondHeaderButton.Type = PaletteButtonSpecStyle.RibbonMinimize Then
-            SecondHeaderGroup.Size = New Size(SecondHeaderGroup.Size.Width, SecondHeaderGroup.Size.Height - SettingsHeight)
-            ThirdHeaderGroup.Location = New Point(ThirdHeaderGroup.Location.X, ThirdHeaderGroup.Location.Y - SettingsHeight)
-            SecondHeaderButton.Type = PaletteButtonSpecStyle.RibbonExpand
+    Private Sub OnToggleSettings(sender As Object, e As EventArgs) Handles SettingsCollapseButton.Click
+        If SettingsCollapseButton.Type = PaletteButtonSpecStyle.RibbonMinimize Then
+            SettingsGroup.Size = New Size(SettingsGroup.Size.Width, SettingsGroup.Size.Height - SettingsHeight)
+            TipsGroup.Location = New Point(TipsGroup.Location.X, TipsGroup.Location.Y - SettingsHeight)
+            SettingsCollapseButton.Type = PaletteButtonSpecStyle.RibbonExpand
             My.Settings.ColSettings = True
         Else
-            ThirdHeaderGroup.Location = New Point(ThirdHeaderGroup.Location.X, ThirdHeaderGroup.Location.Y + SettingsHeight)
-            SecondHeaderGroup.Size = New Size(SecondHeaderGroup.Size.Width, SecondHeaderGroup.Size.Height + SettingsHeight)
-            SecondHeaderButton.Type = PaletteButtonSpecStyle.RibbonMinimize
+            TipsGroup.Location = New Point(TipsGroup.Location.X, TipsGroup.Location.Y + SettingsHeight)
+            SettingsGroup.Size = New Size(SettingsGroup.Size.Width, SettingsGroup.Size.Height + SettingsHeight)
+            SettingsCollapseButton.Type = PaletteButtonSpecStyle.RibbonMinimize
             My.Settings.ColSettings = False
         End If
     End Sub
 
-    Private Sub OnToggleTips(sender As Object, e As EventArgs) Handles FifthHeaderButton.Click
-        If FifthHeaderButton.Type = PaletteButtonSpecStyle.RibbonMinimize Then
-            ThirdHeaderGroup.Size = New Size(ThirdHeaderGroup.Size.Width, ThirdHeaderGroup.Size.Height - TipsHeight)
-            FifthHeaderButton.Type = PaletteButtonSpecStyle.RibbonExpand
+    Private Sub OnToggleTips(sender As Object, e As EventArgs) Handles TipsCollapseButton.Click
+        If TipsCollapseButton.Type = PaletteButtonSpecStyle.RibbonMinimize Then
+            TipsGroup.Size = New Size(TipsGroup.Size.Width, TipsGroup.Size.Height - TipsHeight)
+            TipsCollapseButton.Type = PaletteButtonSpecStyle.RibbonExpand
             My.Settings.ColTips = True
         Else
-            ThirdHeaderGroup.Size = New Size(ThirdHeaderGroup.Size.Width, ThirdHeaderGroup.Size.Height + TipsHeight)
-            FifthHeaderButton.Type = PaletteButtonSpecStyle.RibbonMinimize
+            TipsGroup.Size = New Size(TipsGroup.Size.Width, TipsGroup.Size.Height + TipsHeight)
+            TipsCollapseButton.Type = PaletteButtonSpecStyle.RibbonMinimize
             My.Settings.ColTips = False
         End If
     End Sub
 
-    Private Sub OnProfilesClick(sender As Object, e As EventArgs) Handles SixthButton.Click
+    Private Sub OnProfilesClick(sender As Object, e As EventArgs) Handles ProfilesButton.Click
         If Not ContentPanel.Visible Then
-            FifthButton.PerformClick()
+            HomeButton.PerformClick()
         End If
         My.Forms.FrmProfiles.ShowDialog(Me)
         UpdateStatus()
@@ -486,7 +485,7 @@ Partial Public Class FrmMain
     ''' Quick optimisation: the manual tune-up view with its default choices applied. The view
     ''' fills its lists when it is shown, so that is let happen before the defaults are set.
     ''' </summary>
-    Private Sub OnQuickClick(sender As Object, e As EventArgs) Handles FirstButton.Click
+    Private Sub OnQuickClick(sender As Object, e As EventArgs) Handles QuickButton.Click
         ManualButton.PerformClick()
         Application.DoEvents()
         My.Forms.FrmManual.BtnDefaults.PerformClick()

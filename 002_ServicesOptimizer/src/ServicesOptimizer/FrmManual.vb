@@ -136,7 +136,7 @@ Public Class FrmManual
     End Sub
 
     Private Sub BtnClose_Click(sender As Object, e As EventArgs) Handles BtnClose.Click
-        My.Forms.FrmMain.FifthButton.PerformClick()
+        My.Forms.FrmMain.HomeButton.PerformClick()
     End Sub
 
     ''' <summary>

@@ -140,7 +140,7 @@ Public Class FrmSrvcAdd
             With CreateSrvcProc
 
                 .StartInfo.FileName  = FileIO.Services_Createw
-                .StartInfo.Arguments = Services_Keys.Create & Me.TxtSrvcName.Text & Services_Keys.Binpath & Me.TxtSrvcFile.Text & Services_Keys.DisplayName & Me.TxtSrvcDisplay.Text & Services_Keys.Start_Propertry & SrvcStartup
+                .StartInfo.Arguments = Services_Keys.Create & Me.TxtSrvcName.Text & Services_Keys.Binpath & Me.TxtSrvcFile.Text & Services_Keys.DisplayName & Me.TxtSrvcDisplay.Text & Services_Keys.Start_Property & SrvcStartup
 
                 .StartInfo.UseShellExecute        = False
                 .StartInfo.CreateNoWindow         = True
