@@ -48,8 +48,7 @@ Friend NotInheritable Class ListViewItemComparer
                 ElseIf IsNumeric(ItemText1) AndAlso IsNumeric(ItemText2) Then
                     ' Compared as Double, so fractions such as "1.2" and large values keep their
                     ' order.
-                    Dim firstNUM As Double = CType(ItemText1, Double)
-                    Return (firstNUM.CompareTo(CType(ItemText2, Double)))
+                    Return CType(ItemText1, Double).CompareTo(CType(ItemText2, Double))
                 Else
                     ' Culture-sensitive and case-sensitive.
                     Return String.Compare(ItemText1, ItemText2)
@@ -61,8 +60,7 @@ Friend NotInheritable Class ListViewItemComparer
                 If IsDate(ItemText1) AndAlso IsDate(ItemText2) Then
                     Return DateTime.Compare(CType(ItemText2, Date), CType(ItemText1, Date))
                 ElseIf IsNumeric(ItemText1) AndAlso IsNumeric(ItemText2) Then
-                    Dim secondNUM As Double = CType(ItemText2, Double)
-                    Return (secondNUM.CompareTo(CType(ItemText1, Double)))
+                    Return CType(ItemText2, Double).CompareTo(CType(ItemText1, Double))
                 Else
                     Return String.Compare(ItemText2, ItemText1)
                 End If

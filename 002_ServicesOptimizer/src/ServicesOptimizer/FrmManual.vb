@@ -39,28 +39,27 @@ Public Class FrmManual
             Me.BtnSearch.Visible = True
         End If
         ' QueryNet picks the search URL prefix: 1, 2 or 3 each set sUrl, and any other value hides
-        ' the search item. MnuSearch.Items(0) is ItmSearchEngine and Items(1) is ItmBlackViper,
-        ' following the designer's AddRange order.
+        ' the search item.
         If My.Settings.QueryNet = 1 Then
-            Me.MnuSearch.Items(0).Visible = True
-            Me.MnuSearch.Items(0).Text = "Искать через Internet Explorer"
+            Me.ItmSearchEngine.Visible = True
+            Me.ItmSearchEngine.Text = "Искать через Internet Explorer"
             sUrl = "http://www.google.com/search?q="
         ElseIf My.Settings.QueryNet = 2 Then
-            Me.MnuSearch.Items(0).Visible = True
-            Me.MnuSearch.Items(0).Text = "Искать через Fire Fox"
+            Me.ItmSearchEngine.Visible = True
+            Me.ItmSearchEngine.Text = "Искать через Fire Fox"
             sUrl = "http://www.google.com/search?client=firefox-a&rls=org.mozilla:en-US:official&channel=s&q="
         ElseIf My.Settings.QueryNet = 3 Then
-            Me.MnuSearch.Items(0).Visible = True
-            Me.MnuSearch.Items(0).Text = "Искать через встроенный WebBrowser"
+            Me.ItmSearchEngine.Visible = True
+            Me.ItmSearchEngine.Text = "Искать через встроенный WebBrowser"
             sUrl = ResourceStrings.GetResourceString(-182647269)
         Else
-            Me.MnuSearch.Items(0).Visible = False
+            Me.ItmSearchEngine.Visible = False
         End If
 
         If My.Settings.UseBlackViper Then
-            Me.MnuSearch.Items(1).Visible = True
+            Me.ItmBlackViper.Visible = True
         Else
-            Me.MnuSearch.Items(1).Visible = False
+            Me.ItmBlackViper.Visible = False
         End If
         If My.Settings.ShowSrvcInfo Then
             Me.ShowSrvcInfo = True
